@@ -1,0 +1,50 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonEject07 As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxChain07 As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonLoad07 As System.Windows.Forms.Button
+    Friend WithEvents ButtonStop07 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPause07 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPlay07 As System.Windows.Forms.Button
+    Friend WithEvents PanelVolume07 As System.Windows.Forms.Panel
+    Friend WithEvents LabelVolumeLeft07 As System.Windows.Forms.Label
+    Friend WithEvents LabelVolumeRight07 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxLock07 As System.Windows.Forms.CheckBox
+    Friend WithEvents TrackBarVolumeRight07 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarVolumeLeft07 As System.Windows.Forms.TrackBar
+    Friend WithEvents TimerUpdate07 As System.Windows.Forms.Timer
+    Friend WithEvents TimerUpdate08 As System.Windows.Forms.Timer
+    Friend WithEvents TimerUpdate09 As System.Windows.Forms.Timer
+    Friend WithEvents TimerUpdate10 As System.Windows.Forms.Timer
+    Friend WithEvents TimerUpdate11 As System.Windows.Forms.Timer
+    Friend WithEvents TimerUpdate12 As System.Windows.Forms.Timer
+    Friend WithEvents TimerFlash As System.Windows.Forms.Timer
+    Friend WithEvents TimerChangeUi As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop01 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop03 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop04 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop05 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop06 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop07 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop08 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop09 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop10 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop11 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop12 As System.Windows.Forms.Timer
+    Friend WithEvents TimerStop02 As System.Windows.Forms.Timer
+    Friend WithEvents ButtonLoadFavorite01 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite02 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite03 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite04 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite05 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite06 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite07 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite08 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite09 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite10 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite11 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLoadFavorite12 As System.Windows.Forms.Button
+    Friend WithEvents TimerCheckChain As System.Windows.Forms.Timer
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+End Class

@@ -1,0 +1,55 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonPause04 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPlay04 As System.Windows.Forms.Button
+    Friend WithEvents PanelVolume04 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBoxLock04 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelVolumeRight04 As System.Windows.Forms.Label
+    Friend WithEvents TrackBarVolumeRight04 As System.Windows.Forms.TrackBar
+    Friend WithEvents LabelVolumeLeft04 As System.Windows.Forms.Label
+    Friend WithEvents TrackBarVolumeLeft04 As System.Windows.Forms.TrackBar
+    Friend WithEvents SplitContainerPlayer05 As System.Windows.Forms.SplitContainer
+    Friend WithEvents PanelPlayer05 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBoxChain05 As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonLoad05 As System.Windows.Forms.Button
+    Friend WithEvents ButtonStop05 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPause05 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPlay05 As System.Windows.Forms.Button
+    Friend WithEvents PanelVolume05 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBoxLock05 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelVolumeRight05 As System.Windows.Forms.Label
+    Friend WithEvents TrackBarVolumeRight05 As System.Windows.Forms.TrackBar
+    Friend WithEvents LabelVolumeLeft05 As System.Windows.Forms.Label
+    Friend WithEvents TrackBarVolumeLeft05 As System.Windows.Forms.TrackBar
+    Friend WithEvents SplitContainerPlayer06 As System.Windows.Forms.SplitContainer
+    Friend WithEvents PanelPlayer06 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBoxChain06 As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonLoad06 As System.Windows.Forms.Button
+    Friend WithEvents ButtonStop06 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPause06 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPlay06 As System.Windows.Forms.Button
+    Friend WithEvents PanelVolume06 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBoxLock06 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelVolumeRight06 As System.Windows.Forms.Label
+    Friend WithEvents TrackBarVolumeRight06 As System.Windows.Forms.TrackBar
+    Friend WithEvents LabelVolumeLeft06 As System.Windows.Forms.Label
+    Friend WithEvents TrackBarVolumeLeft06 As System.Windows.Forms.TrackBar
+    Friend WithEvents TimerUpdate04 As System.Windows.Forms.Timer
+    Friend WithEvents TimerUpdate05 As System.Windows.Forms.Timer
+    Friend WithEvents TimerUpdate06 As System.Windows.Forms.Timer
+    Friend WithEvents PanelCartEmpty01 As System.Windows.Forms.Panel
+    Friend WithEvents LabelDeck01 As System.Windows.Forms.Label
+    Friend WithEvents ButtonEject01 As System.Windows.Forms.Button
+    Friend WithEvents PanelCartEmpty02 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCartEmpty03 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCartEmpty04 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCartEmpty05 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCartEmpty06 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonEject02 As System.Windows.Forms.Button
+    Friend WithEvents LabelDeck02 As System.Windows.Forms.Label
+    Friend WithEvents ButtonEject03 As System.Windows.Forms.Button
+    Friend WithEvents LabelDeck03 As System.Windows.Forms.Label
+    Friend WithEvents ButtonEject04 As System.Windows.Forms.Button
+    Friend WithEvents LabelDeck04 As System.Windows.Forms.Label
+End Class
