@@ -2940,6 +2940,82 @@ Partial Public Class ChunkInfo
     End Sub
 
     ''' <summary>
+    ''' Reads the WAVEFORMATEX fields. cbSize is read only when the format is not PCM, and the
+    ''' format's extension only when cbSize is large enough to hold it.
+    ''' </summary>
+    Private Function GetFmtData() As Boolean
+
+        Try
+            _Riff.waveEx.wFormatTag = _Reader.ReadUInt16
+            _Riff.waveEx.nChannels = _Reader.ReadUInt16
+            _Riff.waveEx.nSamplesPerSec = _Reader.ReadUInt32
+            _Riff.waveEx.nAvgBytesPerSec = _Reader.ReadUInt32
+            _Riff.waveEx.nBlockAlign = _Reader.ReadUInt16
+            _Riff.waveEx.wBitsPerSample = _Reader.ReadUInt16
+
+            If _Riff.waveEx.wFormatTag = WAVE_FORMAT_PCM Then Return True
+
+            _Riff.waveEx.cbSize = _Reader.ReadUInt16
+
+            Select Case _Riff.waveEx.wFormatTag
+                Case WAVE_FORMAT_EXTENSIBLE
+                    If _Riff.waveEx.cbSize >= 22 Then
+                        _Riff.waveExt.wValidBitsPerSample = _Reader.ReadUInt16
+                        _Riff.waveExt.dwChannelMask = _Reader.ReadUInt32
+                        _Riff.waveExt.SubFormat = New Guid(_Reader.ReadBytes(16))
+                    End If
+                Case WAVE_FORMAT_MPEG
+                    If _Riff.waveEx.cbSize >= 22 Then
+                        _Riff.mpeg1.fwHeadLayer = _Reader.ReadUInt16
+                        _Riff.mpeg1.dwHeadBitrate = _Reader.ReadUInt32
+                        _Riff.mpeg1.fwHeadMode = _Reader.ReadUInt16
+                        _Riff.mpeg1.fwHeadModeExt = _Reader.ReadUInt16
+                        _Riff.mpeg1.wHeadEmphasis = _Reader.ReadUInt16
+                        _Riff.mpeg1.fwHeadFlags = _Reader.ReadUInt16
+                        _Riff.mpeg1.dwPTSLow = _Reader.ReadUInt32
+                        _Riff.mpeg1.dwPTSHigh = _Reader.ReadUInt32
+                    End If
+                Case WAVE_FORMAT_MPEGLAYER3
+                    If _Riff.waveEx.cbSize >= 12 Then
+                        _Riff.mpeg3.wID = _Reader.ReadUInt16
+                        _Riff.mpeg3.fdwFlags = _Reader.ReadUInt32
+                        _Riff.mpeg3.nBlockSize = _Reader.ReadUInt16
+                        _Riff.mpeg3.nFramesPerBlock = _Reader.ReadUInt16
+                        _Riff.mpeg3.nCodecDelay = _Reader.ReadUInt16
+                    End If
+                Case WAVE_FORMAT_MSAUDIO1
+                    If _Riff.waveEx.cbSize >= 4 Then
+                        _Riff.msAud1.wSamplesPerBlock = _Reader.ReadUInt16
+                        _Riff.msAud1.wEncodeOptions = _Reader.ReadUInt16
+                    End If
+                Case WAVE_FORMAT_WMAUDIO2
+                    If _Riff.waveEx.cbSize >= 10 Then
+                        _Riff.wmAud2.dwSamplesPerBlock = _Reader.ReadUInt32
+                        _Riff.wmAud2.wEncodeOptions = _Reader.ReadUInt16
+                        _Riff.wmAud2.dwSuperBlockAlign = _Reader.ReadUInt32
+                    End If
+                Case WAVE_FORMAT_WMAUDIO3
+                    If _Riff.waveEx.cbSize >= 18 Then
+                        _Riff.wmAud3.wValidBitsPerSample = _Reader.ReadUInt16
+                        _Riff.wmAud3.dwChannelMask = _Reader.ReadUInt32
+                        _Riff.wmAud3.dwReserved1 = _Reader.ReadUInt32
+                        _Riff.wmAud3.dwReserved2 = _Reader.ReadUInt32
+                        _Riff.wmAud3.wEncodeOptions = _Reader.ReadUInt16
+                        _Riff.wmAud3.wReserved3 = _Reader.ReadUInt16
+                    End If
+            End Select
+
+            Return True
+
+        Catch end_Of_File As EndOfStreamException
+            Return False
+        Catch object_Error As NullReferenceException
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
     ''' Only the first 4 bytes are read. AnalyzeFile skips any remaining bytes of the chunk from its
     ''' start position.
     ''' </summary>

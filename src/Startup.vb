@@ -67,6 +67,44 @@ Module Startup
     End Sub
 
     ''' <summary>
+    ''' Sets g_Registered, g_InstallationDate and g_TrialDaysRemaining from the registration key.
+    ''' Registered means its "Registered" value equals the system drive's volume serial number;
+    ''' a missing value or a failure to read it means not registered. The first run writes
+    ''' today as the installation date.
+    ''' </summary>
+    Friend Sub CheckRegistration()
+
+        g_Registered = False
+        ' A date that can't be read leaves no trial days.
+        g_InstallationDate = Date.MinValue
+
+        Dim WorkKey As Microsoft.Win32.RegistryKey = Nothing
+        Try
+            WorkKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(CompanyInfo._RegistrationKey)
+
+            Dim Installed As Object = WorkKey.GetValue("Installed")
+            If Installed Is Nothing Then
+                g_InstallationDate = Date.Today
+                WorkKey.SetValue("Installed", g_InstallationDate.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture))
+            Else
+                g_InstallationDate = Date.ParseExact(CStr(Installed), "yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
+            End If
+
+            Dim Registered As Object = WorkKey.GetValue("Registered")
+            If Registered IsNot Nothing Then
+                g_Registered = (CStr(Registered) = NativeMethods.GetVolumeSerialNumber(Environment.ExpandEnvironmentVariables("%SystemDrive%")))
+            End If
+        Catch WorkException As Exception
+            g_Registered = False
+        Finally
+            If WorkKey IsNot Nothing Then WorkKey.Close()
+        End Try
+
+        g_TrialDaysRemaining = g_TrialDays - CInt((Date.Today - g_InstallationDate).TotalDays)
+
+    End Sub
+
+    ''' <summary>
     ''' The dialog is always shown, but its result only matters once the trial has run out; with
     ''' days left, every answer carries on.
     ''' </summary>

@@ -39,6 +39,20 @@ Module Support
     Friend Const g_MaxVolume As Integer = 1000
     ' MediaPlayer volume has range of 0 to 1000
 
+    ' Deck numbers, the index of each deck in the deck-indexed arrays.
+    Friend Const CartOne As Integer = 1
+    Friend Const CartTwo As Integer = 2
+    Friend Const CartThree As Integer = 3
+    Friend Const CartFour As Integer = 4
+    Friend Const CartFive As Integer = 5
+    Friend Const CartSix As Integer = 6
+    Friend Const CartSeven As Integer = 7
+    Friend Const CartEight As Integer = 8
+    Friend Const CartNine As Integer = 9
+    Friend Const CartTen As Integer = 10
+    Friend Const CartEleven As Integer = 11
+    Friend Const CartTwelve As Integer = 12
+
     Friend g_AutoEject As Boolean
     Friend g_Use24HourTime As Boolean
     Friend g_AnnounceTime As Boolean
