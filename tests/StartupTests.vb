@@ -35,4 +35,13 @@ Public Class StartupTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub MainWindowOpensTitledWithTheTrialDaysLeft()
+        OnUi(Sub()
+                 Dim main As MainForm = StartMainForm()
+                 Assert.Contains(_DisplayProductTitle & " (Trial Version, " & g_TrialDaysRemaining & " Days Remaining)", main.Text)
+                 Assert.True(main.PanelPlayer12.Visible)
+             End Sub)
+    End Sub
+
 End Class
