@@ -518,6 +518,7 @@ Public Class AudioGenie
                     _HasPicture = False
                     Return _HasPicture
                 Case AudioGenie2.AudioFormatID.MP3
+                    _HasPicture = False
                     If g_Genie.ID3V2Exists() Then
                         ' Pictures are only counted when an ID3v2 tag is present.
                         Dim NumPictures As Integer = g_Genie.ID3V2GetPictures()

@@ -389,7 +389,7 @@ Namespace AudioGenieWrapper
         End Function
 
         Public Function ID3V2GetComments() As Integer
-            Return Id3Frames("COMM").Count
+            Return Id3Comments().Count
         End Function
 
         Public Function ID3V2GetLyrics() As Integer
@@ -404,9 +404,23 @@ Namespace AudioGenieWrapper
         End Function
 
         Public Function ID3V2GetComment(ByVal index As Integer) As String
-            Dim frames As List(Of TagLib.Id3v2.Frame) = Id3Frames("COMM")
-            If index < 1 OrElse index > frames.Count Then Return ""
-            Return If(CType(frames(index - 1), TagLib.Id3v2.CommentsFrame).Text, "")
+            Dim comments As List(Of String) = Id3Comments()
+            If index < 1 OrElse index > comments.Count Then Return ""
+            Return comments(index - 1)
+        End Function
+
+        ' The COMM frames' texts, then those of TXXX frames described "comment", which is where
+        ' ffmpeg writes a comment.
+        Private Function Id3Comments() As List(Of String)
+            Dim comments As New List(Of String)
+            For Each f As TagLib.Id3v2.Frame In Id3Frames("COMM")
+                comments.Add(If(CType(f, TagLib.Id3v2.CommentsFrame).Text, ""))
+            Next
+            For Each f As TagLib.Id3v2.Frame In Id3Frames("TXXX")
+                Dim u As TagLib.Id3v2.UserTextInformationFrame = CType(f, TagLib.Id3v2.UserTextInformationFrame)
+                If String.Equals(u.Description, "comment", StringComparison.OrdinalIgnoreCase) Then comments.Add(String.Join("; ", u.Text))
+            Next
+            Return comments
         End Function
 
         Public Function ID3V2GetLyric(ByVal index As Integer) As String
