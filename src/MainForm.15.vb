@@ -81,10 +81,11 @@ Partial Public Class MainForm
             ButtonTemperatureAnnounce.Text = "°F"
         End If
 
-        If g_AnnounceTemperature = True And g_WeatherGood = True Then
+        If g_AnnounceTemperature = True And g_WeatherGood = True And ValidTemperatureCheckPath() = True Then
             ButtonTemperatureAnnounce.Enabled = True
-            ' Stopping here means the check runs only until both flags are true once. The button
-            ' is not disabled again from this handler if either flag later turns false.
+            ' Stopping here means the check runs only until both flags are true and the clip folder
+            ' is complete once. The button is not disabled again from this handler if either flag
+            ' later turns false.
             TimerWeatherCheck.Stop()
         Else
             ButtonTemperatureAnnounce.Enabled = False

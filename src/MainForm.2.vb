@@ -3,12 +3,13 @@ Imports AudioGenieWrapper
 Partial Public Class MainForm
 
     ''' <summary>
-    ''' Paths are fixed when the form is built, so g_CommonAppDataFolder must be set first.
+    ''' Paths are fixed when the form is built, so g_CommonAppDataFolder must be set first. They are
+    ''' compared with Path.GetDirectoryName of a clip path, so they take the same normal form.
     ''' </summary>
-    Private _Time12 As String = g_CommonAppDataFolder & "\Time12"
-    Private _Time24 As String = g_CommonAppDataFolder & "\Time24"
-    Private _Celsius As String = g_CommonAppDataFolder & "\Celsius"
-    Private _Fahrenheit As String = g_CommonAppDataFolder & "\Fahrenheit"
+    Private _Time12 As String = IO.Path.GetFullPath(g_CommonAppDataFolder & "\Time12")
+    Private _Time24 As String = IO.Path.GetFullPath(g_CommonAppDataFolder & "\Time24")
+    Private _Celsius As String = IO.Path.GetFullPath(g_CommonAppDataFolder & "\Celsius")
+    Private _Fahrenheit As String = IO.Path.GetFullPath(g_CommonAppDataFolder & "\Fahrenheit")
 
     Sub New()
 
