@@ -844,8 +844,8 @@ Partial Public Class ChunkInfo
     Private Const CART_STRING_SIZE As Int32 = 64
     Private Const CART_URL_SIZE As Int32 = 1024
     Private Const CART_VER_SIZE As Int32 = 4
-    'Info about this chunk without tag text. It's size is 2044 bytes.
-    Private Const CART_BASE_SIZE As Int32 = 2044
+    'Info about this chunk without tag text. It's size is 2048 bytes.
+    Private Const CART_BASE_SIZE As Int32 = 2048
 
     Private _CartTitle As String
     Private _CartArtist As String
@@ -2707,7 +2707,7 @@ Partial Public Class ChunkInfo
                 ' counted in EndChunkCount are those placed after it.
                 Select Case chunkId
                     Case _Tag_fmt_
-                        If GetFmtData() Then
+                        If GetFmtData(chunkSize) Then
                             _FmtExists = True
                             'Total size of chunk.
                             _Riff.fmt.Size = chunkSize
@@ -2940,10 +2940,11 @@ Partial Public Class ChunkInfo
     End Sub
 
     ''' <summary>
-    ''' Reads the WAVEFORMATEX fields. cbSize is read only when the format is not PCM, and the
-    ''' format's extension only when cbSize is large enough to hold it.
+    ''' Reads the WAVEFORMATEX fields. cbSize is read only when the format is not PCM and the chunk
+    ''' holds it (18 bytes or more), and the format's extension only when cbSize is large enough to
+    ''' hold it.
     ''' </summary>
-    Private Function GetFmtData() As Boolean
+    Private Function GetFmtData(ByVal size As UInt32) As Boolean
 
         Try
             _Riff.waveEx.wFormatTag = _Reader.ReadUInt16
@@ -2953,7 +2954,7 @@ Partial Public Class ChunkInfo
             _Riff.waveEx.nBlockAlign = _Reader.ReadUInt16
             _Riff.waveEx.wBitsPerSample = _Reader.ReadUInt16
 
-            If _Riff.waveEx.wFormatTag = WAVE_FORMAT_PCM Then Return True
+            If _Riff.waveEx.wFormatTag = WAVE_FORMAT_PCM OrElse size < 18 Then Return True
 
             _Riff.waveEx.cbSize = _Reader.ReadUInt16
 
@@ -3270,9 +3271,9 @@ Partial Public Class ChunkInfo
 
             ' At most MAX_INFO_ITEMS - 1 (33) items are stored, though the array has 35 slots. The
             ' walk also stops at the first item whose header or data would cross list_end, or
-            ' whose size is negative. Each stored item advances data_start by 8 + size, e.g. an
-            ' item of size 12 moves it 20 bytes. Items past the cap stay unread, and AnalyzeFile
-            ' still moves past the whole chunk.
+            ' whose size is negative. Each stored item advances data_start by 8 + size, plus the
+            ' pad byte after an odd size, e.g. an item of size 11 moves it 20 bytes. Items past the
+            ' cap stay unread, and AnalyzeFile still moves past the whole chunk.
             While I < MAX_INFO_ITEMS - 1 And data_start < chunk_start + size
                 'Check for enough bytes for id and if id is valid, then continue...
                 If data_start + 4 <= list_end Then
@@ -3295,6 +3296,11 @@ Partial Public Class ChunkInfo
                                 _Riff.LIST.InfoItem(I).Data = ReadCharsWithinStream(_Riff.LIST.InfoItem(I).Size)
                                 'Increment current chunk start by size of element just read.
                                 data_start += _Riff.LIST.InfoItem(I).Size
+                                ' An odd-sized item is followed by a pad byte its size does not count.
+                                If _Riff.LIST.InfoItem(I).Size Mod 2 = 1 AndAlso data_start < list_end Then
+                                    _Reader.ReadByte()
+                                    data_start += 1
+                                End If
                                 'Increment total length of the data read.
                                 largeStringLength += _Riff.LIST.InfoItem(I).Size
                                 I = I + 1

@@ -361,6 +361,10 @@ Public Class OptionsDialog
         Catch ex As System.NullReferenceException
             AdditionalInfoString = ex.Message
             TaskError = True
+        Catch ex As System.ComponentModel.Win32Exception
+            ' No program is set to open .txt files.
+            AdditionalInfoString = ex.Message
+            TaskError = True
         End Try
         ' The error message appears only for the caught exception types. The missing-file case
         ' already showed its own message.

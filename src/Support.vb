@@ -860,6 +860,10 @@ Module Support
             'object is nothing
             success = False
 
+        Catch noViewer As System.ComponentModel.Win32Exception
+            'no program is set to open the file
+            success = False
+
         End Try
 
         Return success
