@@ -21,7 +21,7 @@ Public Class AnnouncementClips
         Dim clips As New Dictionary(Of String, IEnumerable(Of String)) From {
             {"Time12", From h In Enumerable.Range(0, 24) From m In Enumerable.Range(0, 60) Select h.ToString("00") & m.ToString("00")},
             {"Fahrenheit", Enumerable.Range(-30, 147).Select(Function(t) t.ToString())}}
-        Dim silence As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "announce_silence.wma")
+        Dim silence As String = Data("announce_silence.wma")
         For Each clip In clips
             If IO.Directory.Exists(Folder(clip.Key)) Then Continue For
             IO.Directory.CreateDirectory(Folder(clip.Key))

@@ -3,10 +3,6 @@
 ''' </summary>
 Public Class DeckJobTests
 
-    Private Shared Function Data(ByVal name As String) As String
-        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name)
-    End Function
-
     ''' <summary>Calls the main window's handler name for deck n, e.g. "ButtonEject{0:00}_Click".</summary>
     Private Shared Sub Deck(ByVal main As MainForm, ByVal name As String, ByVal n As Integer)
         CallPrivate(main, String.Format(name, n), Nothing, Nothing)

@@ -60,7 +60,7 @@ Public Class DialogTests
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "DialogTests_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         For Each name As String In {"info.wav", "tagged.wma", "tagged.mp3"}
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name), IO.Path.Combine(folder, name))
+            IO.File.Copy(Data(name), IO.Path.Combine(folder, name))
         Next
         IO.File.WriteAllText(IO.Path.Combine(folder, "notes.txt"), "not audio")
         OnUi(Sub()

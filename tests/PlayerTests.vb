@@ -7,10 +7,6 @@ Imports System.Drawing
 ''' </summary>
 Public Class PlayerTests
 
-    Private Shared Function Data(ByVal name As String) As String
-        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name)
-    End Function
-
     ''' <summary>
     ''' Starts the main window with decks 1 and 2 empty, runs body and puts back what it changed:
     ''' both decks ejected, the stop timers' interval and every g_ setting read again from

@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class TagTests
 
-    Private Shared Function Data(ByVal name As String) As String
-        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name)
-    End Function
-
     ''' <summary>The texts of form's controls of these names.</summary>
     Private Shared Function Texts(ByVal form As Form, ByVal ParamArray names As String()) As String()
         Return names.Select(Function(n) form.Controls.Find(n, True).Single().Text).ToArray()

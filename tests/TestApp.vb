@@ -87,6 +87,11 @@ Friend Module TestApp
         Return True
     End Function
 
+    ''' <summary>The path of a file in tests/data, copied beside the test assembly.</summary>
+    Friend Function Data(ByVal name As String) As String
+        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name)
+    End Function
+
     ''' <summary>Calls a Private member of target by name.</summary>
     Friend Function CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Static).Invoke(target, args)

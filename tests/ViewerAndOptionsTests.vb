@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class ViewerAndOptionsTests
 
-    Private Shared Function Data(ByVal name As String) As String
-        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name)
-    End Function
-
     ''' <summary>Little-endian bytes of the parts; a String gives its ASCII bytes.</summary>
     Private Shared Function Bytes(ByVal ParamArray parts As Object()) As Byte()
         Using m As New IO.MemoryStream, w As New IO.BinaryWriter(m)
