@@ -6,24 +6,10 @@ Imports Microsoft.Win32
 ''' </summary>
 Public Class DialogTests
 
-    ''' <summary>Runs action while a timer, once form shows, does act on it a single time.</summary>
-    Private Shared Sub WhenShown(ByVal form As Form, ByVal act As Action, ByVal action As Action)
-        Using user As New Timer With {.Interval = 50}
-            AddHandler user.Tick, Sub()
-                                      If form.Visible Then
-                                          user.Stop()
-                                          act()
-                                      End If
-                                  End Sub
-            user.Start()
-            action()
-        End Using
-    End Sub
-
     ''' <summary>The start's registration step (Startup.RegistrationHandler) with act done on the dialog.</summary>
     Private Shared Function Register(ByVal act As Action(Of RegistrationForm)) As DialogResult
         Dim dialog As RegistrationForm = QuasaZo.My.MyProject.Forms.RegistrationForm
-        WhenShown(dialog, Sub() act(dialog),
+        WhenShown(dialog, act,
                   Sub() Run(Sub() GetType(Startup).GetMethod("RegistrationHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, Nothing)))
         Return dialog.DialogResult
     End Function
@@ -69,7 +55,7 @@ Public Class DialogTests
                  Dim dialog As FavoritesDialog = QuasaZo.My.MyProject.Forms.FavoritesDialog
                  Dim listed As String() = Nothing
                  Try
-                     WhenShown(dialog, Sub()
+                     WhenShown(dialog, Sub(shown)
                                            ' Browse: the folder browser is answered with the folder as a user picks it.
                                            Using picker As New Timer With {.Interval = 50}
                                                AddHandler picker.Tick, Sub()

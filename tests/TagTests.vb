@@ -12,11 +12,7 @@ Public Class TagTests
     ''' <summary>Clicks deck 1's meta-data button for file and closes the viewer it opens.</summary>
     Private Shared Sub ClickMetadata01(ByVal main As MainForm, ByVal file As String, ByVal viewer As Form)
         g_SoundFile(1) = file
-        Using closer As New Timer With {.Interval = 50}
-            AddHandler closer.Tick, Sub() If viewer.Visible Then viewer.Close()
-            closer.Start()
-            Run(Sub() CallPrivate(main, "ButtonWaveInfo01_Click", Nothing, EventArgs.Empty))
-        End Using
+        WhenShown(viewer, Sub(shown) shown.Close(), Sub() Run(Sub() CallPrivate(main, "ButtonWaveInfo01_Click", Nothing, EventArgs.Empty)))
         CallPrivate(main, "ButtonEject01_Click", Nothing, EventArgs.Empty)
         Assert.Empty(Messages)
     End Sub

@@ -76,6 +76,23 @@ Friend Module TestApp
         Return main
     End Function
 
+    ''' <summary>Runs open; once dialog (the instance open shows) is shown, act is done on it once. act closes it.</summary>
+    Friend Sub WhenShown(Of T As Form)(ByVal dialog As T, ByVal act As Action(Of T), ByVal open As Action)
+        Dim shown As Boolean = False
+        Dim mark As EventHandler = Sub() shown = True
+        AddHandler dialog.Shown, mark
+        Using user As New Timer With {.Interval = 50}
+            AddHandler user.Tick, Sub()
+                                      If Not shown Then Return
+                                      user.Stop()
+                                      act(dialog)
+                                  End Sub
+            user.Start()
+            open()
+        End Using
+        RemoveHandler dialog.Shown, mark
+    End Sub
+
     ''' <summary>Pumps the message loop until done returns True or seconds pass.</summary>
     Friend Function WaitFor(ByVal done As Func(Of Boolean), Optional ByVal seconds As Double = 10) As Boolean
         Dim until As Date = Date.Now.AddSeconds(seconds)

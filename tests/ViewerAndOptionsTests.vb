@@ -29,23 +29,6 @@ Public Class ViewerAndOptionsTests
         Return path
     End Function
 
-    ''' <summary>Runs open; once dialog (the default instance open shows) is shown, act is done on it and closes it.</summary>
-    Private Shared Sub WhenShown(Of T As Form)(ByVal dialog As T, ByVal act As Action(Of T), ByVal open As Action)
-        Dim shown As Boolean = False
-        Dim mark As EventHandler = Sub() shown = True
-        AddHandler dialog.Shown, mark
-        Using user As New Timer With {.Interval = 50}
-            AddHandler user.Tick, Sub()
-                                      If Not shown Then Return
-                                      user.Stop()
-                                      act(dialog)
-                                  End Sub
-            user.Start()
-            open()
-        End Using
-        RemoveHandler dialog.Shown, mark
-    End Sub
-
     Private Shared Function Find(ByVal form As Form, ByVal name As String) As Control
         Return form.Controls.Find(name, True)(0)
     End Function
