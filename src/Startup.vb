@@ -48,7 +48,7 @@ Module Startup
                 Call RegistrationHandler()
             End If
 
-            If Not MainForm.Visible Then
+            If Not MainForm.Visible And (g_Registered Or g_TrialDaysRemaining > 0) Then
                 Application.Run(MainForm)
             End If
 
