@@ -43,33 +43,26 @@ Public Class RuleTests
 
     <Fact>
     Public Sub LogAppendsNothingBeforeItIsOpenedAndIsSetAsideOncePastItsMaximumSize()
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "RuleTests_" & Guid.NewGuid().ToString("N"))
         OnUi(Sub()
-                 Dim saved = (g_LogFile, g_LogStream, g_MaximumLogSize, g_UsersAppDataFolder)
+                 Dim saved As Long = g_MaximumLogSize
                  Try
-                     g_LogStream = Nothing
-                     Assert.False(AppendLog("Too early"))
-                     g_UsersAppDataFolder = folder
-                     g_LogFile = IO.Path.Combine(folder, "CartLog.txt")
-                     g_MaximumLogSize = 1000
-                     For i As Integer = 1 To 2
-                         Assert.True(OpenLog())
-                         CloseLog()
-                     Next
-                     Dim kept As String = IO.File.ReadAllText(g_LogFile)
-                     Assert.Equal(2, kept.Split({"Opened Log"}, StringSplitOptions.None).Length - 1)
-                     g_MaximumLogSize = kept.Length - 1
-                     Assert.True(OpenLog())
-                     CloseLog()
-                     Assert.Equal(kept, IO.File.ReadAllText(g_LogFile & ".bak"))
-                     Assert.Equal(1, IO.File.ReadAllText(g_LogFile).Split({"Opened Log"}, StringSplitOptions.None).Length - 1)
+                     WithLogIn(Sub(folder)
+                                   Assert.False(AppendLog("Too early"))
+                                   g_MaximumLogSize = 1000
+                                   For i As Integer = 1 To 2
+                                       Assert.True(OpenLog())
+                                       CloseLog()
+                                   Next
+                                   Dim kept As String = IO.File.ReadAllText(g_LogFile)
+                                   Assert.Equal(2, kept.Split({"Opened Log"}, StringSplitOptions.None).Length - 1)
+                                   g_MaximumLogSize = kept.Length - 1
+                                   Assert.True(OpenLog())
+                                   CloseLog()
+                                   Assert.Equal(kept, IO.File.ReadAllText(g_LogFile & ".bak"))
+                                   Assert.Equal(1, IO.File.ReadAllText(g_LogFile).Split({"Opened Log"}, StringSplitOptions.None).Length - 1)
+                               End Sub)
                  Finally
-                     CloseLog()
-                     g_LogFile = saved.Item1
-                     g_LogStream = saved.Item2
-                     g_MaximumLogSize = saved.Item3
-                     g_UsersAppDataFolder = saved.Item4
-                     If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+                     g_MaximumLogSize = saved
                  End Try
              End Sub)
     End Sub

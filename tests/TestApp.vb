@@ -104,6 +104,29 @@ Friend Module TestApp
         Return True
     End Function
 
+    ''' <summary>
+    ''' Runs body with the program's log file and users' data folder in a new temporary folder,
+    ''' which body is handed, and the log not yet opened; then closes that log, puts the program's
+    ''' own back and deletes the folder.
+    ''' </summary>
+    Friend Sub WithLogIn(ByVal body As Action(Of String))
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "QuasaZoTests_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Dim saved = (g_LogFile, g_LogStream, g_UsersAppDataFolder)
+        Try
+            g_LogStream = Nothing
+            g_UsersAppDataFolder = folder
+            g_LogFile = IO.Path.Combine(folder, "CartLog.txt")
+            body(folder)
+        Finally
+            CloseLog()
+            g_LogFile = saved.Item1
+            g_LogStream = saved.Item2
+            g_UsersAppDataFolder = saved.Item3
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
+
     ''' <summary>The path of a file in tests/data, copied beside the test assembly.</summary>
     Friend Function Data(ByVal name As String) As String
         Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name)

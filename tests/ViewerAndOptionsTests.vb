@@ -146,41 +146,31 @@ Public Class ViewerAndOptionsTests
 
     <Fact>
     Public Sub OptionsViewFlushesTheLogClearEmptiesItAndReadMeIsFoundBesideTheProgram()
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "issue6_" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(folder)
         OnUi(Sub()
                  Dim main As MainForm = StartMainForm()
-                 Dim saved = (g_LogFile, g_LogStream)
                  Dim viewed As String = Nothing, cleared As New List(Of String), readMe As New List(Of String)
-                 g_LogStream = Nothing
-                 g_LogFile = IO.Path.Combine(folder, "CartLog.txt")
-                 OpenLog()
-                 AppendLog("Before Clear")
-                 Try
-                     WhenShown(QuasaZo.My.MyProject.Forms.OptionsDialog,
-                               Sub(dialog)
-                                   DirectCast(Find(dialog, "ButtonViewLog"), Button).PerformClick()
-                                   viewed = ReadShared(g_LogFile)
-                                   Run(Sub() DirectCast(Find(dialog, "ButtonClearLog"), Button).PerformClick(), DialogResult.Yes)
-                                   cleared.AddRange(Messages)
-                                   Run(Sub() DirectCast(Find(dialog, "ButtonViewOptionsReadMe"), Button).PerformClick())
-                                   readMe.AddRange(Messages)
-                                   DirectCast(Find(dialog, "ButtonCancel"), Button).PerformClick()
-                               End Sub,
-                               Sub() main.ButtonOptions.PerformClick())
-                     Assert.Contains(vbTab & "Before Clear", viewed)
-                     Assert.Equal({"This will clear all log entries. Are you sure?"}, cleared)
-                     g_LogStream.Flush()
-                     Assert.DoesNotContain("Before Clear", ReadShared(g_LogFile))
-                     Assert.Contains(vbTab & "Opened Log", ReadShared(g_LogFile))
-                     ' With no viewer installed the open fails and is reported; the file itself is found.
-                     Assert.True(readMe.Count = 0 OrElse readMe.Single().StartsWith("Unable to display ""OptionsReadMe.txt"" file."), String.Join("|", readMe))
-                 Finally
-                     CloseLog()
-                     g_LogFile = saved.Item1
-                     g_LogStream = saved.Item2
-                     IO.Directory.Delete(folder, True)
-                 End Try
+                 WithLogIn(Sub(folder)
+                               OpenLog()
+                               AppendLog("Before Clear")
+                               WhenShown(QuasaZo.My.MyProject.Forms.OptionsDialog,
+                                         Sub(dialog)
+                                             DirectCast(Find(dialog, "ButtonViewLog"), Button).PerformClick()
+                                             viewed = ReadShared(g_LogFile)
+                                             Run(Sub() DirectCast(Find(dialog, "ButtonClearLog"), Button).PerformClick(), DialogResult.Yes)
+                                             cleared.AddRange(Messages)
+                                             Run(Sub() DirectCast(Find(dialog, "ButtonViewOptionsReadMe"), Button).PerformClick())
+                                             readMe.AddRange(Messages)
+                                             DirectCast(Find(dialog, "ButtonCancel"), Button).PerformClick()
+                                         End Sub,
+                                         Sub() main.ButtonOptions.PerformClick())
+                               Assert.Contains(vbTab & "Before Clear", viewed)
+                               Assert.Equal({"This will clear all log entries. Are you sure?"}, cleared)
+                               g_LogStream.Flush()
+                               Assert.DoesNotContain("Before Clear", ReadShared(g_LogFile))
+                               Assert.Contains(vbTab & "Opened Log", ReadShared(g_LogFile))
+                               ' With no viewer installed the open fails and is reported; the file itself is found.
+                               Assert.True(readMe.Count = 0 OrElse readMe.Single().StartsWith("Unable to display ""OptionsReadMe.txt"" file."), String.Join("|", readMe))
+                           End Sub)
              End Sub)
     End Sub
 
@@ -205,46 +195,36 @@ Public Class ViewerAndOptionsTests
 
     <Fact>
     Public Sub StartAndPlayAreLoggedAndWithRdsOnThePlayingCartsFieldsAreWrittenQuoted()
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "issue6_" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(folder)
         OnUi(Sub()
                  Dim main As MainForm = StartMainForm()
                  g_LogStream.Flush()
                  Assert.Contains(vbTab & "Application Started", ReadShared(g_LogFile))
-                 Dim saved = (g_LogFile, g_LogStream, g_UsersAppDataFolder, g_RdsSupported)
-                 g_LogStream = Nothing
-                 g_UsersAppDataFolder = folder
-                 g_LogFile = IO.Path.Combine(folder, "CartLog.txt")
-                 OpenLog()
-                 Try
-                     g_RdsSupported = True
-                     CallPrivate(main, "LoadCart01", Data("tagged.mp3"))
-                     main.ButtonPlay01.PerformClick()
-                     CloseLog()
-                     Assert.Contains(vbTab & "Test Artist - Test Title - Album: Test Album", IO.File.ReadAllText(g_LogFile))
-                     Assert.StartsWith("""Test Artist"",""Test Title"","""",""Test Album"",""0:02"",""Track 7"",""Rock"",""2001"",""",
-                                       IO.File.ReadAllText(IO.Path.Combine(folder, "RDS", "RDS.txt")))
-                 Finally
-                     main.ButtonStop01.PerformClick()
-                     main.ButtonEject01.PerformClick()
-                     CloseLog()
-                     g_LogFile = saved.Item1
-                     g_LogStream = saved.Item2
-                     g_UsersAppDataFolder = saved.Item3
-                     g_RdsSupported = saved.Item4
-                     IO.Directory.Delete(folder, True)
-                 End Try
+                 Dim saved As Boolean = g_RdsSupported
+                 WithLogIn(Sub(folder)
+                               OpenLog()
+                               Try
+                                   g_RdsSupported = True
+                                   CallPrivate(main, "LoadCart01", Data("tagged.mp3"))
+                                   main.ButtonPlay01.PerformClick()
+                                   CloseLog()
+                                   Assert.Contains(vbTab & "Test Artist - Test Title - Album: Test Album", IO.File.ReadAllText(g_LogFile))
+                                   Assert.StartsWith("""Test Artist"",""Test Title"","""",""Test Album"",""0:02"",""Track 7"",""Rock"",""2001"",""",
+                                                     IO.File.ReadAllText(IO.Path.Combine(folder, "RDS", "RDS.txt")))
+                               Finally
+                                   main.ButtonStop01.PerformClick()
+                                   main.ButtonEject01.PerformClick()
+                                   g_RdsSupported = saved
+                               End Try
+                           End Sub)
              End Sub)
     End Sub
 
     <Fact>
     Public Sub ClosingWithACartLoadedAsksFirstNoKeepsItRunningAndYesSavesTheSettings()
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "issue6_" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(folder)
         OnUi(Sub()
                  Dim main As MainForm = StartMainForm()
                  Dim stored As Dictionary(Of String, Object) = StoredSettings()
-                 Dim saved = (g_LogFile, g_LogStream, g_AutoEject)
+                 Dim saved As Boolean = g_AutoEject
                  ' The handler itself is called: a real close would end the test run's main window.
                  Dim close As Func(Of DialogResult, FormClosingEventArgs) = Function(answer)
                                                                                 Dim e As New FormClosingEventArgs(CloseReason.UserClosing, False)
@@ -257,22 +237,19 @@ Public Class ViewerAndOptionsTests
                      Assert.Equal({"All audio will end immediately." & vbCrLf & "Are you sure you want to close?"}, Messages)
                      Assert.Equal(1.0, main.Opacity)
 
-                     g_LogStream = Nothing
-                     g_LogFile = IO.Path.Combine(folder, "CartLog.txt")
-                     OpenLog()
-                     g_AutoEject = Not QuasaZo.My.MySettings.Default.AutoEject
-                     Assert.False(close(DialogResult.Yes).Cancel)
-                     QuasaZo.My.MySettings.Default.Reload()
-                     Assert.Equal(g_AutoEject, QuasaZo.My.MySettings.Default.AutoEject)
-                     Assert.Contains(vbTab & "Application Closed", IO.File.ReadAllText(g_LogFile))
+                     WithLogIn(Sub(folder)
+                                   OpenLog()
+                                   g_AutoEject = Not QuasaZo.My.MySettings.Default.AutoEject
+                                   Assert.False(close(DialogResult.Yes).Cancel)
+                                   QuasaZo.My.MySettings.Default.Reload()
+                                   Assert.Equal(g_AutoEject, QuasaZo.My.MySettings.Default.AutoEject)
+                                   Assert.Contains(vbTab & "Application Closed", IO.File.ReadAllText(g_LogFile))
+                               End Sub)
                  Finally
                      PutBack(stored)
                      main.Opacity = 1.0
-                     g_LogFile = saved.Item1
-                     g_LogStream = saved.Item2
-                     g_AutoEject = saved.Item3
+                     g_AutoEject = saved
                      main.ButtonEject01.PerformClick()
-                     IO.Directory.Delete(folder, True)
                  End Try
              End Sub)
     End Sub
