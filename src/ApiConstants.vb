@@ -413,7 +413,7 @@ Imports System.Runtime.InteropServices
     ''' The specifiers are not built from a format tag; the whole value is fixed.
     ''' </summary>
     Public KSDATAFORMAT_SPECIFIER_VC_ID As New Guid(&H73646976, &H674D, &H11D1, &H88, &H6, &H0, &HA0, &HC9, &H3, &H83, &H92)
-    Public KSDATAFORMAT_SPECIFIER_WAVEFORMATEX As New Guid(&H1EAAB720, &H758B, &H11D0, &HAD, &H6F, &H44, &H45, &H53, &H54, &H0, &H0)
+    Public KSDATAFORMAT_SPECIFIER_WAVEFORMATEX As New Guid(&H5589F81, &HC356S, &H11CE, &HBF, &H1, &H0, &HAA, &H0, &H55, &H59, &H5A)
 
 #End Region
 
