@@ -298,8 +298,10 @@ Public Class AudioGenie
                                     My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 Case Else
-                    MessageBox.Show(st & " sound files are not supported for tagging.", My.Application.Info.Title, _
-                                    MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    If st <> "MP3" AndAlso st <> "WMA" Then
+                        MessageBox.Show(st & " sound files are not supported for tagging.", My.Application.Info.Title, _
+                                        MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End If
                     ' Only this branch writes to disk. It returns True only when the save call
                     ' reports success.
                     Dim b As Boolean = g_Genie.AUDIOSaveChangesToFile(_FileName)
