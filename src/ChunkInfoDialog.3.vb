@@ -338,7 +338,7 @@ Partial Public Class ChunkInfoDialog
             End Select
 
             strBuild.Append(letter)
-            tag = tag / &H100
+            tag = tag >> 8
         Next
 
         Return (strBuild.ToString)
