@@ -337,9 +337,12 @@ Public Class FavoritesDialog
         Dim strMessage As String
         HighlightLinkLabel(0)
         ' Setting SelectedIndex raises SelectedIndexChanged, and so fills the list, only when the
-        ' index actually changes. The explicit fill below also covers clicking the favourite that
+        ' index actually changes. The explicit fill below only covers clicking the favourite that
         ' is already selected.
-        ComboBoxFavorites.SelectedIndex = 0
+        If ComboBoxFavorites.SelectedIndex <> 0 Then
+            ComboBoxFavorites.SelectedIndex = 0
+            Exit Sub
+        End If
         strMessage = FillListView(g_FavoriteFolders(0))
         If String.IsNullOrEmpty(strMessage) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -351,7 +354,10 @@ Public Class FavoritesDialog
 
         Dim strMessage As String
         HighlightLinkLabel(1)
-        ComboBoxFavorites.SelectedIndex = 1
+        If ComboBoxFavorites.SelectedIndex <> 1 Then
+            ComboBoxFavorites.SelectedIndex = 1
+            Exit Sub
+        End If
         strMessage = FillListView(g_FavoriteFolders(1))
         If String.IsNullOrEmpty(strMessage) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -363,7 +369,10 @@ Public Class FavoritesDialog
 
         Dim strMessage As String
         HighlightLinkLabel(2)
-        ComboBoxFavorites.SelectedIndex = 2
+        If ComboBoxFavorites.SelectedIndex <> 2 Then
+            ComboBoxFavorites.SelectedIndex = 2
+            Exit Sub
+        End If
         strMessage = FillListView(g_FavoriteFolders(2))
         If String.IsNullOrEmpty(strMessage) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -375,7 +384,10 @@ Public Class FavoritesDialog
 
         Dim strMessage As String
         HighlightLinkLabel(3)
-        ComboBoxFavorites.SelectedIndex = 3
+        If ComboBoxFavorites.SelectedIndex <> 3 Then
+            ComboBoxFavorites.SelectedIndex = 3
+            Exit Sub
+        End If
         strMessage = FillListView(g_FavoriteFolders(3))
         If String.IsNullOrEmpty(strMessage) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -387,7 +399,10 @@ Public Class FavoritesDialog
 
         Dim strMessage As String
         HighlightLinkLabel(4)
-        ComboBoxFavorites.SelectedIndex = 4
+        If ComboBoxFavorites.SelectedIndex <> 4 Then
+            ComboBoxFavorites.SelectedIndex = 4
+            Exit Sub
+        End If
         strMessage = FillListView(g_FavoriteFolders(4))
         If String.IsNullOrEmpty(strMessage) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -399,7 +414,10 @@ Public Class FavoritesDialog
 
         Dim strMessage As String
         HighlightLinkLabel(5)
-        ComboBoxFavorites.SelectedIndex = 5
+        If ComboBoxFavorites.SelectedIndex <> 5 Then
+            ComboBoxFavorites.SelectedIndex = 5
+            Exit Sub
+        End If
         strMessage = FillListView(g_FavoriteFolders(5))
         If String.IsNullOrEmpty(strMessage) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -411,7 +429,10 @@ Public Class FavoritesDialog
 
         Dim strMessage As String
         HighlightLinkLabel(6)
-        ComboBoxFavorites.SelectedIndex = 6
+        If ComboBoxFavorites.SelectedIndex <> 6 Then
+            ComboBoxFavorites.SelectedIndex = 6
+            Exit Sub
+        End If
         strMessage = FillListView(g_FavoriteFolders(6))
         If String.IsNullOrEmpty(strMessage) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -423,7 +444,10 @@ Public Class FavoritesDialog
 
         Dim strMessage As String
         HighlightLinkLabel(7)
-        ComboBoxFavorites.SelectedIndex = 7
+        If ComboBoxFavorites.SelectedIndex <> 7 Then
+            ComboBoxFavorites.SelectedIndex = 7
+            Exit Sub
+        End If
         strMessage = FillListView(g_FavoriteFolders(7))
         If String.IsNullOrEmpty(strMessage) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -435,7 +459,10 @@ Public Class FavoritesDialog
 
         Dim strMessage As String
         HighlightLinkLabel(8)
-        ComboBoxFavorites.SelectedIndex = 8
+        If ComboBoxFavorites.SelectedIndex <> 8 Then
+            ComboBoxFavorites.SelectedIndex = 8
+            Exit Sub
+        End If
         strMessage = FillListView(g_FavoriteFolders(8))
         If String.IsNullOrEmpty(strMessage) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -447,7 +474,10 @@ Public Class FavoritesDialog
 
         Dim strMessage As String
         HighlightLinkLabel(9)
-        ComboBoxFavorites.SelectedIndex = 9
+        If ComboBoxFavorites.SelectedIndex <> 9 Then
+            ComboBoxFavorites.SelectedIndex = 9
+            Exit Sub
+        End If
         strMessage = FillListView(g_FavoriteFolders(9))
         If String.IsNullOrEmpty(strMessage) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -514,7 +544,11 @@ Public Class FavoritesDialog
             g_LastSelectedFavoriteListViewIndex = e.ItemIndex
 
             'Save file name for return
-            g_FavoriteFileName = ListViewFolder.Items(e.ItemIndex).SubItems.Item(1).Text
+            If e.IsSelected Then
+                g_FavoriteFileName = ListViewFolder.Items(e.ItemIndex).SubItems.Item(1).Text
+            Else
+                g_FavoriteFileName = ""
+            End If
 
         Catch ex As Exception
 
@@ -588,9 +622,10 @@ Public Class FavoritesDialog
                 Next
 
                 ' The count is returned as text. A folder that exists but holds no .wav, .wma or
-                ' .mp3 files returns "0", which is not empty. Only a missing folder or a failed
-                ' listing yields "".
+                ' .mp3 files yields "", as does a missing folder or a failed
+                ' listing.
                 strResult = ListViewFolder.Items.Count.ToString
+                If ListViewFolder.Items.Count = 0 Then strResult = ""
 
             Else
 
@@ -614,11 +649,14 @@ Public Class FavoritesDialog
 
         Dim i As Integer
 
-        ' Clearing the items drops the current combo selection, and it is not restored here.
+        Dim selectedIndex As Integer = ComboBoxFavorites.SelectedIndex
+
+        ' Clearing the items drops the current combo selection, so it is restored after the refill.
         ComboBoxFavorites.Items.Clear()
         For i = 0 To 9
             ComboBoxFavorites.Items.Add(g_FavoriteFolders(i))
         Next
+        ComboBoxFavorites.SelectedIndex = selectedIndex
 
     End Sub
 
