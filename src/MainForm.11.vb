@@ -390,7 +390,7 @@ Partial Public Class MainForm
         TimerUpdate02.Enabled = True
         g_Started(2) = True
 
-        LabelDeck02.BackColor = Color.LimeGreen
+        LabelDeck02.BackColor = Color.LightGreen
 
         Dim LogLine As String = ""
 
