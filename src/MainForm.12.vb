@@ -293,11 +293,11 @@ Partial Public Class MainForm
                         TimerUpdate01.Start()
                         Exit Sub
                     End If
-                    ' Play is retried on the UI thread until the player reports Playing. The
-                    ' form does not repaint or take input until then.
-                    Do While g_MediaPlayer(2).Playing = False
+                    ' Play is called once if the player does not yet report Playing, so the
+                    ' form keeps repainting and taking input.
+                    If g_MediaPlayer(2).Playing = False Then
                         g_MediaPlayer(2).Play()
-                    Loop
+                    End If
                     ' Restarted so this deck keeps counting down while the next one plays.
                     TimerUpdate01.Start()
                 End If
@@ -391,10 +391,10 @@ Partial Public Class MainForm
                         TimerUpdate02.Start()
                         Exit Sub
                     End If
-                    ' Blocks the UI thread until player 3 reports Playing.
-                    Do While g_MediaPlayer(3).Playing = False
+                    ' Play is called once if player 3 does not yet report Playing.
+                    If g_MediaPlayer(3).Playing = False Then
                         g_MediaPlayer(3).Play()
-                    Loop
+                    End If
                     TimerUpdate02.Start()
                 End If
             End If
@@ -483,10 +483,10 @@ Partial Public Class MainForm
                         TimerUpdate03.Start()
                         Exit Sub
                     End If
-                    ' Blocks the UI thread until player 4 reports Playing.
-                    Do While g_MediaPlayer(4).Playing = False
+                    ' Play is called once if player 4 does not yet report Playing.
+                    If g_MediaPlayer(4).Playing = False Then
                         g_MediaPlayer(4).Play()
-                    Loop
+                    End If
                     TimerUpdate03.Start()
                 End If
             End If
@@ -573,10 +573,10 @@ Partial Public Class MainForm
                         TimerUpdate04.Start()
                         Exit Sub
                     End If
-                    ' Blocks the UI thread until player 5 reports Playing.
-                    Do While g_MediaPlayer(5).Playing = False
+                    ' Play is called once if player 5 does not yet report Playing.
+                    If g_MediaPlayer(5).Playing = False Then
                         g_MediaPlayer(5).Play()
-                    Loop
+                    End If
                     TimerUpdate04.Start()
                 End If
             End If
