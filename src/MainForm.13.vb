@@ -97,13 +97,12 @@ Partial Public Class MainForm
                             Exit Sub
                         End If
 
-                        ' Play is called again and again until the player reports Playing. The UI
-                        ' thread stays in this loop, so the form does not update until cart 6
-                        ' plays. The loop is reached after an announcement load or when no check
+                        ' Play is called once unless the player already reports Playing. This is
+                        ' reached after an announcement load or when no check
                         ' flag is set; in the latter case cart 6 plays what it already holds.
-                        Do While Not g_MediaPlayer(6).Playing
+                        If Not g_MediaPlayer(6).Playing Then
                             g_MediaPlayer(6).Play()
-                        Loop
+                        End If
                         'START CART 5 TIMER
                         TimerUpdate05.Start()
                     End If
@@ -288,11 +287,10 @@ Partial Public Class MainForm
                                 TimerUpdate06.Start()
                                 Exit Sub
                             End If
-                            ' Play repeats until cart 7 reports Playing, holding the UI thread
-                            ' meanwhile.
-                            Do While Not g_MediaPlayer(7).Playing
+                            ' Play is called once unless cart 7 already reports Playing.
+                            If Not g_MediaPlayer(7).Playing Then
                                 g_MediaPlayer(7).Play()
-                            Loop
+                            End If
                             'START CART 6 TIMER
                             TimerUpdate06.Start()
                         End If
@@ -332,11 +330,10 @@ Partial Public Class MainForm
                             End If
 
 
-                            ' Play repeats until cart 1 reports Playing, holding the UI thread
-                            ' meanwhile.
-                            Do While Not g_MediaPlayer(1).Playing
+                            ' Play is called once unless cart 1 already reports Playing.
+                            If Not g_MediaPlayer(1).Playing Then
                                 g_MediaPlayer(1).Play()
-                            Loop
+                            End If
                             'START CART 6 TIMER
                             TimerUpdate06.Start()
                         End If
@@ -488,11 +485,10 @@ Partial Public Class MainForm
                             TimerUpdate07.Start()
                             Exit Sub
                         End If
-                        ' Play repeats until cart 8 reports Playing, holding the UI thread
-                        ' meanwhile.
-                        Do While Not g_MediaPlayer(8).Playing
+                        ' Play is called once unless cart 8 already reports Playing.
+                        If Not g_MediaPlayer(8).Playing Then
                             g_MediaPlayer(8).Play()
-                        Loop
+                        End If
                         'START CART 7 TIMER
                         TimerUpdate07.Start()
                     End If
@@ -640,11 +636,10 @@ Partial Public Class MainForm
                             TimerUpdate08.Start()
                             Exit Sub
                         End If
-                        ' Play repeats until cart 9 reports Playing, holding the UI thread
-                        ' meanwhile.
-                        Do While Not g_MediaPlayer(9).Playing
+                        ' Play is called once unless cart 9 already reports Playing.
+                        If Not g_MediaPlayer(9).Playing Then
                             g_MediaPlayer(9).Play()
-                        Loop
+                        End If
                         'START CART 8 TIMER
                         TimerUpdate08.Start()
                     End If
@@ -792,11 +787,10 @@ Partial Public Class MainForm
                             TimerUpdate09.Start()
                             Exit Sub
                         End If
-                        ' Play repeats until cart 10 reports Playing, holding the UI thread
-                        ' meanwhile.
-                        Do While Not g_MediaPlayer(10).Playing
+                        ' Play is called once unless cart 10 already reports Playing.
+                        If Not g_MediaPlayer(10).Playing Then
                             g_MediaPlayer(10).Play()
-                        Loop
+                        End If
                         'START CART 9 TIMER
                         TimerUpdate09.Start()
                     End If
