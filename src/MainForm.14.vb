@@ -80,12 +80,11 @@ Partial Public Class MainForm
                             TimerUpdate10.Start()
                             Exit Sub
                         End If
-                        ' Play is called repeatedly until the player reports Playing. This loop
-                        ' runs on the UI thread, so no other tick or repaint happens until it
-                        ' ends.
-                        While Not g_MediaPlayer(CartEleven).Playing
+                        ' Play is called if the player does not yet report Playing. This runs on
+                        ' the UI thread, so it does not wait here for playback to begin.
+                        If Not g_MediaPlayer(CartEleven).Playing Then
                             g_MediaPlayer(CartEleven).Play()
-                        End While
+                        End If
                         TimerUpdate10.Start()
                     End If
                 End If
@@ -197,9 +196,9 @@ Partial Public Class MainForm
                             TimerUpdate11.Start()
                             Exit Sub
                         End If
-                        While Not g_MediaPlayer(CartTwelve).Playing
+                        If Not g_MediaPlayer(CartTwelve).Playing Then
                             g_MediaPlayer(CartTwelve).Play()
-                        End While
+                        End If
                         TimerUpdate11.Start()
                     End If
                 End If
@@ -299,9 +298,9 @@ Partial Public Class MainForm
                             TimerUpdate12.Start()
                             Exit Sub
                         End If
-                        While Not g_MediaPlayer(CartOne).Playing
+                        If Not g_MediaPlayer(CartOne).Playing Then
                             g_MediaPlayer(CartOne).Play()
-                        End While
+                        End If
                         TimerUpdate12.Start()
                     End If
                 End If
