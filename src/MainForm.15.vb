@@ -447,9 +447,10 @@ Partial Public Class MainForm
             ' afresh.
             g_MediaPlayerTime.Close()
 
-            ' Enables the button.
-            ButtonTimeAnnounce.Enabled = True
         End If
+
+        ' Enables the button.
+        ButtonTimeAnnounce.Enabled = True
     End Sub
 
     ''' <summary>
@@ -486,9 +487,10 @@ Partial Public Class MainForm
             ' Released after each announcement, so the next press opens the file afresh.
             g_MediaPlayerTemperature.Close()
 
-            ' Enables the button.
-            ButtonTemperatureAnnounce.Enabled = True
         End If
+
+        ' Enables the button.
+        ButtonTemperatureAnnounce.Enabled = True
     End Sub
 
     ''' <summary>
