@@ -514,7 +514,7 @@ Partial Public Class MainForm
             tempImage = Nothing
             memStream = Nothing
         Finally
-            If Not memStream Is Nothing Then
+            If Not memStream Is Nothing AndAlso tempImage Is Nothing Then
                 memStream.Dispose()
             End If
         End Try
