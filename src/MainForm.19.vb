@@ -200,7 +200,7 @@ Partial Public Class MainForm
                 'varisound default to green
                 LabelTimeTotal07.ForeColor = Color.LimeGreen
                 LabelTimeElapsed07.ForeColor = Color.LimeGreen
-                LabelTimeTotal07.ForeColor = Color.LimeGreen
+                LabelTimeRemaining07.ForeColor = Color.LimeGreen
                 ' TrackBar.Value throws when set outside the bar's Minimum to Maximum range, so
                 ' both volume bars must allow 1000. The player volumes are copied from the bars so
                 ' the controls and the playback match.
@@ -423,7 +423,7 @@ Partial Public Class MainForm
                 'varisound default to green
                 LabelTimeTotal08.ForeColor = Color.LimeGreen
                 LabelTimeElapsed08.ForeColor = Color.LimeGreen
-                LabelTimeTotal08.ForeColor = Color.LimeGreen
+                LabelTimeRemaining08.ForeColor = Color.LimeGreen
                 ' Both volume bars must allow 1000, or setting Value throws.
                 TrackBarVolumeLeft08.Value = 1000
                 TrackBarVolumeRight08.Value = 1000
@@ -633,7 +633,7 @@ Partial Public Class MainForm
                 'varisound default to green
                 LabelTimeTotal09.ForeColor = Color.LimeGreen
                 LabelTimeElapsed09.ForeColor = Color.LimeGreen
-                LabelTimeTotal09.ForeColor = Color.LimeGreen
+                LabelTimeRemaining09.ForeColor = Color.LimeGreen
                 ' Both volume bars must allow 1000, or setting Value throws.
                 TrackBarVolumeLeft09.Value = 1000
                 TrackBarVolumeRight09.Value = 1000
