@@ -32,6 +32,8 @@ Partial Public Class MainForm
 		PictureBoxAlbumArt03.Image = Nothing
 		g_AlbumArtImage(3) = Nothing
 
+		g_TimeCheck(3) = False
+		g_TemperatureCheck(3) = False
 		g_SoundFile(3) = ""
 		ButtonMetaData03.Enabled = False
 		ButtonMetaData03.Image = Nothing
@@ -83,6 +85,8 @@ Partial Public Class MainForm
 		PictureBoxAlbumArt03.Image = Nothing
 		g_AlbumArtImage(3) = Nothing
 
+		g_TimeCheck(3) = False
+		g_TemperatureCheck(3) = False
 		g_SoundFile(3) = ""
 		ButtonMetaData03.Enabled = False
 		ButtonMetaData03.Image = Nothing
@@ -272,6 +276,8 @@ Partial Public Class MainForm
 		PictureBoxAlbumArt04.Image = Nothing
 		g_AlbumArtImage(4) = Nothing
 
+		g_TimeCheck(4) = False
+		g_TemperatureCheck(4) = False
 		g_SoundFile(4) = ""
 		ButtonMetaData04.Enabled = False
 		ButtonMetaData04.Image = Nothing
@@ -317,6 +323,8 @@ Partial Public Class MainForm
 		PictureBoxAlbumArt04.Image = Nothing
 		g_AlbumArtImage(4) = Nothing
 
+		g_TimeCheck(4) = False
+		g_TemperatureCheck(4) = False
 		g_SoundFile(4) = ""
 		ButtonMetaData04.Enabled = False
 		ButtonMetaData04.Image = Nothing
@@ -450,6 +458,7 @@ Partial Public Class MainForm
 		LabelTimeElapsed04.Text = ""
 		LabelTimeRemaining04.Text = ""
 
+		LabelTimeTotal04.ForeColor = Color.LimeGreen
 		LabelTimeRemaining04.ForeColor = Color.LimeGreen
 		LabelTimeElapsed04.ForeColor = Color.LimeGreen
 
@@ -484,6 +493,8 @@ Partial Public Class MainForm
 		PictureBoxAlbumArt05.Image = Nothing
 		g_AlbumArtImage(5) = Nothing
 
+		g_TimeCheck(5) = False
+		g_TemperatureCheck(5) = False
 		g_SoundFile(5) = ""
 		ButtonMetaData05.Enabled = False
 		ButtonMetaData05.Image = Nothing
@@ -529,6 +540,8 @@ Partial Public Class MainForm
 		PictureBoxAlbumArt05.Image = Nothing
 		g_AlbumArtImage(5) = Nothing
 
+		g_TimeCheck(5) = False
+		g_TemperatureCheck(5) = False
 		g_SoundFile(5) = ""
 		ButtonMetaData05.Enabled = False
 		ButtonMetaData05.Image = Nothing
@@ -662,6 +675,7 @@ Partial Public Class MainForm
 		LabelTimeElapsed05.Text = ""
 		LabelTimeRemaining05.Text = ""
 
+		LabelTimeTotal05.ForeColor = Color.LimeGreen
 		LabelTimeElapsed05.ForeColor = Color.LimeGreen
 		LabelTimeRemaining05.ForeColor = Color.LimeGreen
 
@@ -696,6 +710,8 @@ Partial Public Class MainForm
 		PictureBoxAlbumArt06.Image = Nothing
 		g_AlbumArtImage(6) = Nothing
 
+		g_TimeCheck(6) = False
+		g_TemperatureCheck(6) = False
 		g_SoundFile(6) = ""
 		ButtonMetaData06.Enabled = False
 		ButtonMetaData06.Image = Nothing
@@ -741,6 +757,8 @@ Partial Public Class MainForm
 		PictureBoxAlbumArt06.Image = Nothing
 		g_AlbumArtImage(6) = Nothing
 
+		g_TimeCheck(6) = False
+		g_TemperatureCheck(6) = False
 		g_SoundFile(6) = ""
 		ButtonMetaData06.Enabled = False
 		ButtonMetaData06.Image = Nothing
