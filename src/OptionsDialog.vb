@@ -68,7 +68,7 @@ Public Class OptionsDialog
 #End Region
 
 #Region "Overlap Controls"
-    Private Sub NumericUpDownLongOverlap_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumericUpDownLongOverlap.MouseUp
+    Private Sub NumericUpDownLongOverlap_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownLongOverlap.ValueChanged
         _TempLongOverlap = Convert.ToInt64(Me.NumericUpDownLongOverlap.Value)
     End Sub
 
