@@ -509,8 +509,9 @@ Module Support
     End Function
 
     ''' <summary>
-    ''' Hours and seconds are padded to two digits, but minutes never are. For example, 3725460 ms
-    ''' gives "01:2:05.5" and 65000 ms gives "1:05.0". Hours are left out when zero.
+    ''' Hours and seconds are padded to two digits, and minutes are padded only when hours are shown.
+    ''' For example, 3725460 ms gives "01:02:05.5" and 65000 ms gives "1:05.0". Hours are left out
+    ''' when zero.
     ''' </summary>
     Public Function FormatTime(ByVal millisecs As Long, ByVal showTenths As Boolean) As String
         'Objective:  Take milliseconds and convert to 99:59:59.9 (hours minutes seconds tenths of a second)
@@ -555,9 +556,9 @@ Module Support
             End If
 
             If intMins = 0 Then
-                strMinutes = "0:"
+                If intHours = 0 Then strMinutes = "0:" Else strMinutes = "00:"
             ElseIf intMins.ToString.Length = 1 Then
-                strMinutes = intMins.ToString + ":"
+                If intHours = 0 Then strMinutes = intMins.ToString + ":" Else strMinutes = "0" + intMins.ToString + ":"
             ElseIf intMins.ToString.Length = 2 Then
                 strMinutes = intMins.ToString + ":"
             End If
@@ -705,6 +706,7 @@ Module Support
                 ' The old writer is closed first, so its open handle does not block the rename
                 ' below.
                 g_LogStream.Close()
+                g_LogStream = Nothing
             End If
 
             'create folder if it does not exist
