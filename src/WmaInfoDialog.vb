@@ -22,10 +22,12 @@ Public Class WmaInfoDialog
             If g_Genie.AUDIOAnalyzeFile(g_MetadataFileName) <> AudioGenieWrapper.AudioGenie2.AudioFormatID.FORMAT_WMA Then
                 MessageBox.Show("File: " & g_MetadataFileName & " is not a valid WMA file.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Return
             End If
         Else
             MessageBox.Show("File: " & g_MetadataFileName & " could not be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Close()
+            Return
         End If
         ShowWmaMetadata()
     End Sub
