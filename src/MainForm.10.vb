@@ -126,6 +126,7 @@ Partial Public Class MainForm
         ButtonEject09.BackColor = g_NormalButtonColor
         LabelTimeElapsed09.Text = ""
         LabelTimeRemaining09.Text = ""
+        LabelTimeTotal09.ForeColor = System.Drawing.Color.LimeGreen
         LabelTimeElapsed09.ForeColor = System.Drawing.Color.LimeGreen
         LabelTimeRemaining09.ForeColor = System.Drawing.Color.LimeGreen
 
@@ -170,6 +171,8 @@ Partial Public Class MainForm
         g_AlbumArtImage(10) = Nothing
 
         'Clear the current filename.
+        g_TimeCheck(10) = False
+        g_TemperatureCheck(10) = False
         g_SoundFile(10) = ""
         'Disable the metadata button.
         ButtonMetaData10.Enabled = False
@@ -240,6 +243,8 @@ Partial Public Class MainForm
         g_AlbumArtImage(10) = Nothing
 
         'Clear the current filename.
+        g_TimeCheck(10) = False
+        g_TemperatureCheck(10) = False
         g_SoundFile(10) = ""
         'Disable the metadata button.
         ButtonMetaData10.Enabled = False
@@ -459,6 +464,7 @@ Partial Public Class MainForm
         ButtonEject10.BackColor = g_NormalButtonColor
         LabelTimeElapsed10.Text = ""
         LabelTimeRemaining10.Text = ""
+        LabelTimeTotal10.ForeColor = System.Drawing.Color.LimeGreen
         LabelTimeElapsed10.ForeColor = System.Drawing.Color.LimeGreen
         LabelTimeRemaining10.ForeColor = System.Drawing.Color.LimeGreen
 
@@ -499,6 +505,8 @@ Partial Public Class MainForm
         g_AlbumArtImage(11) = Nothing
 
         'Clear the current filename.
+        g_TimeCheck(11) = False
+        g_TemperatureCheck(11) = False
         g_SoundFile(11) = ""
         'Disable the metadata button.
         ButtonMetaData11.Enabled = False
@@ -566,6 +574,8 @@ Partial Public Class MainForm
         g_AlbumArtImage(11) = Nothing
 
         'Clear the current filename.
+        g_TimeCheck(11) = False
+        g_TemperatureCheck(11) = False
         g_SoundFile(11) = ""
         'Disable the metadata button.
         ButtonMetaData11.Enabled = False
@@ -781,6 +791,7 @@ Partial Public Class MainForm
         ButtonEject11.BackColor = g_NormalButtonColor
         LabelTimeElapsed11.Text = ""
         LabelTimeRemaining11.Text = ""
+        LabelTimeTotal11.ForeColor = System.Drawing.Color.LimeGreen
         LabelTimeElapsed11.ForeColor = System.Drawing.Color.LimeGreen
         LabelTimeRemaining11.ForeColor = System.Drawing.Color.LimeGreen
 
@@ -821,6 +832,8 @@ Partial Public Class MainForm
         g_AlbumArtImage(12) = Nothing
 
         'Clear the current filename.
+        g_TimeCheck(12) = False
+        g_TemperatureCheck(12) = False
         g_SoundFile(12) = ""
         'Disable the metadata button.
         ButtonMetaData12.Enabled = False
@@ -888,6 +901,8 @@ Partial Public Class MainForm
         g_AlbumArtImage(12) = Nothing
 
         'Clear the current filename.
+        g_TimeCheck(12) = False
+        g_TemperatureCheck(12) = False
         g_SoundFile(12) = ""
         'Disable the metadata button.
         ButtonMetaData12.Enabled = False
@@ -1103,6 +1118,7 @@ Partial Public Class MainForm
         ButtonEject12.BackColor = g_NormalButtonColor
         LabelTimeElapsed12.Text = ""
         LabelTimeRemaining12.Text = ""
+        LabelTimeTotal12.ForeColor = System.Drawing.Color.LimeGreen
         LabelTimeElapsed12.ForeColor = System.Drawing.Color.LimeGreen
         LabelTimeRemaining12.ForeColor = System.Drawing.Color.LimeGreen
 

@@ -190,6 +190,8 @@ Partial Public Class MainForm
         PictureBoxAlbumArt01.Image = Nothing
         g_AlbumArtImage(1) = Nothing
 
+        g_TimeCheck(1) = False
+        g_TemperatureCheck(1) = False
         g_SoundFile(1) = ""
         ButtonMetaData01.Enabled = False
         ButtonMetaData01.Image = Nothing
@@ -237,6 +239,8 @@ Partial Public Class MainForm
         PictureBoxAlbumArt01.Image = Nothing
         g_AlbumArtImage(1) = Nothing
 
+        g_TimeCheck(1) = False
+        g_TemperatureCheck(1) = False
         g_SoundFile(1) = ""
         ButtonMetaData01.Enabled = False
         ButtonMetaData01.Image = Nothing
@@ -381,6 +385,7 @@ Partial Public Class MainForm
         ButtonEject01.BackColor = g_NormalButtonColor
         LabelTimeElapsed01.Text = ""
         LabelTimeRemaining01.Text = ""
+        LabelTimeTotal01.ForeColor = Color.LimeGreen
         LabelTimeElapsed01.ForeColor = Color.LimeGreen
         LabelTimeRemaining01.ForeColor = Color.LimeGreen
         ' Seek(0) after Stop rewinds the deck, so the next Play starts from the beginning.
@@ -416,6 +421,8 @@ Partial Public Class MainForm
         PictureBoxAlbumArt02.Image = Nothing
         g_AlbumArtImage(2) = Nothing
 
+        g_TimeCheck(2) = False
+        g_TemperatureCheck(2) = False
         g_SoundFile(2) = ""
         ButtonMetaData02.Enabled = False
         ButtonMetaData02.Image = Nothing
@@ -461,6 +468,8 @@ Partial Public Class MainForm
         PictureBoxAlbumArt02.Image = Nothing
         g_AlbumArtImage(2) = Nothing
 
+        g_TimeCheck(2) = False
+        g_TemperatureCheck(2) = False
         g_SoundFile(2) = ""
         ButtonMetaData02.Enabled = False
         ButtonMetaData02.Image = Nothing
@@ -587,6 +596,7 @@ Partial Public Class MainForm
         ButtonEject02.BackColor = g_NormalButtonColor
         LabelTimeElapsed02.Text = ""
         LabelTimeRemaining02.Text = ""
+        LabelTimeTotal02.ForeColor = Color.LimeGreen
         LabelTimeElapsed02.ForeColor = Color.LimeGreen
         LabelTimeRemaining02.ForeColor = Color.LimeGreen
         g_MediaPlayer(2).Stop()

@@ -123,6 +123,7 @@ Partial Public Class MainForm
         ButtonEject06.BackColor = g_NormalButtonColor
         LabelTimeElapsed06.Text = "" 'clear time elapsed value
         LabelTimeRemaining06.Text = "" ' clear time remaining value
+        LabelTimeTotal06.ForeColor = Color.LimeGreen
         LabelTimeElapsed06.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue
         LabelTimeRemaining06.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
         ' Seek(0) after Stop puts the next Play at the start of the clip. Pause, by contrast,
@@ -153,6 +154,8 @@ Partial Public Class MainForm
         PanelAlbumArt07.Visible = g_DisplayAlbumArt
         PictureBoxAlbumArt07.Image = Nothing
         g_AlbumArtImage(7) = Nothing
+        g_TimeCheck(7) = False
+        g_TemperatureCheck(7) = False
         g_SoundFile(7) = ""
         ButtonMetaData07.Enabled = False
         ButtonMetaData07.Image = Nothing
@@ -202,6 +205,8 @@ Partial Public Class MainForm
         PanelAlbumArt07.Visible = g_DisplayAlbumArt
         PictureBoxAlbumArt07.Image = Nothing
         g_AlbumArtImage(7) = Nothing
+        g_TimeCheck(7) = False
+        g_TemperatureCheck(7) = False
         g_SoundFile(7) = ""
         ButtonMetaData07.Enabled = False
         ButtonMetaData07.Image = Nothing
@@ -339,6 +344,7 @@ Partial Public Class MainForm
         ButtonEject07.BackColor = g_NormalButtonColor
         LabelTimeElapsed07.Text = "" 'clear time elapsed value
         LabelTimeRemaining07.Text = "" ' clear time remaining value
+        LabelTimeTotal07.ForeColor = Color.LimeGreen
         LabelTimeElapsed07.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue
         LabelTimeRemaining07.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
         ' Rewinding after Stop makes the next Play start from the beginning.
@@ -364,6 +370,8 @@ Partial Public Class MainForm
         PanelAlbumArt08.Visible = g_DisplayAlbumArt
         PictureBoxAlbumArt08.Image = Nothing
         g_AlbumArtImage(8) = Nothing
+        g_TimeCheck(8) = False
+        g_TemperatureCheck(8) = False
         g_SoundFile(8) = ""
         ButtonMetaData08.Enabled = False
         ButtonMetaData08.Image = Nothing
@@ -408,6 +416,8 @@ Partial Public Class MainForm
         PanelAlbumArt08.Visible = g_DisplayAlbumArt
         PictureBoxAlbumArt08.Image = Nothing
         g_AlbumArtImage(8) = Nothing
+        g_TimeCheck(8) = False
+        g_TemperatureCheck(8) = False
         g_SoundFile(8) = ""
         ButtonMetaData08.Enabled = False
         ButtonMetaData08.Image = Nothing
@@ -532,6 +542,7 @@ Partial Public Class MainForm
         ButtonEject08.BackColor = g_NormalButtonColor
         LabelTimeElapsed08.Text = "" 'clear time elapsed value
         LabelTimeRemaining08.Text = "" ' clear time remaining value
+        LabelTimeTotal08.ForeColor = Color.LimeGreen
         LabelTimeElapsed08.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue
         LabelTimeRemaining08.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
         ' Rewinding after Stop makes the next Play start from the beginning.
@@ -557,6 +568,8 @@ Partial Public Class MainForm
         PanelAlbumArt09.Visible = g_DisplayAlbumArt
         PictureBoxAlbumArt09.Image = Nothing
         g_AlbumArtImage(9) = Nothing
+        g_TimeCheck(9) = False
+        g_TemperatureCheck(9) = False
         g_SoundFile(9) = ""
         ButtonMetaData09.Enabled = False
         ButtonMetaData09.Image = Nothing
@@ -601,6 +614,8 @@ Partial Public Class MainForm
         PanelAlbumArt09.Visible = g_DisplayAlbumArt
         PictureBoxAlbumArt09.Image = Nothing
         g_AlbumArtImage(9) = Nothing
+        g_TimeCheck(9) = False
+        g_TemperatureCheck(9) = False
         g_SoundFile(9) = ""
         ButtonMetaData09.Enabled = False
         ButtonMetaData09.Image = Nothing
