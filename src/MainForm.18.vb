@@ -196,7 +196,7 @@ Partial Public Class MainForm
                 LabelTimeRemaining04.Text = ""
                 LabelTimeTotal04.ForeColor = Color.LimeGreen
                 LabelTimeElapsed04.ForeColor = Color.LimeGreen
-                LabelTimeTotal04.ForeColor = Color.LimeGreen
+                LabelTimeRemaining04.ForeColor = Color.LimeGreen
                 ' Setting a TrackBar to the value it already holds raises no ValueChanged. The
                 ' player volume is therefore assigned directly from the bars so the two always
                 ' agree.
@@ -408,7 +408,7 @@ Partial Public Class MainForm
                 LabelTimeRemaining05.Text = ""
                 LabelTimeTotal05.ForeColor = Color.LimeGreen
                 LabelTimeElapsed05.ForeColor = Color.LimeGreen
-                LabelTimeTotal05.ForeColor = Color.LimeGreen
+                LabelTimeRemaining05.ForeColor = Color.LimeGreen
                 ' The player volume is assigned explicitly because an unchanged TrackBar value
                 ' raises no event.
                 TrackBarVolumeLeft05.Value = 1000
@@ -614,7 +614,7 @@ Partial Public Class MainForm
                 LabelTimeRemaining06.Text = ""
                 LabelTimeTotal06.ForeColor = Color.LimeGreen
                 LabelTimeElapsed06.ForeColor = Color.LimeGreen
-                LabelTimeTotal06.ForeColor = Color.LimeGreen
+                LabelTimeRemaining06.ForeColor = Color.LimeGreen
                 ' The player volume is assigned explicitly because an unchanged TrackBar value
                 ' raises no event.
                 TrackBarVolumeLeft06.Value = 1000

@@ -218,7 +218,7 @@ Partial Public Class MainForm
                 Me.LabelTimeRemaining10.Text = ""
                 Me.LabelTimeTotal10.ForeColor = Color.LimeGreen
                 Me.LabelTimeElapsed10.ForeColor = Color.LimeGreen
-                Me.LabelTimeTotal10.ForeColor = Color.LimeGreen
+                Me.LabelTimeRemaining10.ForeColor = Color.LimeGreen
 
                 ' The track bar is set first and its value copied to the player, so the slider and
                 ' the output level start equal at full scale for every new load.
@@ -441,7 +441,7 @@ Partial Public Class MainForm
                 Me.LabelTimeRemaining11.Text = ""
                 Me.LabelTimeTotal11.ForeColor = Color.LimeGreen
                 Me.LabelTimeElapsed11.ForeColor = Color.LimeGreen
-                Me.LabelTimeTotal11.ForeColor = Color.LimeGreen
+                Me.LabelTimeRemaining11.ForeColor = Color.LimeGreen
 
                 ' The player volume is copied from the bar, so both start at full scale.
                 Me.TrackBarVolumeLeft11.Value = 1000 ' 100% value should be one thousand
@@ -659,7 +659,7 @@ Partial Public Class MainForm
                 Me.LabelTimeRemaining12.Text = ""
                 Me.LabelTimeTotal12.ForeColor = Color.LimeGreen
                 Me.LabelTimeElapsed12.ForeColor = Color.LimeGreen
-                Me.LabelTimeTotal12.ForeColor = Color.LimeGreen
+                Me.LabelTimeRemaining12.ForeColor = Color.LimeGreen
 
                 ' The bar and the player volume both start at full scale for each new load.
                 Me.TrackBarVolumeLeft12.Value = 1000 ' 100% value should be one thousand
