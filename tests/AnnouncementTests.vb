@@ -87,21 +87,22 @@ Public Class AnnouncementTests
 
     ''' <summary>
     ''' Clicks button through its handler, first with the clips at paths moved away, then with them
-    ''' back. Returns how many clips player opened each time and whether the click lasted the
-    ''' clip's length.
+    ''' back. Returns how many clips player opened each time, whether the button was enabled after
+    ''' the first click and whether the second lasted the clip's length.
     ''' </summary>
-    Private Shared Function ClickWithoutAndWith(ByVal main As MainForm, ByVal handler As String, ByVal player As MediaPlayer.SoundPlayer, ByVal paths As String()) As (Without As Integer, [With] As Integer, Lasted As Boolean)
+    Private Shared Function ClickWithoutAndWith(ByVal button As Button, ByVal handler As String, ByVal player As MediaPlayer.SoundPlayer, ByVal paths As String()) As (Without As Integer, EnabledAfter As Boolean, [With] As Integer, Lasted As Boolean)
         Dim opened As Integer = 0
         Dim count As EventHandler(Of MediaPlayer.OpenFileEventArgs) = Sub() opened += 1
         AddHandler player.OpenFile, count
         Try
             Array.ForEach(paths, Sub(p) IO.File.Move(p, p & ".away"))
-            CallPrivate(main, handler, Nothing, EventArgs.Empty)
+            CallPrivate(button.FindForm(), handler, Nothing, EventArgs.Empty)
             Dim without As Integer = opened
+            Dim enabledAfter As Boolean = button.Enabled
             Array.ForEach(paths, Sub(p) IO.File.Move(p & ".away", p))
             Dim started As Date = Date.Now
-            CallPrivate(main, handler, Nothing, EventArgs.Empty)
-            Return (without, opened - without, (Date.Now - started).TotalMilliseconds >= 450)
+            CallPrivate(button.FindForm(), handler, Nothing, EventArgs.Empty)
+            Return (without, enabledAfter, opened - without, (Date.Now - started).TotalMilliseconds >= 450)
         Finally
             RemoveHandler player.OpenFile, count
             Array.ForEach(paths, Sub(p) If IO.File.Exists(p & ".away") Then IO.File.Move(p & ".away", p))
@@ -117,10 +118,10 @@ Public Class AnnouncementTests
                                     g_Use24HourTime = False
                                     ' This minute's and the next one's, should the minute turn meanwhile.
                                     Dim clips As String() = {Date.Now, Date.Now.AddMinutes(1)}.Select(Function(t) IO.Path.Combine(AnnouncementClips.Folder("Time12"), t.ToString("HHmm") & ".wma")).ToArray()
-                                    Dim result = ClickWithoutAndWith(main, "ButtonTimeAnnounce_Click", g_MediaPlayerTime, clips)
-                                    ' Without this minute's clip nothing plays; with it, the clip plays to its end
-                                    ' and the button is enabled again.
-                                    Assert.Equal((0, 1, True), result)
+                                    Dim result = ClickWithoutAndWith(main.ButtonTimeAnnounce, "ButtonTimeAnnounce_Click", g_MediaPlayerTime, clips)
+                                    ' Without this minute's clip nothing plays and the button is enabled again; with
+                                    ' it, the clip plays to its end and the button is enabled again.
+                                    Assert.Equal((0, True, 1, True), result)
                                     Assert.True(main.ButtonTimeAnnounce.Enabled)
                                     main.ButtonTimeAnnounce.Enabled = enabled
                                 End Sub)
@@ -145,7 +146,7 @@ Public Class AnnouncementTests
                                     CallPrivate(main, "TimerWeatherCheck_Tick", Nothing, EventArgs.Empty)
                                     Assert.True(main.ButtonTemperatureAnnounce.Enabled)
 
-                                    Assert.Equal((0, 1, True), ClickWithoutAndWith(main, "ButtonTemperatureAnnounce_Click", g_MediaPlayerTemperature, {clip}))
+                                    Assert.Equal((0, True, 1, True), ClickWithoutAndWith(main.ButtonTemperatureAnnounce, "ButtonTemperatureAnnounce_Click", g_MediaPlayerTemperature, {clip}))
                                     Assert.True(main.ButtonTemperatureAnnounce.Enabled)
                                     ' The check stopped once the button was on; it runs again as at the start.
                                     main.TimerWeatherCheck.Start()

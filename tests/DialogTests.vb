@@ -42,7 +42,7 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub FavouriteFolderSetWithBrowseListsItsAudioFilesLoadsThePickedOneAndIsKept()
+    Public Sub FavouriteFolderSetWithBrowseListsItsAudioFilesLoadsAndPlaysThePickedOneAfterATimeCheckAndIsKept()
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "DialogTests_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         For Each name As String In {"info.wav", "tagged.wma", "tagged.mp3"}
@@ -54,7 +54,13 @@ Public Class DialogTests
                  Dim saved As String = g_FavoriteFolders(0)
                  Dim dialog As FavoritesDialog = QuasaZo.My.MyProject.Forms.FavoritesDialog
                  Dim listed As String() = Nothing
+                 Dim announceTime As Boolean = g_AnnounceTime
                  Try
+                     ' The deck held a time check before the file is picked.
+                     g_AnnounceTime = True
+                     WhenShown(dialog, Sub(shown) CallPrivate(dialog, "LinkLabelTimeCheck_LinkClicked", Nothing, Nothing),
+                               Sub() Run(Sub() CallPrivate(main, "ButtonLoadFavorite01_Click", Nothing, EventArgs.Empty)))
+                     Assert.Equal("Time Check", main.LabelTitle01.Text)
                      WhenShown(dialog, Sub(shown)
                                            ' Browse: the folder browser is answered with the folder as a user picks it.
                                            Using picker As New Timer With {.Interval = 50}
@@ -78,11 +84,15 @@ Public Class DialogTests
                      Assert.Equal({"info.wav", "tagged.mp3", "tagged.wma"}, listed)
                      Assert.Equal(IO.Path.Combine(folder, "tagged.mp3"), g_SoundFile(1))
                      Assert.Equal("Test Title", main.LabelTitle01.Text)
+                     CallPrivate(main, "ButtonPlay01_Click", Nothing, EventArgs.Empty)
+                     Assert.Equal(IO.Path.Combine(folder, "tagged.mp3"), g_SoundFile(1))
+                     Assert.True(g_MediaPlayer(1).Playing)
                      ' A restart reads the folders back from the saved settings.
                      QuasaZo.My.Settings.Reload()
                      GetSettings()
                      Assert.Equal(folder, g_FavoriteFolders(0))
                  Finally
+                     g_AnnounceTime = announceTime
                      CallPrivate(main, "ButtonEject01_Click", Nothing, EventArgs.Empty)
                      g_FavoriteFolders(0) = saved
                      QuasaZo.My.Settings.FavoriteFolders = g_FavoriteFolders

@@ -174,6 +174,7 @@ Public Class PlayerTests
                      (Ms:=59960L, Tenths:="1:00.0", Whole:="1:00"),
                      (Ms:=754300L, Tenths:="12:34.3", Whole:="12:34"),
                      (Ms:=4500000L, Tenths:="01:15:00.0", Whole:="01:15:00"),
+                     (Ms:=3725460L, Tenths:="01:02:05.5", Whole:="01:02:05"),
                      (Ms:=Long.MaxValue, Tenths:="", Whole:="")}
         Assert.Equal(cases.Select(Function(c) (c.Tenths, c.Whole)),
                      cases.Select(Function(c) (FormatTime(c.Ms, True), FormatTime(c.Ms, False))))

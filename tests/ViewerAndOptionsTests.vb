@@ -110,23 +110,27 @@ Public Class ViewerAndOptionsTests
     End Sub
 
     <Fact>
-    Public Sub ShowTenthsSetInOptionsTakesEffectAndOutlastsARestartWhileCancelKeepsTheOldValue()
+    Public Sub ShowTenthsAndLongOverlapSetInOptionsTakeEffectAndOutlastARestartWhileCancelKeepsTheOldValues()
         OnUi(Sub()
                  Dim main As MainForm = StartMainForm()
                  Dim stored As Dictionary(Of String, Object) = StoredSettings()
                  Dim tenths As Boolean = g_ShowTenths
+                 Dim longOverlap As Long = g_LongOverlap
                  Dim options As Action(Of Boolean, String) = Sub(tick, button) WhenShown(QuasaZo.My.MyProject.Forms.OptionsDialog,
                                                                                         Sub(dialog)
                                                                                             If tick Then DirectCast(Find(dialog, "CheckBoxShowTenths"), CheckBox).Checked = True
+                                                                                            If tick Then DirectCast(Find(dialog, "NumericUpDownLongOverlap"), NumericUpDown).Value = 1200
                                                                                             DirectCast(Find(dialog, button), Button).PerformClick()
                                                                                         End Sub,
                                                                                         Sub() main.ButtonOptions.PerformClick())
                  Try
                      g_ShowTenths = False
+                     g_LongOverlap = 700
                      CallPrivate(main, "LoadCart01", Data("untitled~c.wav"))
                      options(True, "ButtonCancel")
                      options(False, "ButtonOK")
                      Assert.False(g_ShowTenths)
+                     Assert.Equal(700L, g_LongOverlap)
                      Assert.Equal("0:01", main.LabelTimeTotal01.Text)
                      options(True, "ButtonOK")
                      Assert.True(g_ShowTenths)
@@ -134,11 +138,14 @@ Public Class ViewerAndOptionsTests
                      ' The restart: the close saves the settings and the next start reads them.
                      SaveSettings()
                      g_ShowTenths = False
+                     g_LongOverlap = 700
                      GetSettings()
                      Assert.True(g_ShowTenths)
+                     Assert.Equal(1200L, g_LongOverlap)
                  Finally
                      PutBack(stored)
                      g_ShowTenths = tenths
+                     g_LongOverlap = longOverlap
                      main.ButtonEject01.PerformClick()
                  End Try
              End Sub)
