@@ -699,20 +699,4 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    ''' <summary>
-    ''' g_MetadataFileName is set before any dialog opens, so the dialog can read which file to
-    ''' show. Only WAV, WMA and MP3 open a dialog. Any other extension does nothing.
-    ''' </summary>
-    Private Sub ButtonWaveInfo01_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonMetaData01.Click
-        g_MetadataFileName = g_SoundFile(1)
-        Dim FileExtension = CheckFile(g_SoundFile(1))
-        If FileExtension = "WAV" Then
-            ChunkInfoDialog.ShowDialog()
-        ElseIf FileExtension = "WMA" Then
-            WmaInfoDialog.ShowDialog()
-        ElseIf FileExtension = "MP3" Then
-            Mp3InfoDialog.ShowDialog()
-        End If
-    End Sub
-
 End Class
