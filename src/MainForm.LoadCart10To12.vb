@@ -18,9 +18,9 @@ Partial Public Class MainForm
         ' First make a copy that we can save.
         g_SoundFile(10) = filename      ' filename was created by ObtainFileName, it can be that TimeCheck (etc)
 
-        ' Set only from the "~c" name suffix below. A bypass cart chains at its full length with
+        ' Set only from the "~c" name suffix below. A cold-start cart chains at its full length with
         ' no overlap and shows the Cold badge.
-        Dim ByPass As Boolean = False
+        Dim ColdStart As Boolean = False
 
         ' g_SoundFile(10) is already set to the name before this check, so a time check is
         ' recorded even when the branch below ejects it.
@@ -78,8 +78,8 @@ Partial Public Class MainForm
             'force eject
             Exit Sub
         Else
-            ' Preserve the intended ByPass if the file is a byte file.
-            If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then ByPass = True
+            'Cold start determination
+            If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then ColdStart = True
 
             ' CheckFile decides which metadata button style applies. An extension other than WAV,
             ' WMA or MP3 leaves the button blank and disabled.
@@ -192,7 +192,7 @@ Partial Public Class MainForm
             g_MediaPlayer(10).Close()
             If File.Exists(filename) Then
                 ' Duration is read only after Open. Chain time is when the next cart should start.
-                ' It is full length for bypass carts and for tracks no longer than the short
+                ' It is full length for cold-start carts and for tracks no longer than the short
                 ' overlap, since subtracting would give zero or less. Otherwise it is the track
                 ' length minus the short overlap up to the cutover, or minus the long overlap
                 ' beyond it. g_OverlapCutOver is scaled by 1000 before the compare, so it is held
@@ -201,7 +201,7 @@ Partial Public Class MainForm
                 ' 58000.
                 g_MediaPlayer(10).Open(filename)
                 ' Save value to the array that will be used during playout/fade out portion of Song.
-                If (ByPass Or g_MediaPlayer(10).Duration <= g_ShortOverlap) Then
+                If (ColdStart Or g_MediaPlayer(10).Duration <= g_ShortOverlap) Then
                     g_ChainTime(10) = g_MediaPlayer(10).Duration
                 ElseIf g_MediaPlayer(10).Duration <= g_OverlapCutOver * 1000 Then
                     g_ChainTime(10) = g_MediaPlayer(10).Duration - g_ShortOverlap
@@ -234,7 +234,7 @@ Partial Public Class MainForm
                 ' The total time is shown in tenths only when g_ShowTenths is set.
                 Me.LabelTimeTotal10.Text = FormatTime(g_MediaPlayer(10).Duration, g_ShowTenths)
 
-                If (ByPass) Then
+                If (ColdStart) Then
                     Me.LabelTimeTotal10.Image = My.Resources.Resources.Cold
                 End If
 
@@ -263,14 +263,14 @@ Partial Public Class MainForm
     End Sub
     ''' <summary>
     ''' Same steps as LoadCart10, applied to cart 11's controls and to index 11 of the shared
-    ''' arrays. The chain time rule is identical: full length when bypassed or no longer than the
+    ''' arrays. The chain time rule is identical: full length for a cold start or no longer than the
     ''' short overlap, otherwise length minus the short or long overlap.
     ''' </summary>
     Private Sub LoadCart11(ByVal filename As String)
         ' First make a copy that we can save.
         g_SoundFile(11) = filename
 
-        Dim ByPass As Boolean = False
+        Dim ColdStart As Boolean = False
 
         If filename = "TimeCheck" And g_AnnounceTime Then
             ' Expose controls.
@@ -321,8 +321,8 @@ Partial Public Class MainForm
             'force eject
             Exit Sub
         Else
-            ' Preserve the intended ByPass if the file is a byte file.
-            If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then ByPass = True
+            'Cold start determination
+            If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then ColdStart = True
 
             ' An extension other than WAV, WMA or MP3 blanks and disables the metadata button.
             Dim FileExtension = CheckFile(filename)
@@ -423,8 +423,8 @@ Partial Public Class MainForm
                 g_MediaPlayer(11).Open(filename)
                 ' Save value to the array that will be used during playout/fade out portion of Song.
                 ' Appears to be leaving first transition unintentionally. Must be that amount (for byte files).
-                If (ByPass Or g_MediaPlayer(11).Duration <= g_ShortOverlap) Then
-                    ' No overlap for a bypass cart or a track no longer than g_ShortOverlap, so
+                If (ColdStart Or g_MediaPlayer(11).Duration <= g_ShortOverlap) Then
+                    ' No overlap for a cold-start cart or a track no longer than g_ShortOverlap, so
                     ' the chain time is never cut to zero or below here.
                     g_ChainTime(11) = g_MediaPlayer(11).Duration
                 ElseIf g_MediaPlayer(11).Duration <= g_OverlapCutOver * 1000 Then
@@ -455,7 +455,7 @@ Partial Public Class MainForm
 
                 Me.LabelTimeTotal11.Text = FormatTime(g_MediaPlayer(11).Duration, g_ShowTenths)
 
-                If ByPass Then
+                If ColdStart Then
                     Me.LabelTimeTotal11.Image = My.Resources.Resources.Cold
                 End If
 
@@ -489,7 +489,7 @@ Partial Public Class MainForm
         ' First make a copy that we can save.
         g_SoundFile(12) = filename
 
-        Dim ByPass As Boolean = False
+        Dim ColdStart As Boolean = False
 
         If filename = "TimeCheck" And g_AnnounceTime Then
             ' Expose controls.
@@ -539,8 +539,8 @@ Partial Public Class MainForm
             'force eject
             Exit Sub
         Else
-            ' Preserve the intended ByPass if the file is a byte file.
-            If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then ByPass = True
+            'Cold start determination
+            If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then ColdStart = True
 
             Dim FileExtension = CheckFile(filename)
 
@@ -641,8 +641,8 @@ Partial Public Class MainForm
                 g_MediaPlayer(12).Open(filename)
                 ' Save value to the array that will be used during playout/fade out portion of Song.
                 ' Appears to be leaving first transition unintentionally. Must be that amount (for byte files).
-                If (ByPass Or g_MediaPlayer(12).Duration <= g_ShortOverlap) Then
-                    ' Full length for bypass carts and very short tracks. The cutover value is
+                If (ColdStart Or g_MediaPlayer(12).Duration <= g_ShortOverlap) Then
+                    ' Full length for cold-start carts and very short tracks. The cutover value is
                     ' compared after scaling by 1000.
                     g_ChainTime(12) = g_MediaPlayer(12).Duration
                 ElseIf g_MediaPlayer(12).Duration <= g_OverlapCutOver * 1000 Then
@@ -672,7 +672,7 @@ Partial Public Class MainForm
 
                 Me.LabelTimeTotal12.Text = FormatTime(g_MediaPlayer(12).Duration, g_ShowTenths)
 
-                If ByPass Then
+                If ColdStart Then
                     Me.LabelTimeTotal12.Image = My.Resources.Resources.Cold
                 End If
 

@@ -12,7 +12,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub LoadCart04(ByVal filename As String)
 
-        Dim SoundFileLong As Boolean = False
+        Dim ColdStart As Boolean = False
         ' The name is stored before any branch runs, so it is recorded even when a marker is
         ' rejected and the cart is ejected below.
         g_SoundFile(4) = filename
@@ -69,7 +69,7 @@ Partial Public Class MainForm
                 ' "~c" must end the name without its extension, and case matters. "Intro~c.wav"
                 ' matches, while "Intro~C.wav" and "Intro.wav~c" do not. A match makes the chain
                 ' time the full duration, with no overlap.
-                SoundFileLong = True
+                ColdStart = True
             End If
 
             ' Only "WAV", "WMA" and "MP3" get an icon. Any other result clears the metadata button
@@ -180,7 +180,7 @@ Partial Public Class MainForm
                 ' reach zero or less. The cut-over is scaled by 1000 before it is compared with
                 ' Duration. For example, with a short overlap of 500, a long overlap of 2000 and a
                 ' cut-over of 30: 400 gives 400, 20000 gives 19500, and 180000 gives 178000.
-                If (SoundFileLong = True) Or (g_MediaPlayer(4).Duration <= g_ShortOverlap) Then
+                If (ColdStart = True) Or (g_MediaPlayer(4).Duration <= g_ShortOverlap) Then
                     g_ChainTime(4) = g_MediaPlayer(4).Duration
                 ElseIf g_MediaPlayer(4).Duration <= (g_OverlapCutOver * 1000) Then
                     g_ChainTime(4) = (g_MediaPlayer(4).Duration - (g_ShortOverlap))
@@ -211,7 +211,7 @@ Partial Public Class MainForm
                 ' Whether tenths are shown follows the global g_ShowTenths setting.
                 LabelTimeTotal04.Text = FormatTime(g_MediaPlayer(4).Duration, g_ShowTenths)
                 ' The cold icon marks files whose chain time is their full length.
-                If SoundFileLong = True Then
+                If ColdStart = True Then
                     LabelTimeTotal04.Image = My.Resources.Cold
                 End If
                 If g_Audio.IsVbr Then
@@ -242,7 +242,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub LoadCart05(ByVal filename As String)
 
-        Dim SoundFileLong As Boolean = False
+        Dim ColdStart As Boolean = False
         g_SoundFile(5) = filename
 
         ' Marker branches for slot 5 do not open the player and leave g_ChainTime(5) unchanged.
@@ -292,7 +292,7 @@ Partial Public Class MainForm
             If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then
                 ' Cold files chain at their full duration, with the same case-sensitive "~c" rule
                 ' as slot 4.
-                SoundFileLong = True
+                ColdStart = True
             End If
 
             Select Case CheckFile(filename)
@@ -392,7 +392,7 @@ Partial Public Class MainForm
                 ' Same order as slot 4: cold or very short files use the full duration, files up
                 ' to the cut-over subtract the short overlap, and longer files subtract the long
                 ' overlap.
-                If (SoundFileLong = True) Or (g_MediaPlayer(5).Duration <= g_ShortOverlap) Then
+                If (ColdStart = True) Or (g_MediaPlayer(5).Duration <= g_ShortOverlap) Then
                     g_ChainTime(5) = g_MediaPlayer(5).Duration
                 ElseIf g_MediaPlayer(5).Duration <= (g_OverlapCutOver * 1000) Then
                     g_ChainTime(5) = (g_MediaPlayer(5).Duration - (g_ShortOverlap))
@@ -418,7 +418,7 @@ Partial Public Class MainForm
                 PictureBoxAlbumArtIndicator05.Visible = False
 
                 LabelTimeTotal05.Text = FormatTime(g_MediaPlayer(5).Duration, g_ShowTenths)
-                If SoundFileLong = True Then
+                If ColdStart = True Then
                     LabelTimeTotal05.Image = My.Resources.Cold
                 End If
                 If g_Audio.IsVbr Then
@@ -449,7 +449,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub LoadCart06(ByVal filename As String)
 
-        Dim SoundFileLong As Boolean = False
+        Dim ColdStart As Boolean = False
         g_SoundFile(6) = filename
 
         ' Marker branches for slot 6 do not open the player and leave g_ChainTime(6) unchanged.
@@ -499,7 +499,7 @@ Partial Public Class MainForm
             If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then
                 ' Cold files chain at their full duration, with the same case-sensitive "~c" rule
                 ' as slot 4.
-                SoundFileLong = True
+                ColdStart = True
             End If
 
             Select Case CheckFile(filename)
@@ -598,7 +598,7 @@ Partial Public Class MainForm
                 ' Same order as slot 4: cold or very short files use the full duration, files up
                 ' to the cut-over subtract the short overlap, and longer files subtract the long
                 ' overlap.
-                If (SoundFileLong = True) Or (g_MediaPlayer(6).Duration <= g_ShortOverlap) Then
+                If (ColdStart = True) Or (g_MediaPlayer(6).Duration <= g_ShortOverlap) Then
                     g_ChainTime(6) = g_MediaPlayer(6).Duration
                 ElseIf g_MediaPlayer(6).Duration <= (g_OverlapCutOver * 1000) Then
                     g_ChainTime(6) = (g_MediaPlayer(6).Duration - (g_ShortOverlap))
@@ -624,7 +624,7 @@ Partial Public Class MainForm
                 PictureBoxAlbumArtIndicator06.Visible = False
 
                 LabelTimeTotal06.Text = FormatTime(g_MediaPlayer(6).Duration, g_ShowTenths)
-                If SoundFileLong = True Then
+                If ColdStart = True Then
                     LabelTimeTotal06.Image = My.Resources.Cold
                 End If
                 If g_Audio.IsVbr Then

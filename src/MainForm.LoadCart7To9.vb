@@ -13,7 +13,7 @@ Partial Public Class MainForm
         ' cart is ejected below. The WAV branch reads the file back through this slot rather than
         ' through filename.
         g_SoundFile(7) = filename
-        Dim showcold As Boolean = False
+        Dim ColdStart As Boolean = False
 
         ' The two sentinel names are matched against the whole string, so only those exact names
         ' take the announcement branches.
@@ -69,7 +69,7 @@ Partial Public Class MainForm
 
             'determine if cold start
             If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then
-                showcold = True
+                ColdStart = True
             End If
 
             'only check this stuff regular ole files
@@ -183,7 +183,7 @@ Partial Public Class MainForm
                 ' length, which also keeps the subtraction below from going to zero or below. For
                 ' example, with g_ShortOverlap 500, g_LongOverlap 2000 and g_OverlapCutOver 10, a
                 ' 400 item chains at 400, an 8000 item at 7500 and a 30000 item at 28000.
-                If showcold Or g_MediaPlayer(7).Duration <= g_ShortOverlap Then
+                If ColdStart Or g_MediaPlayer(7).Duration <= g_ShortOverlap Then
                     g_ChainTime(7) = g_MediaPlayer(7).Duration
                 ElseIf g_MediaPlayer(7).Duration <= g_OverlapCutOver * 1000 Then
                     g_ChainTime(7) = g_MediaPlayer(7).Duration - g_ShortOverlap
@@ -217,7 +217,7 @@ Partial Public Class MainForm
                 ' The cold marker image goes on the total-time label, and the VBR image goes on
                 ' the elapsed-time label. Both were cleared just above, so a previous file's
                 ' markers do not carry over.
-                If showcold Then
+                If ColdStart Then
                     LabelTimeTotal07.Image = My.Resources.Cold
                 End If
                 If g_Audio.IsVbr Then
@@ -252,7 +252,7 @@ Partial Public Class MainForm
     Private Sub LoadCart08(ByVal filename As String)
         ' Stored before branching, and read back by the WAV branch, as in slot 7.
         g_SoundFile(8) = filename
-        Dim showcold As Boolean = False
+        Dim ColdStart As Boolean = False
 
         If filename = "TimeCheck" And g_AnnounceTime Then
             'don't allow if disabled
@@ -304,7 +304,7 @@ Partial Public Class MainForm
 
             'determine if cold start
             If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then
-                showcold = True
+                ColdStart = True
             End If
 
             'only check this stuff regular ole files
@@ -406,7 +406,7 @@ Partial Public Class MainForm
                 ' Same chain rule as slot 7: a cold ending, or an item no longer than the short
                 ' overlap, chains at its full length. Otherwise the short or long overlap is
                 ' subtracted, depending on g_OverlapCutOver * 1000.
-                If showcold Or g_MediaPlayer(8).Duration <= g_ShortOverlap Then
+                If ColdStart Or g_MediaPlayer(8).Duration <= g_ShortOverlap Then
                     g_ChainTime(8) = g_MediaPlayer(8).Duration
                 ElseIf g_MediaPlayer(8).Duration <= g_OverlapCutOver * 1000 Then
                     g_ChainTime(8) = g_MediaPlayer(8).Duration - g_ShortOverlap
@@ -431,7 +431,7 @@ Partial Public Class MainForm
                 g_MediaPlayer(8).VolumeRight = TrackBarVolumeRight08.Value
                 PictureBoxAlbumArtIndicator08.Visible = False
                 LabelTimeTotal08.Text = FormatTime(g_MediaPlayer(8).Duration, g_ShowTenths)
-                If showcold Then
+                If ColdStart Then
                     LabelTimeTotal08.Image = My.Resources.Cold
                 End If
                 If g_Audio.IsVbr Then
@@ -462,7 +462,7 @@ Partial Public Class MainForm
     Private Sub LoadCart09(ByVal filename As String)
         ' Stored before branching, and read back by the WAV branch, as in slot 7.
         g_SoundFile(9) = filename
-        Dim showcold As Boolean = False
+        Dim ColdStart As Boolean = False
 
         If filename = "TimeCheck" And g_AnnounceTime Then
             'don't allow if disabled
@@ -514,7 +514,7 @@ Partial Public Class MainForm
 
             'determine if cold start
             If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then
-                showcold = True
+                ColdStart = True
             End If
 
             'only check this stuff regular ole files
@@ -616,7 +616,7 @@ Partial Public Class MainForm
                 ' Same chain rule as slot 7: a cold ending, or an item no longer than the short
                 ' overlap, chains at its full length. Otherwise the short or long overlap is
                 ' subtracted, depending on g_OverlapCutOver * 1000.
-                If showcold Or g_MediaPlayer(9).Duration <= g_ShortOverlap Then
+                If ColdStart Or g_MediaPlayer(9).Duration <= g_ShortOverlap Then
                     g_ChainTime(9) = g_MediaPlayer(9).Duration
                 ElseIf g_MediaPlayer(9).Duration <= g_OverlapCutOver * 1000 Then
                     g_ChainTime(9) = g_MediaPlayer(9).Duration - g_ShortOverlap
@@ -641,7 +641,7 @@ Partial Public Class MainForm
                 g_MediaPlayer(9).VolumeRight = TrackBarVolumeRight09.Value
                 PictureBoxAlbumArtIndicator09.Visible = False
                 LabelTimeTotal09.Text = FormatTime(g_MediaPlayer(9).Duration, g_ShowTenths)
-                If showcold Then
+                If ColdStart Then
                     LabelTimeTotal09.Image = My.Resources.Cold
                 End If
                 If g_Audio.IsVbr Then
