@@ -30,30 +30,28 @@ Public Class AudioGenie
         Try
             If String.IsNullOrEmpty(_FileName) = False Then
                 If File.Exists(_FileName) = True Then
-                    Dim id3v2format As AudioGenie2.AudioFormatID = g_Genie.AUDIOAnalyzeFile(_FileName)
-                    ' The cases compare the AudioFormatID value with the numbers 0 to 9, so
-                    ' they must stay in step with that enum's order. Any value past 9 falls to
-                    ' Case Else and is treated as unknown.
-                    Select Case id3v2format
-                        Case 0 ' Unknown File Type
+                    Dim audioFormat As AudioGenie2.AudioFormatID = g_Genie.AUDIOAnalyzeFile(_FileName)
+                    ' Any other value falls to Case Else and is treated as unknown.
+                    Select Case audioFormat
+                        Case AudioGenie2.AudioFormatID.UNKNOWN ' Unknown File Type
                             Return "UNK"
-                        Case 1 ' MP3
+                        Case AudioGenie2.AudioFormatID.MP3 ' MP3
                             Return "MP3"
-                        Case 2 ' Windows Media Audio
+                        Case AudioGenie2.AudioFormatID.WMA ' Windows Media Audio
                             Return "WMA"
-                        Case 3 ' Monkey's Audio
+                        Case AudioGenie2.AudioFormatID.MONKEY ' Monkey's Audio
                             Return "MONKEY"
-                        Case 4 ' FLAC
+                        Case AudioGenie2.AudioFormatID.FLAC ' FLAC
                             Return "FLAC"
-                        Case 5 ' Wave File
+                        Case AudioGenie2.AudioFormatID.WAVE ' Wave File
                             Return "WAV"
-                        Case 6 ' Ogg Vorbis
+                        Case AudioGenie2.AudioFormatID.OGGVORBIS ' Ogg Vorbis
                             Return "OGG VORBIS"
-                        Case 7 ' MPP
+                        Case AudioGenie2.AudioFormatID.MPP ' MPP
                             Return "MPP"
-                        Case 8 ' ACC
+                        Case AudioGenie2.AudioFormatID.ACC ' ACC
                             Return "ACC"
-                        Case 9 ' MP4
+                        Case AudioGenie2.AudioFormatID.MP4 ' MP4
                             Return "MP4"
                         Case Else
                             Return "UNK"
@@ -75,9 +73,9 @@ Public Class AudioGenie
     Public Function SaveChangesToSoundTag() As Boolean
         ' This analyzes _FileName again, so a save always checks the current file's format
         ' first. An empty result returns False with no message of its own.
-        Dim st As String = GetSoundFileType()
-        If String.IsNullOrEmpty(st) = False Then
-            Select Case st
+        Dim soundType As String = GetSoundFileType()
+        If String.IsNullOrEmpty(soundType) = False Then
+            Select Case soundType
                 Case "UNK"
                     MessageBox.Show("Unknown sound file type. Unable to save information.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
@@ -91,16 +89,16 @@ Public Class AudioGenie
                                     My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 Case Else
-                    If st <> "MP3" AndAlso st <> "WMA" Then
-                        MessageBox.Show(st & " sound files are not supported for tagging.", My.Application.Info.Title, _
+                    If soundType <> "MP3" AndAlso soundType <> "WMA" Then
+                        MessageBox.Show(soundType & " sound files are not supported for tagging.", My.Application.Info.Title, _
                                         MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                     ' Only this branch writes to disk. It returns True only when the save call
                     ' reports success.
-                    Dim b As Boolean = g_Genie.AUDIOSaveChangesToFile(_FileName)
+                    Dim saved As Boolean = g_Genie.AUDIOSaveChangesToFile(_FileName)
                     ' A failed write shows the hint that a playing file may be the cause, then
                     ' returns False so the caller can try again later.
-                    If b = False Then
+                    If saved = False Then
                         MessageBox.Show("Unable to save sound tag information to file: " & vbCrLf & _
                                         _FileName & vbCrLf & _
                                         "If you are currently playing the file, this is probably the reason." & vbCrLf & _
@@ -202,11 +200,11 @@ Public Class AudioGenie
             ' Clean up unwanted junk caused by old software that encoded the tag wrong
             _Genre = _Genre.Replace("(", "").Replace(")", "")
             If IsNumeric(_Genre) Then
-                Dim gn As Integer = CInt(_Genre)
+                Dim genreIndex As Integer = CInt(_Genre)
                 ' Numeric genres are looked up in Genres by index. Numbers outside 0 to 255
                 ' return "" instead of a name.
-                If gn >= 0 And gn <= 255 Then
-                    Return Genres(gn)
+                If genreIndex >= 0 And genreIndex <= 255 Then
+                    Return Genres(genreIndex)
                 Else
                     Return ""
                 End If

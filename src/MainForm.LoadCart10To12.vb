@@ -83,9 +83,9 @@ Partial Public Class MainForm
 
             ' CheckFile decides which metadata button style applies. An extension other than WAV,
             ' WMA or MP3 leaves the button blank and disabled.
-            Dim FileExtension = CheckFile(filename)
+            Dim soundType = CheckFile(filename)
 
-            If FileExtension = "WAV" Then
+            If soundType = "WAV" Then
                 ' The chunk reader opens the stored g_SoundFile(10), which equals filename at this
                 ' point.
                 g_Chunk.OpenFile(g_SoundFile(10), FileMode.Open, FileAccess.Read)
@@ -105,11 +105,11 @@ Partial Public Class MainForm
                 ' Closed whether or not analysis succeeded, so the file is not left held open by
                 ' the chunk reader.
                 g_Chunk.CloseFile()
-            ElseIf FileExtension = "WMA" Then
+            ElseIf soundType = "WMA" Then
                 ButtonMetaData10.Image = My.Resources.Resources.WMA_x16
                 ButtonMetaData10.Enabled = True
                 Me.ToolTip1.SetToolTip(Me.ButtonMetaData10, "Click to display extended WMA file information")
-            ElseIf FileExtension = "MP3" Then
+            ElseIf soundType = "MP3" Then
                 ' g_Genie is not refreshed in this method. Its ID3v2 flag must already describe
                 ' this file, or the button reflects the previous track.
                 If g_Genie.ID3V2Exists = True Then
@@ -325,9 +325,9 @@ Partial Public Class MainForm
             If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then ColdStart = True
 
             ' An extension other than WAV, WMA or MP3 blanks and disables the metadata button.
-            Dim FileExtension = CheckFile(filename)
+            Dim soundType = CheckFile(filename)
 
-            If FileExtension = "WAV" Then
+            If soundType = "WAV" Then
                 g_Chunk.OpenFile(g_SoundFile(11), FileMode.Open, FileAccess.Read)
                 If g_Chunk.AnalyzeFile() Then
                     If g_Chunk.BextExists = True Or g_Chunk.CartExists = True Or g_Chunk.ListExists = True Or g_Chunk.UmidExists = True Then
@@ -342,11 +342,11 @@ Partial Public Class MainForm
                 End If
                 ' Closed even when analysis fails. A failed analysis leaves the button as it was.
                 g_Chunk.CloseFile()
-            ElseIf FileExtension = "WMA" Then
+            ElseIf soundType = "WMA" Then
                 ButtonMetaData11.Image = My.Resources.Resources.WMA_x16
                 ButtonMetaData11.Enabled = True
                 Me.ToolTip1.SetToolTip(Me.ButtonMetaData11, "Click to display extended WMA file information")
-            ElseIf FileExtension = "MP3" Then
+            ElseIf soundType = "MP3" Then
                 If g_Genie.ID3V2Exists = True Then
                     ButtonMetaData11.Image = My.Resources.Resources.ID3v2_16
                     ButtonMetaData11.Enabled = True
@@ -542,9 +542,9 @@ Partial Public Class MainForm
             'Cold start determination
             If Path.GetFileNameWithoutExtension(filename).EndsWith("~c") Then ColdStart = True
 
-            Dim FileExtension = CheckFile(filename)
+            Dim soundType = CheckFile(filename)
 
-            If FileExtension = "WAV" Then
+            If soundType = "WAV" Then
                 ' Reads g_SoundFile(12), which equals filename here.
                 g_Chunk.OpenFile(g_SoundFile(12), FileMode.Open, FileAccess.Read)
                 If g_Chunk.AnalyzeFile() Then
@@ -560,11 +560,11 @@ Partial Public Class MainForm
                 End If
                 ' Closed whether or not analysis succeeded.
                 g_Chunk.CloseFile()
-            ElseIf FileExtension = "WMA" Then
+            ElseIf soundType = "WMA" Then
                 ButtonMetaData12.Image = My.Resources.Resources.WMA_x16
                 ButtonMetaData12.Enabled = True
                 Me.ToolTip1.SetToolTip(Me.ButtonMetaData12, "Click to display extended WMA file information")
-            ElseIf FileExtension = "MP3" Then
+            ElseIf soundType = "MP3" Then
                 If g_Genie.ID3V2Exists = True Then
                     ButtonMetaData12.Image = My.Resources.Resources.ID3v2_16
                     ButtonMetaData12.Enabled = True

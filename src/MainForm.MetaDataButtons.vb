@@ -10,12 +10,12 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub ButtonWaveInfo01_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonMetaData01.Click
         g_MetadataFileName = g_SoundFile(1)
-        Dim FileExtension = CheckFile(g_SoundFile(1))
-        If FileExtension = "WAV" Then
+        Dim soundType = CheckFile(g_SoundFile(1))
+        If soundType = "WAV" Then
             ChunkInfoDialog.ShowDialog()
-        ElseIf FileExtension = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf FileExtension = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
     End Sub
@@ -30,13 +30,13 @@ Partial Public Class MainForm
         g_MetadataFileName = g_SoundFile(2)
         ' Only WAV, WMA and MP3 open a window. Any other result from CheckFile leaves the
         ' click with no visible effect.
-        Dim g_SoundType As String = CheckFile(g_SoundFile(2))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(2))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
@@ -48,13 +48,13 @@ Partial Public Class MainForm
     Private Sub ButtonWaveInfo03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMetaData03.Click
 
         g_MetadataFileName = g_SoundFile(3)
-        Dim g_SoundType As String = CheckFile(g_SoundFile(3))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(3))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
@@ -66,13 +66,13 @@ Partial Public Class MainForm
     Private Sub ButtonWaveInfo04_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMetaData04.Click
 
         g_MetadataFileName = g_SoundFile(4)
-        Dim g_SoundType As String = CheckFile(g_SoundFile(4))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(4))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
@@ -84,13 +84,13 @@ Partial Public Class MainForm
     Private Sub ButtonWaveInfo05_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMetaData05.Click
 
         g_MetadataFileName = g_SoundFile(5)
-        Dim g_SoundType As String = CheckFile(g_SoundFile(5))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(5))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
@@ -102,13 +102,13 @@ Partial Public Class MainForm
     Private Sub ButtonWaveInfo06_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMetaData06.Click
 
         g_MetadataFileName = g_SoundFile(6)
-        Dim g_SoundType As String = CheckFile(g_SoundFile(6))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(6))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
@@ -120,13 +120,13 @@ Partial Public Class MainForm
     Private Sub ButtonWaveInfo07_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMetaData07.Click
 
         g_MetadataFileName = g_SoundFile(7)
-        Dim g_SoundType As String = CheckFile(g_SoundFile(7))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(7))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
@@ -138,13 +138,13 @@ Partial Public Class MainForm
     Private Sub ButtonWaveInfo08_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMetaData08.Click
 
         g_MetadataFileName = g_SoundFile(8)
-        Dim g_SoundType As String = CheckFile(g_SoundFile(8))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(8))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
@@ -156,13 +156,13 @@ Partial Public Class MainForm
     Private Sub ButtonWaveInfo09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMetaData09.Click
 
         g_MetadataFileName = g_SoundFile(9)
-        Dim g_SoundType As String = CheckFile(g_SoundFile(9))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(9))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
@@ -174,13 +174,13 @@ Partial Public Class MainForm
     Private Sub ButtonWaveInfo10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMetaData10.Click
 
         g_MetadataFileName = g_SoundFile(10)
-        Dim g_SoundType As String = CheckFile(g_SoundFile(10))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(10))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
@@ -192,13 +192,13 @@ Partial Public Class MainForm
     Private Sub ButtonWaveInfo11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMetaData11.Click
 
         g_MetadataFileName = g_SoundFile(11)
-        Dim g_SoundType As String = CheckFile(g_SoundFile(11))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(11))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
@@ -210,13 +210,13 @@ Partial Public Class MainForm
     Private Sub ButtonWaveInfo12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMetaData12.Click
 
         g_MetadataFileName = g_SoundFile(12)
-        Dim g_SoundType As String = CheckFile(g_SoundFile(12))
-        If g_SoundType = "WAV" Then
+        Dim soundType As String = CheckFile(g_SoundFile(12))
+        If soundType = "WAV" Then
             'Windows dialog to access the Chunk Info System
             ChunkInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "WMA" Then
+        ElseIf soundType = "WMA" Then
             WmaInfoDialog.ShowDialog()
-        ElseIf g_SoundType = "MP3" Then
+        ElseIf soundType = "MP3" Then
             Mp3InfoDialog.ShowDialog()
         End If
 
