@@ -2637,7 +2637,7 @@ Partial Public Class ChunkInfo
 
         Dim chunkId As UInt32
         Dim chunkSize As UInt32
-        Dim info_Id As String
+        Dim chunkIdText As String
         Dim startPosition As Long
         Dim dataFound As Boolean
         Dim end_Of_File As EndOfStreamException
@@ -2861,17 +2861,17 @@ Partial Public Class ChunkInfo
                     Case Else
                         'Check for new chunk id. Chunkid is considered reasonable if ascii character
                         'values a-z, A-Z, and 0-9 are present.
-                        info_Id = ReturnValidChunkIdAsText(chunkId, chunkSize)
+                        chunkIdText = ReturnValidChunkIdAsText(chunkId, chunkSize)
 
                         ' An unknown chunk is recorded only when its id passes the character
                         ' check. It sets no Exists flag. An id that fails the check is neither
                         ' recorded nor skipped.
-                        If Not String.IsNullOrEmpty(info_Id) Then
+                        If Not String.IsNullOrEmpty(chunkIdText) Then
                             _Riff.chunkCount += 1
                             If dataFound Then
                                 _EndChunkCount += 1
                             End If
-                            _ChunkName.Add(info_Id)
+                            _ChunkName.Add(chunkIdText)
                             _ChunkPosition.Add(startPosition)
                             _ChunkSize.Add(chunkSize)
                             'Continue to end of chunk+padding(2 bytes).
@@ -3236,8 +3236,8 @@ Partial Public Class ChunkInfo
     ''' </summary>
     Private Function GetLISTData(ByVal size As UInt32) As Boolean
 
-        Dim I As Int32, chunk_start As Int64, data_start As Int64, list_end As Int64, largeStringLength As Int32
-        Dim largeString As Char()
+        Dim I As Int32, chunk_start As Int64, data_start As Int64, list_end As Int64, infoItemsSize As Int32
+        Dim listType As Char()
 
         Try
             'Clear any previous chunk information.
@@ -3252,18 +3252,18 @@ Partial Public Class ChunkInfo
             'If enough space for id go ahead and save it.
             If data_start + 4 <= list_end Then
                 'Read chunk id(4),...
-                largeString = _Reader.ReadChars(4)
+                listType = _Reader.ReadChars(4)
                 'Increment current chunk start by size of element just read. This tracks current file position within
                 'chunk boundries.
                 data_start += 4
                 'If not INFO header then exit the function because it is an optional chunk.
-                If Not (New String(largeString) = New String(_Id_INFO)) Then
+                If Not (New String(listType) = New String(_Id_INFO)) Then
                     ' Returning True lets AnalyzeFile record the chunk and skip its body without
                     ' reading the items.
                     Return True
                 Else
                     'Save list id and go on.
-                    _Riff.LIST.Info_Id = largeString
+                    _Riff.LIST.Info_Id = listType
                 End If
             Else
                 Return False
@@ -3302,7 +3302,7 @@ Partial Public Class ChunkInfo
                                     data_start += 1
                                 End If
                                 'Increment total length of the data read.
-                                largeStringLength += _Riff.LIST.InfoItem(I).Size
+                                infoItemsSize += _Riff.LIST.InfoItem(I).Size
                                 I = I + 1
                             Else
                                 Exit While

@@ -137,13 +137,13 @@ Public Class FavoritesDialog
     Private Sub ComboBoxFavorites_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFavorites.SelectedIndexChanged
 
         Dim index As Integer
-        Dim strMessage As String
+        Dim fileCount As String
 
         index = ComboBoxFavorites.SelectedIndex
         ' The combo index is used directly as an index into g_FavoriteFolders, so the combo items
         ' must stay in the same order as the array.
-        strMessage = FillListView(g_FavoriteFolders(index))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(index))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
@@ -151,14 +151,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelBrowse01_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelBrowse01.LinkClicked
 
-        Dim strMessage As String = ""
+        Dim newFolder As String = ""
 
         'Browse for new location for Favorites folder
-        strMessage = BrowseFolder(g_FavoriteFolders(0))
-        If Not String.IsNullOrEmpty(strMessage) Then
+        newFolder = BrowseFolder(g_FavoriteFolders(0))
+        If Not String.IsNullOrEmpty(newFolder) Then
 
             'Save the Favorite Folder
-            g_FavoriteFolders(0) = strMessage
+            g_FavoriteFolders(0) = newFolder
             ' The text after the last backslash is kept, e.g. "C:\Audio\Jingles" gives "Jingles".
             ' A path with no backslash gives LastIndexOf -1 and the whole string is kept.
             LinkLabelFavorite01.Text = g_FavoriteFolders(0).Substring(g_FavoriteFolders(0).LastIndexOf("\") + 1)
@@ -172,14 +172,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelBrowse02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelBrowse02.LinkClicked
 
-        Dim strMessage As String = ""
+        Dim newFolder As String = ""
 
         'Browse for new location for Favorites folder
-        strMessage = BrowseFolder(g_FavoriteFolders(1))
-        If Not String.IsNullOrEmpty(strMessage) Then
+        newFolder = BrowseFolder(g_FavoriteFolders(1))
+        If Not String.IsNullOrEmpty(newFolder) Then
 
             'Save the Favorite Folder
-            g_FavoriteFolders(1) = strMessage
+            g_FavoriteFolders(1) = newFolder
             LinkLabelFavorite02.Text = g_FavoriteFolders(1).Substring(g_FavoriteFolders(1).LastIndexOf("\") + 1)
             ToolTip1.SetToolTip(LinkLabelFavorite02, g_FavoriteFolders(1))
             UpdateComboBox()
@@ -190,14 +190,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelBrowse03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelBrowse03.LinkClicked
 
-        Dim strMessage As String = ""
+        Dim newFolder As String = ""
 
         'Browse for new location for Favorites folder
-        strMessage = BrowseFolder(g_FavoriteFolders(2))
-        If Not String.IsNullOrEmpty(strMessage) Then
+        newFolder = BrowseFolder(g_FavoriteFolders(2))
+        If Not String.IsNullOrEmpty(newFolder) Then
 
             'Save the Favorite Folder
-            g_FavoriteFolders(2) = strMessage
+            g_FavoriteFolders(2) = newFolder
             LinkLabelFavorite03.Text = g_FavoriteFolders(2).Substring(g_FavoriteFolders(2).LastIndexOf("\") + 1)
             ToolTip1.SetToolTip(LinkLabelFavorite03, g_FavoriteFolders(2))
             UpdateComboBox()
@@ -208,14 +208,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelBrowse04_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelBrowse04.LinkClicked
 
-        Dim strMessage As String = ""
+        Dim newFolder As String = ""
 
         'Browse for new location for Favorites folder
-        strMessage = BrowseFolder(g_FavoriteFolders(3))
-        If Not String.IsNullOrEmpty(strMessage) Then
+        newFolder = BrowseFolder(g_FavoriteFolders(3))
+        If Not String.IsNullOrEmpty(newFolder) Then
 
             'Save the Favorite Folder
-            g_FavoriteFolders(3) = strMessage
+            g_FavoriteFolders(3) = newFolder
             LinkLabelFavorite04.Text = g_FavoriteFolders(3).Substring(g_FavoriteFolders(3).LastIndexOf("\") + 1)
             ToolTip1.SetToolTip(LinkLabelFavorite04, g_FavoriteFolders(3))
             UpdateComboBox()
@@ -226,14 +226,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelBrowse05_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelBrowse05.LinkClicked
 
-        Dim strMessage As String = ""
+        Dim newFolder As String = ""
 
         'Browse for new location for Favorites folder
-        strMessage = BrowseFolder(g_FavoriteFolders(4))
-        If Not String.IsNullOrEmpty(strMessage) Then
+        newFolder = BrowseFolder(g_FavoriteFolders(4))
+        If Not String.IsNullOrEmpty(newFolder) Then
 
             'Save the Favorite Folder
-            g_FavoriteFolders(4) = strMessage
+            g_FavoriteFolders(4) = newFolder
             LinkLabelFavorite05.Text = g_FavoriteFolders(4).Substring(g_FavoriteFolders(4).LastIndexOf("\") + 1)
             ToolTip1.SetToolTip(LinkLabelFavorite05, g_FavoriteFolders(4))
             UpdateComboBox()
@@ -244,14 +244,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelBrowse06_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelBrowse06.LinkClicked
 
-        Dim strMessage As String = ""
+        Dim newFolder As String = ""
 
         'Browse for new location for Favorites folder
-        strMessage = BrowseFolder(g_FavoriteFolders(5))
-        If Not String.IsNullOrEmpty(strMessage) Then
+        newFolder = BrowseFolder(g_FavoriteFolders(5))
+        If Not String.IsNullOrEmpty(newFolder) Then
 
             'Save the Favorite Folder
-            g_FavoriteFolders(5) = strMessage
+            g_FavoriteFolders(5) = newFolder
             LinkLabelFavorite06.Text = g_FavoriteFolders(5).Substring(g_FavoriteFolders(5).LastIndexOf("\") + 1)
             ToolTip1.SetToolTip(LinkLabelFavorite06, g_FavoriteFolders(5))
             UpdateComboBox()
@@ -262,14 +262,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelBrowse07_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelBrowse07.LinkClicked
 
-        Dim strMessage As String = ""
+        Dim newFolder As String = ""
 
         'Browse for new location for Favorites folder
-        strMessage = BrowseFolder(g_FavoriteFolders(6))
-        If Not String.IsNullOrEmpty(strMessage) Then
+        newFolder = BrowseFolder(g_FavoriteFolders(6))
+        If Not String.IsNullOrEmpty(newFolder) Then
 
             'Save the Favorite Folder
-            g_FavoriteFolders(6) = strMessage
+            g_FavoriteFolders(6) = newFolder
             LinkLabelFavorite07.Text = g_FavoriteFolders(6).Substring(g_FavoriteFolders(6).LastIndexOf("\") + 1)
             ToolTip1.SetToolTip(LinkLabelFavorite07, g_FavoriteFolders(6))
             UpdateComboBox()
@@ -280,14 +280,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelBrowse08_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelBrowse08.LinkClicked
 
-        Dim strMessage As String = ""
+        Dim newFolder As String = ""
 
         'Browse for new location for Favorites folder
-        strMessage = BrowseFolder(g_FavoriteFolders(7))
-        If Not String.IsNullOrEmpty(strMessage) Then
+        newFolder = BrowseFolder(g_FavoriteFolders(7))
+        If Not String.IsNullOrEmpty(newFolder) Then
 
             'Save the Favorite Folder
-            g_FavoriteFolders(7) = strMessage
+            g_FavoriteFolders(7) = newFolder
             LinkLabelFavorite08.Text = g_FavoriteFolders(7).Substring(g_FavoriteFolders(7).LastIndexOf("\") + 1)
             ToolTip1.SetToolTip(LinkLabelFavorite08, g_FavoriteFolders(7))
             UpdateComboBox()
@@ -298,14 +298,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelBrowse09_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelBrowse09.LinkClicked
 
-        Dim strMessage As String = ""
+        Dim newFolder As String = ""
 
         'Browse for new location for Favorites folder
-        strMessage = BrowseFolder(g_FavoriteFolders(8))
-        If Not String.IsNullOrEmpty(strMessage) Then
+        newFolder = BrowseFolder(g_FavoriteFolders(8))
+        If Not String.IsNullOrEmpty(newFolder) Then
 
             'Save the Favorite Folder
-            g_FavoriteFolders(8) = strMessage
+            g_FavoriteFolders(8) = newFolder
             LinkLabelFavorite09.Text = g_FavoriteFolders(8).Substring(g_FavoriteFolders(8).LastIndexOf("\") + 1)
             ToolTip1.SetToolTip(LinkLabelFavorite09, g_FavoriteFolders(8))
             UpdateComboBox()
@@ -316,14 +316,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelBrowse10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelBrowse10.LinkClicked
 
-        Dim strMessage As String = ""
+        Dim newFolder As String = ""
 
         'Browse for new location for Favorites folder
-        strMessage = BrowseFolder(g_FavoriteFolders(9))
-        If Not String.IsNullOrEmpty(strMessage) Then
+        newFolder = BrowseFolder(g_FavoriteFolders(9))
+        If Not String.IsNullOrEmpty(newFolder) Then
 
             'Save the Favorite Folder
-            g_FavoriteFolders(9) = strMessage
+            g_FavoriteFolders(9) = newFolder
             LinkLabelFavorite10.Text = g_FavoriteFolders(9).Substring(g_FavoriteFolders(9).LastIndexOf("\") + 1)
             ToolTip1.SetToolTip(LinkLabelFavorite10, g_FavoriteFolders(9))
             UpdateComboBox()
@@ -334,7 +334,7 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelFavorite01_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelFavorite01.LinkClicked
 
-        Dim strMessage As String
+        Dim fileCount As String
         HighlightLinkLabel(0)
         ' Setting SelectedIndex raises SelectedIndexChanged, and so fills the list, only when the
         ' index actually changes. The explicit fill below only covers clicking the favourite that
@@ -343,8 +343,8 @@ Public Class FavoritesDialog
             ComboBoxFavorites.SelectedIndex = 0
             Exit Sub
         End If
-        strMessage = FillListView(g_FavoriteFolders(0))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(0))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
@@ -352,14 +352,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelFavorite02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelFavorite02.LinkClicked
 
-        Dim strMessage As String
+        Dim fileCount As String
         HighlightLinkLabel(1)
         If ComboBoxFavorites.SelectedIndex <> 1 Then
             ComboBoxFavorites.SelectedIndex = 1
             Exit Sub
         End If
-        strMessage = FillListView(g_FavoriteFolders(1))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(1))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
@@ -367,14 +367,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelFavorite03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelFavorite03.LinkClicked
 
-        Dim strMessage As String
+        Dim fileCount As String
         HighlightLinkLabel(2)
         If ComboBoxFavorites.SelectedIndex <> 2 Then
             ComboBoxFavorites.SelectedIndex = 2
             Exit Sub
         End If
-        strMessage = FillListView(g_FavoriteFolders(2))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(2))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
@@ -382,14 +382,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelFavorite04_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelFavorite04.LinkClicked
 
-        Dim strMessage As String
+        Dim fileCount As String
         HighlightLinkLabel(3)
         If ComboBoxFavorites.SelectedIndex <> 3 Then
             ComboBoxFavorites.SelectedIndex = 3
             Exit Sub
         End If
-        strMessage = FillListView(g_FavoriteFolders(3))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(3))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
@@ -397,14 +397,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelFavorite05_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelFavorite05.LinkClicked
 
-        Dim strMessage As String
+        Dim fileCount As String
         HighlightLinkLabel(4)
         If ComboBoxFavorites.SelectedIndex <> 4 Then
             ComboBoxFavorites.SelectedIndex = 4
             Exit Sub
         End If
-        strMessage = FillListView(g_FavoriteFolders(4))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(4))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
@@ -412,14 +412,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelFavorite06_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelFavorite06.LinkClicked
 
-        Dim strMessage As String
+        Dim fileCount As String
         HighlightLinkLabel(5)
         If ComboBoxFavorites.SelectedIndex <> 5 Then
             ComboBoxFavorites.SelectedIndex = 5
             Exit Sub
         End If
-        strMessage = FillListView(g_FavoriteFolders(5))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(5))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
@@ -427,14 +427,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelFavorite07_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelFavorite07.LinkClicked
 
-        Dim strMessage As String
+        Dim fileCount As String
         HighlightLinkLabel(6)
         If ComboBoxFavorites.SelectedIndex <> 6 Then
             ComboBoxFavorites.SelectedIndex = 6
             Exit Sub
         End If
-        strMessage = FillListView(g_FavoriteFolders(6))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(6))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
@@ -442,14 +442,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelFavorite08_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelFavorite08.LinkClicked
 
-        Dim strMessage As String
+        Dim fileCount As String
         HighlightLinkLabel(7)
         If ComboBoxFavorites.SelectedIndex <> 7 Then
             ComboBoxFavorites.SelectedIndex = 7
             Exit Sub
         End If
-        strMessage = FillListView(g_FavoriteFolders(7))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(7))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
@@ -457,14 +457,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelFavorite09_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelFavorite09.LinkClicked
 
-        Dim strMessage As String
+        Dim fileCount As String
         HighlightLinkLabel(8)
         If ComboBoxFavorites.SelectedIndex <> 8 Then
             ComboBoxFavorites.SelectedIndex = 8
             Exit Sub
         End If
-        strMessage = FillListView(g_FavoriteFolders(8))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(8))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
@@ -472,14 +472,14 @@ Public Class FavoritesDialog
 
     Private Sub LinkLabelFavorite10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelFavorite10.LinkClicked
 
-        Dim strMessage As String
+        Dim fileCount As String
         HighlightLinkLabel(9)
         If ComboBoxFavorites.SelectedIndex <> 9 Then
             ComboBoxFavorites.SelectedIndex = 9
             Exit Sub
         End If
-        strMessage = FillListView(g_FavoriteFolders(9))
-        If String.IsNullOrEmpty(strMessage) Then
+        fileCount = FillListView(g_FavoriteFolders(9))
+        If String.IsNullOrEmpty(fileCount) Then
             MessageBox.Show("This folder contains no .wav, .wma,  or .mp3 files or cannot be found.", CompanyInfo._DisplayProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 

@@ -987,7 +987,7 @@ Partial Public Class MainForm
 
 #End Region
 
-#Region " Media Player Time Enter Worm"
+#Region " Media Player Time Events "
 
     Private Sub MediaPlayerTime_OpenFile(ByVal sender As Object, ByVal e As MediaPlayer.OpenFileEventArgs)
     End Sub
@@ -1005,7 +1005,7 @@ Partial Public Class MainForm
 
 #End Region
 
-#Region " Media Player Temperature Enter Worm "
+#Region " Media Player Temperature Events "
 
     Private Sub MediaPlayerTemperature_OpenFile(ByVal sender As Object, ByVal e As MediaPlayer.OpenFileEventArgs)
     End Sub

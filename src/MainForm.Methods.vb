@@ -539,8 +539,8 @@ Partial Public Class MainForm
         End If
 
         If System.IO.Directory.Exists(sFolderPath) = True Then
-            Dim timedir As New System.IO.DirectoryInfo(sFolderPath)
-            If timedir.GetFiles("*.wma").Length = filecount Then
+            Dim timeFolder As New System.IO.DirectoryInfo(sFolderPath)
+            If timeFolder.GetFiles("*.wma").Length = filecount Then
                 ValidTimeCheckPath = True
             Else
                 ValidTimeCheckPath = False
@@ -569,8 +569,8 @@ Partial Public Class MainForm
         End If
 
         If System.IO.Directory.Exists(sFolderPath) = True Then
-            Dim tempdir As New System.IO.DirectoryInfo(sFolderPath)
-            If tempdir.GetFiles("*.wma").Length = filecount Then
+            Dim temperatureFolder As New System.IO.DirectoryInfo(sFolderPath)
+            If temperatureFolder.GetFiles("*.wma").Length = filecount Then
                 ValidTemperatureCheckPath = True
             Else
                 ValidTemperatureCheckPath = False

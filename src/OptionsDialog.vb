@@ -425,14 +425,14 @@ Public Class OptionsDialog
             MainForm.TimerFlash.Enabled = True
         Else
             MainForm.TimerFlash.Enabled = False
-            FindButton(MainForm, "Eject")
+            ResetButtonColor(MainForm, "Eject")
         End If
     End Sub
     ''' <summary>
     ''' This recursively walks the whole control tree under container. Buttons match only on exact,
     ''' case-sensitive text equal to the given string.
     ''' </summary>
-    Private Sub FindButton(ByVal container As Control, ByVal text As String)
+    Private Sub ResetButtonColor(ByVal container As Control, ByVal text As String)
         For Each control As Control In container.Controls
             If TypeOf (control) Is Button Then
                 If control.Text = text Then control.BackColor = g_NormalButtonColor
@@ -440,7 +440,7 @@ Public Class OptionsDialog
             ' The recursion tests container.HasChildren rather than the child's own HasChildren. A
             ' child with no controls simply iterates nothing.
             If container.HasChildren Then
-                FindButton(control, text)
+                ResetButtonColor(control, text)
             End If
         Next
     End Sub

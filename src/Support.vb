@@ -820,7 +820,7 @@ Module Support
                 g_LogStream.Close()
             End If
 
-        Catch curruption As IOException
+        Catch ioError As IOException
 
             'io problem
             success = False
