@@ -99,13 +99,13 @@ Partial Public Class MainForm
                     If g_Chunk.BextExists = True Or g_Chunk.CartExists = True Or g_Chunk.ListExists = True Or g_Chunk.UmidExists = True Then
                         ButtonMetaData01.Image = My.Resources.Wave__Orange_
                         ButtonMetaData01.Enabled = True
-                        ToolTip1.SetToolTip((ButtonMetaData01), "Click to display extended wave file information")
+                        ToolTip1.SetToolTip(ButtonMetaData01, "Click to display extended wave file information")
                     Else
                         ' The wave icon is still shown while the button is disabled, so the
                         ' operator can see the format even without extended data.
                         ButtonMetaData01.Image = My.Resources.Wave__Orange_
                         ButtonMetaData01.Enabled = False
-                        ToolTip1.SetToolTip((ButtonMetaData01), "Extended wave file information not available")
+                        ToolTip1.SetToolTip(ButtonMetaData01, "Extended wave file information not available")
                     End If
                 End If
                 ' The chunk reader is closed whether or not the analysis succeeded, so the file is
@@ -114,25 +114,25 @@ Partial Public Class MainForm
             ElseIf ret = "WMA" Then
                 ButtonMetaData01.Image = My.Resources.WMA_x16
                 ButtonMetaData01.Enabled = True
-                ToolTip1.SetToolTip((ButtonMetaData01), "Click to display extended WMA file information")
+                ToolTip1.SetToolTip(ButtonMetaData01, "Click to display extended WMA file information")
             ElseIf ret = "MP3" Then
                 ' ID3V2Exists takes no file name, so it answers for whatever file g_Genie last
                 ' examined, not necessarily filename.
                 If g_Genie.ID3V2Exists() Then
                     ButtonMetaData01.Image = My.Resources.ID3v2_16
                     ButtonMetaData01.Enabled = True
-                    ToolTip1.SetToolTip((ButtonMetaData01), "Click to display extended MP3 ID3v2 information")
+                    ToolTip1.SetToolTip(ButtonMetaData01, "Click to display extended MP3 ID3v2 information")
                 Else
                     ButtonMetaData01.Image = My.Resources.ID3v2_16
                     ButtonMetaData01.Enabled = False
-                    ToolTip1.SetToolTip((ButtonMetaData01), "Extended MP3 ID3v2 information not available")
+                    ToolTip1.SetToolTip(ButtonMetaData01, "Extended MP3 ID3v2 information not available")
                 End If
             Else
                 ' Any other format clears the icon and tooltip so nothing from the previous file
                 ' remains.
                 ButtonMetaData01.Image = Nothing
                 ButtonMetaData01.Enabled = False
-                ToolTip1.SetToolTip((ButtonMetaData01), "")
+                ToolTip1.SetToolTip(ButtonMetaData01, "")
             End If
 
             ' Each cart remembers the folder of its own file in its own slot.
@@ -363,32 +363,32 @@ Partial Public Class MainForm
                     If g_Chunk.BextExists = True Or g_Chunk.CartExists = True Or g_Chunk.ListExists = True Or g_Chunk.UmidExists = True Then
                         ButtonMetaData02.Image = My.Resources.Wave__Orange_
                         ButtonMetaData02.Enabled = True
-                        ToolTip1.SetToolTip((ButtonMetaData02), "Click to display extended wave file information")
+                        ToolTip1.SetToolTip(ButtonMetaData02, "Click to display extended wave file information")
                     Else
                         ButtonMetaData02.Image = My.Resources.Wave__Orange_
                         ButtonMetaData02.Enabled = False
-                        ToolTip1.SetToolTip((ButtonMetaData02), "Extended wave file information not available")
+                        ToolTip1.SetToolTip(ButtonMetaData02, "Extended wave file information not available")
                     End If
                 End If
                 g_Chunk.CloseFile()
             ElseIf ret = "WMA" Then
                 ButtonMetaData02.Image = My.Resources.WMA_x16
                 ButtonMetaData02.Enabled = True
-                ToolTip1.SetToolTip((ButtonMetaData02), "Click to display extended WMA file information")
+                ToolTip1.SetToolTip(ButtonMetaData02, "Click to display extended WMA file information")
             ElseIf ret = "MP3" Then
                 If g_Genie.ID3V2Exists() Then
                     ButtonMetaData02.Image = My.Resources.ID3v2_16
                     ButtonMetaData02.Enabled = True
-                    ToolTip1.SetToolTip((ButtonMetaData02), "Click to display extended MP3 ID3v2 information")
+                    ToolTip1.SetToolTip(ButtonMetaData02, "Click to display extended MP3 ID3v2 information")
                 Else
                     ButtonMetaData02.Image = My.Resources.ID3v2_16
                     ButtonMetaData02.Enabled = False
-                    ToolTip1.SetToolTip((ButtonMetaData02), "Extended MP3 ID3v2 information not available")
+                    ToolTip1.SetToolTip(ButtonMetaData02, "Extended MP3 ID3v2 information not available")
                 End If
             Else
                 ButtonMetaData02.Image = Nothing
                 ButtonMetaData02.Enabled = False
-                ToolTip1.SetToolTip((ButtonMetaData02), "")
+                ToolTip1.SetToolTip(ButtonMetaData02, "")
             End If
 
             g_LastFolder(2) = Path.GetDirectoryName(filename)
@@ -585,32 +585,32 @@ Partial Public Class MainForm
                     If g_Chunk.BextExists = True Or g_Chunk.CartExists = True Or g_Chunk.ListExists = True Or g_Chunk.UmidExists = True Then
                         ButtonMetaData03.Image = My.Resources.Wave__Orange_
                         ButtonMetaData03.Enabled = True
-                        ToolTip1.SetToolTip((ButtonMetaData03), "Click to display extended wave file information")
+                        ToolTip1.SetToolTip(ButtonMetaData03, "Click to display extended wave file information")
                     Else
                         ButtonMetaData03.Image = My.Resources.Wave__Orange_
                         ButtonMetaData03.Enabled = False
-                        ToolTip1.SetToolTip((ButtonMetaData03), "Extended wave file information not available")
+                        ToolTip1.SetToolTip(ButtonMetaData03, "Extended wave file information not available")
                     End If
                 End If
                 g_Chunk.CloseFile()
             ElseIf ret = "WMA" Then
                 ButtonMetaData03.Image = My.Resources.WMA_x16
                 ButtonMetaData03.Enabled = True
-                ToolTip1.SetToolTip((ButtonMetaData03), "Click to display extended WMA file information")
+                ToolTip1.SetToolTip(ButtonMetaData03, "Click to display extended WMA file information")
             ElseIf ret = "MP3" Then
                 If g_Genie.ID3V2Exists() Then
                     ButtonMetaData03.Image = My.Resources.ID3v2_16
                     ButtonMetaData03.Enabled = True
-                    ToolTip1.SetToolTip((ButtonMetaData03), "Click to display extended MP3 ID3v2 information")
+                    ToolTip1.SetToolTip(ButtonMetaData03, "Click to display extended MP3 ID3v2 information")
                 Else
                     ButtonMetaData03.Image = My.Resources.ID3v2_16
                     ButtonMetaData03.Enabled = False
-                    ToolTip1.SetToolTip((ButtonMetaData03), "Extended MP3 ID3v2 information not available")
+                    ToolTip1.SetToolTip(ButtonMetaData03, "Extended MP3 ID3v2 information not available")
                 End If
             Else
                 ButtonMetaData03.Image = Nothing
                 ButtonMetaData03.Enabled = False
-                ToolTip1.SetToolTip((ButtonMetaData03), "")
+                ToolTip1.SetToolTip(ButtonMetaData03, "")
             End If
 
             g_LastFolder(3) = Path.GetDirectoryName(filename)

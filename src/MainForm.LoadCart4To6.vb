@@ -78,7 +78,7 @@ Partial Public Class MainForm
                 Case "WAV"
                     ' CloseFile below runs whether or not AnalyzeFile succeeds, so the chunk
                     ' reader is closed before the next cart load reuses it.
-                    g_Chunk.OpenFile((g_SoundFile(4)), FileMode.Open, FileAccess.Read)
+                    g_Chunk.OpenFile(g_SoundFile(4), FileMode.Open, FileAccess.Read)
                     If g_Chunk.AnalyzeFile() Then
                         ' Any one of the four chunks is enough to enable the button. The icon is
                         ' the same either way; only the enabled state and tooltip change.
@@ -297,7 +297,7 @@ Partial Public Class MainForm
 
             Select Case CheckFile(filename)
                 Case "WAV"
-                    g_Chunk.OpenFile((g_SoundFile(5)), FileMode.Open, FileAccess.Read)
+                    g_Chunk.OpenFile(g_SoundFile(5), FileMode.Open, FileAccess.Read)
                     If g_Chunk.AnalyzeFile() Then
                         If g_Chunk.BextExists Or g_Chunk.CartExists Or g_Chunk.ListExists Or g_Chunk.UmidExists Then
                             ButtonMetaData05.Image = My.Resources.Wave__Orange_
@@ -504,7 +504,7 @@ Partial Public Class MainForm
 
             Select Case CheckFile(filename)
                 Case "WAV"
-                    g_Chunk.OpenFile((g_SoundFile(6)), FileMode.Open, FileAccess.Read)
+                    g_Chunk.OpenFile(g_SoundFile(6), FileMode.Open, FileAccess.Read)
                     If g_Chunk.AnalyzeFile() Then
                         If g_Chunk.BextExists Or g_Chunk.CartExists Or g_Chunk.ListExists Or g_Chunk.UmidExists Then
                             ButtonMetaData06.Image = My.Resources.Wave__Orange_

@@ -447,9 +447,9 @@ Partial Public Class MainForm
         Dim sFullPath As String = ""
 
         ' Hour is always 0 to 23, even when the 12-hour folder is chosen, and both parts are
-        ' padded with "0" (character 48) to two digits, so 14:07 gives "1407.wma" and 9:05 gives
+        ' padded with "0" to two digits, so 14:07 gives "1407.wma" and 9:05 gives
         ' "0905.wma".
-        sFilename = DateTime.Now.Hour.ToString.Trim.PadLeft(2, Convert.ToChar(48)) & DateTime.Now.Minute.ToString.Trim.PadLeft(2, Convert.ToChar(48)) & ".wma"
+        sFilename = DateTime.Now.Hour.ToString.PadLeft(2, "0"c) & DateTime.Now.Minute.ToString.PadLeft(2, "0"c) & ".wma"
         If g_Use24HourTime = True Then
             sFullPath = g_CommonAppDataFolder & "\Time24\" & sFilename
         Else

@@ -147,7 +147,7 @@ Module Startup
 
         For Each p In p_list  ' Loop thru processes 
             ' if our process then increment our counter variable 
-            If p.ProcessName.ToString.Equals(processName) Then
+            If p.ProcessName.Equals(processName) Then
                 InstanceNumber += 1
             End If
         Next p 'grab next process 

@@ -602,10 +602,6 @@ Module Support
     Public Function FormatSeconds(ByVal time As Double) As String
         'Objective:  Take seconds and convert to 99:59:59.9 (hours minutes seconds tenths of a second)
 
-        Dim strHours As String
-        Dim strMinutes As String
-        Dim strSeconds As String
-        Dim strTenths As String
         Dim intTime As Integer
         Dim intHours As Integer
         Dim intMins As Integer
@@ -616,9 +612,9 @@ Module Support
         time = Math.Round(time, 1)
         intTime = CInt(10 * time)
 
-        intHours = CInt((intTime \ 36000) Mod 100)
-        intMins = CInt((intTime \ 600) Mod 60)
-        intSecs = CInt((intTime \ 10) Mod 60)
+        intHours = (intTime \ 36000) Mod 100
+        intMins = (intTime \ 600) Mod 60
+        intSecs = (intTime \ 10) Mod 60
 
         intTenths = intTime Mod 10
 
@@ -634,10 +630,6 @@ Module Support
     Public Function FormatMilliSeconds(ByVal millisecs As Long) As String
         'Objective:  Take milliseconds and convert to 99:59:59.9 (hours minutes seconds tenths of a second)
 
-        Dim strHours As String
-        Dim strMinutes As String
-        Dim strSeconds As String
-        Dim strTenths As String
         Dim dblTime As Double
         Dim intTime As Integer
         Dim intHours As Integer
@@ -650,9 +642,9 @@ Module Support
         dblTime = Math.Round((millisecs / 1000), 1)
         intTime = CInt(10 * dblTime)
 
-        intHours = CInt((intTime \ 36000) Mod 100)
-        intMins = CInt((intTime \ 600) Mod 60)
-        intSecs = CInt((intTime \ 10) Mod 60)
+        intHours = (intTime \ 36000) Mod 100
+        intMins = (intTime \ 600) Mod 60
+        intSecs = (intTime \ 10) Mod 60
 
         intTenths = intTime Mod 10
 
