@@ -281,8 +281,7 @@ Public Class AudioGenie
             _Duration = g_Genie.AUDIOGetDuration()
             ' The duration is taken as seconds and multiplied by 1000 to give milliseconds for
             ' FormatTime. For example, 3.5 becomes 3500.
-            Dim x As Long = CLng(_Duration * 1000)
-            Return FormatTime(x, True)
+            Return FormatTime(CLng(_Duration * 1000), True)
         End Get
     End Property
 

@@ -2555,9 +2555,7 @@ Partial Public Class ChunkInfo
     ''' </summary>
     Public Sub UpdateEditorProgress(ByVal started As Boolean, ByVal completed As Boolean, ByVal progress As Integer)
 
-        Dim newEditorProgress As New EditorProgressEventArgs(started, completed, progress)
-
-        RaiseEvent EditorProgress(Me, newEditorProgress)
+        RaiseEvent EditorProgress(Me, New EditorProgressEventArgs(started, completed, progress))
 
     End Sub
 

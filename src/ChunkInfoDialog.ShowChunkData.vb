@@ -100,9 +100,6 @@ Partial Public Class ChunkInfoDialog
         ' Bext Coding History  
         TextBoxBextCodingHistory.Text = info.BextCodingHistory
 
-        ' Clears only the local variable; g_Chunk keeps its value.
-        info = Nothing
-
     End Sub
 
     ''' <summary>
@@ -186,8 +183,6 @@ Partial Public Class ChunkInfoDialog
         TextBoxCartTagText.Text = info.CartTagText
 
 
-        info = Nothing
-
     End Sub
 
     ''' <summary>
@@ -224,8 +219,6 @@ Partial Public Class ChunkInfoDialog
         ' Umid User Code  
         TextBoxUmidUserCode.Text = info.UmidUserCode
 
-
-        info = Nothing
 
     End Sub
 
@@ -296,8 +289,6 @@ Partial Public Class ChunkInfoDialog
 
         ' Riff Medium 
         TextBoxWaveOriginalMedium.Text = info.WaveMedium
-
-        info = Nothing
 
         ' Without a DISP chunk this box is not written here and keeps whatever text it already
         ' held.
@@ -405,8 +396,7 @@ Partial Public Class ChunkInfoDialog
             ' The remainder is below srate, so this product overflows only for rates above about
             ' 21.4 million.
             totalFrames = (totalFrames * 100) \ srate
-            Dim pad As String = "."
-            timeCode = hours.ToString("00") & ":" & minutes.ToString("00") & ":" & totalSeconds.ToString("00") & pad & totalFrames.ToString("00")
+            timeCode = hours.ToString("00") & ":" & minutes.ToString("00") & ":" & totalSeconds.ToString("00") & "." & totalFrames.ToString("00")
 
         Catch dbz As DivideByZeroException
             timeCode = ""
@@ -439,11 +429,10 @@ Partial Public Class ChunkInfoDialog
             ' The 100UL makes the product a ULong, so it cannot overflow for any UInteger
             ' remainder. The result is below 100 and fits back into UInteger.
             totalFrames = (totalFrames * 100UL) \ srate
-            Dim pad As String = "."
 
             timeCode = hours.ToString("00") & ":" & _
                 minutes.ToString("00") & ":" & _
-                totalSeconds.ToString("00") & pad & _
+                totalSeconds.ToString("00") & "." & _
                 totalFrames.ToString("00")
 
         Catch dbz As DivideByZeroException

@@ -56,8 +56,7 @@ Partial Public Class MainForm
 
 		If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-			Dim _FileName As String = OpenFileDialog.FileName
-			LoadCart03(_FileName)
+			LoadCart03(OpenFileDialog.FileName)
 
 		End If
 
@@ -295,8 +294,7 @@ Partial Public Class MainForm
 
 		If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-			Dim _FileName As String = OpenFileDialog.FileName
-			LoadCart04(_FileName)
+			LoadCart04(OpenFileDialog.FileName)
 
 		End If
 
@@ -512,8 +510,7 @@ Partial Public Class MainForm
 
 		If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-			Dim _FileName As String = OpenFileDialog.FileName
-			LoadCart05(_FileName)
+			LoadCart05(OpenFileDialog.FileName)
 
 		End If
 
@@ -729,8 +726,7 @@ Partial Public Class MainForm
 
 		If OpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-			Dim _FileName As String = OpenFileDialog.FileName
-			LoadCart06(_FileName)
+			LoadCart06(OpenFileDialog.FileName)
 
 		End If
 

@@ -134,7 +134,6 @@ Partial Public Class MainForm
 
     Private Sub ButtonLoad07_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLoad07.Click
 
-        Dim FileName As String
         g_Blink(7) = False
         ButtonEject07.BackColor = g_NormalButtonColor
         LabelDeck07.BackColor = Color.Transparent
@@ -180,8 +179,7 @@ Partial Public Class MainForm
         OpenFileDialog.Title = "Load Audio File for Cart 7"
 
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            FileName = OpenFileDialog.FileName
-            LoadCart07(FileName)
+            LoadCart07(OpenFileDialog.FileName)
         End If
 
     End Sub
@@ -354,7 +352,6 @@ Partial Public Class MainForm
 
     Private Sub ButtonLoad08_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLoad08.Click
 
-        Dim FileName As String
         g_Blink(8) = False
         ButtonEject08.BackColor = g_NormalButtonColor
         LabelDeck08.BackColor = Color.Transparent
@@ -391,8 +388,7 @@ Partial Public Class MainForm
         OpenFileDialog.Title = "Load Audio File for Deck 8"
 
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            FileName = OpenFileDialog.FileName
-            LoadCart08(FileName)
+            LoadCart08(OpenFileDialog.FileName)
         End If
 
     End Sub
@@ -552,7 +548,6 @@ Partial Public Class MainForm
 
     Private Sub ButtonLoad09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLoad09.Click
 
-        Dim FileName As String
         g_Blink(9) = False
         ButtonEject09.BackColor = g_NormalButtonColor
         LabelDeck09.BackColor = Color.Transparent
@@ -589,8 +584,7 @@ Partial Public Class MainForm
         OpenFileDialog.Title = "Load Audio File for Deck 9"
 
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            FileName = OpenFileDialog.FileName
-            LoadCart09(FileName)
+            LoadCart09(OpenFileDialog.FileName)
         End If
 
     End Sub

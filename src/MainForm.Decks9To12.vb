@@ -202,10 +202,8 @@ Partial Public Class MainForm
         'Show the dialog.
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            'Get the path and filename of the file to load.
-            Dim SoundPath As String = OpenFileDialog.FileName
             'Load the audio file into the media player.
-            LoadCart10(SoundPath)
+            LoadCart10(OpenFileDialog.FileName)
 
         End If
 
@@ -534,10 +532,8 @@ Partial Public Class MainForm
         'Show the dialog.
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            'Get the path and filename of the file to load.
-            Dim SoundPath As String = OpenFileDialog.FileName
             'Load the audio file into the media player.
-            LoadCart11(SoundPath)
+            LoadCart11(OpenFileDialog.FileName)
 
         End If
 
@@ -861,10 +857,8 @@ Partial Public Class MainForm
         'Show the dialog.
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            'Get the path and filename of the file to load.
-            Dim SoundPath As String = OpenFileDialog.FileName
             'Load the audio file into the media player.
-            LoadCart12(SoundPath)
+            LoadCart12(OpenFileDialog.FileName)
 
         End If
 

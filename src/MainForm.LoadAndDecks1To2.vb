@@ -210,9 +210,7 @@ Partial Public Class MainForm
         OpenFileDialog.CheckFileExists = True
         OpenFileDialog.Title = "Load Audio File for Deck 1"
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim sFileName As String
-            sFileName = OpenFileDialog.FileName
-            LoadCart01(sFileName)
+            LoadCart01(OpenFileDialog.FileName)
         End If
 
     End Sub
@@ -439,9 +437,7 @@ Partial Public Class MainForm
         OpenFileDialog.CheckFileExists = True
         OpenFileDialog.Title = "Load Audio File for Deck 2"
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim sFileName As String
-            sFileName = OpenFileDialog.FileName
-            LoadCart02(sFileName)
+            LoadCart02(OpenFileDialog.FileName)
         End If
 
     End Sub

@@ -710,12 +710,8 @@ Module Support
             'Check to see if our log size is greater than the maximum
             If File.Exists(g_LogFile) Then
                 Dim intLogSize As Long
-                Dim intMaximumLogSize As Long
 
                 My.Settings.Reload()
-
-                'Get the maximum size of the log
-                intMaximumLogSize = g_MaximumLogSize
 
                 'Determine the actual size of the log
                 Dim fiFile As FileInfo = New FileInfo(g_LogFile)
@@ -723,7 +719,7 @@ Module Support
 
                 ' Only one backup generation is kept. With g_MaximumLogSize at 0, any non-empty
                 ' log is rotated on every open.
-                If intLogSize > intMaximumLogSize Then
+                If intLogSize > g_MaximumLogSize Then
                     ' File.Move throws when the destination exists, so the previous backup has to
                     ' be deleted first.
                     If File.Exists(g_LogFile & ".bak") Then
