@@ -400,11 +400,7 @@ Imports System.Runtime.InteropServices
     ''' </summary>
     Public KSDATAFORMAT_SUBTYPE_PCM As New Guid(CInt(WAVE_FORMAT_PCM), &H0, &H10, &H80, &H0, &H0, &HAA, &H0, &H38, &H9B, &H71)
     Public KSDATAFORMAT_SUBTYPE_IEEE_FLOAT As New Guid(CInt(WAVE_FORMAT_IEEE_FLOAT), &H0, &H10, &H80, &H0, &H0, &HAA, &H0, &H38, &H9B, &H71)
-    ''' <summary>
-    ''' Uses the literal 9 instead of WAVE_FORMAT_DRM, which is also 9. The two must be kept equal
-    ''' by hand.
-    ''' </summary>
-    Public KSDATAFORMAT_SUBTYPE_DRM As New Guid(9, 0, &H10, &H80, &H0, &H0, &HAA, &H0, &H38, &H9B, &H71)
+    Public KSDATAFORMAT_SUBTYPE_DRM As New Guid(CInt(WAVE_FORMAT_DRM), &H0, &H10, &H80, &H0, &H0, &HAA, &H0, &H38, &H9B, &H71)
     Public KSDATAFORMAT_SUBTYPE_ALAW As New Guid(CInt(WAVE_FORMAT_ALAW), &H0, &H10, &H80, &H0, &H0, &HAA, &H0, &H38, &H9B, &H71)
     Public KSDATAFORMAT_SUBTYPE_MULAW As New Guid(CInt(WAVE_FORMAT_MULAW), &H0, &H10, &H80, &H0, &H0, &HAA, &H0, &H38, &H9B, &H71)
     Public KSDATAFORMAT_SUBTYPE_ADPCM As New Guid(CInt(WAVE_FORMAT_ADPCM), &H0, &H10, &H80, &H0, &H0, &HAA, &H0, &H38, &H9B, &H71)

@@ -291,11 +291,11 @@ Partial Public Class ChunkInfo
     Public ReadOnly Property Mpeg1Layer() As String
         Get
             Select Case _Riff.mpeg1.fwHeadLayer
-                Case 1
+                Case ACM_MPEG_LAYER1
                     Return "Layer1"
-                Case 2
+                Case ACM_MPEG_LAYER2
                     Return "Layer 2 "
-                Case 4
+                Case ACM_MPEG_LAYER3
                     Return "Layer 3"
                 Case Else
                     Return ""
@@ -316,13 +316,13 @@ Partial Public Class ChunkInfo
     Public ReadOnly Property Mpeg1Mode() As String
         Get
             Select Case _Riff.mpeg1.fwHeadMode
-                Case 1
+                Case ACM_MPEG_STEREO
                     Return "Stereo"
-                Case 2
+                Case ACM_MPEG_JOINTSTEREO
                     Return "Joint stereo"
-                Case 4
+                Case ACM_MPEG_DUALCHANNEL
                     Return "Dual channel"
-                Case 8
+                Case ACM_MPEG_SINGLECHANNEL
                     Return "Single channel"
                 Case Else
                     Return ""
@@ -343,13 +343,13 @@ Partial Public Class ChunkInfo
     Public ReadOnly Property Mpeg1Emphasis() As String
         Get
             Select Case _Riff.mpeg1.wHeadEmphasis
-                Case &H1
+                Case ACM_MPEG_NOEMPHASIS
                     Return "None"
-                Case &H2
+                Case ACM_MPEG_5015EMPHASIS
                     Return "50/15 ms emphasis"
-                Case &H3
+                Case ACM_MPEG_RESERVEDEMPHASIS
                     Return "Reserved"
-                Case &H4
+                Case ACM_MPEG_CCITJ17EMPHASIS
                     Return "CCITT J.17"
                 Case Else
                     Return ""
@@ -362,15 +362,15 @@ Partial Public Class ChunkInfo
             Select Case _Riff.mpeg1.fwHeadFlags
                 Case 0
                     Return "None"
-                Case 1
+                Case ACM_MPEG_PRIVATEBIT
                     Return "Private bit."
-                Case 2
+                Case ACM_MPEG_COPYRIGHT
                     Return "Copyright bit."
-                Case 4
+                Case ACM_MPEG_ORIGINALHOME
                     Return "Original/home bit."
-                Case 8
+                Case ACM_MPEG_PROTECTIONBIT
                     Return "Protection bit, insert a 16-bit error protection code into each frame."
-                Case 16
+                Case ACM_MPEG_ID_MPEG1
                     Return "ID bit defines stream as an MPEG-1 audio stream."
                 Case Else
                     Return ("More than one bit set. Value is " & _Riff.mpeg1.fwHeadFlags.ToString & ".")
@@ -398,11 +398,11 @@ Partial Public Class ChunkInfo
     Public ReadOnly Property Mpeg3Id() As String
         Get
             Select Case _Riff.mpeg3.wID
-                Case 0
+                Case MPEGLAYER3_ID_UNKNOWN
                     Return "Unknown"
-                Case 1
+                Case MPEGLAYER3_ID_MPEG
                     Return "MPEG"
-                Case 2
+                Case MPEGLAYER3_ID_CONSTANTFRAMESIZE
                     Return "Constant Frame Size"
                 Case 3
                     Return "MPEG Constant Frame Size"
@@ -418,9 +418,9 @@ Partial Public Class ChunkInfo
     Public ReadOnly Property Mpeg3Flags() As String
         Get
             Select Case _Riff.mpeg3.fdwFlags
-                Case &H0 : Return "Padding ISO"
-                Case &H1 : Return "Padding On"
-                Case &H2 : Return "Padding Off"
+                Case MPEGLAYER3_FLAG_PADDING_ISO : Return "Padding ISO"
+                Case MPEGLAYER3_FLAG_PADDING_ON : Return "Padding On"
+                Case MPEGLAYER3_FLAG_PADDING_OFF : Return "Padding Off"
                 Case Else
                     Return ""
             End Select
@@ -766,10 +766,9 @@ Partial Public Class ChunkInfo
             Return _BextUmidCountryCode
         End Get
         Set(ByVal Value As String)
-            ' The limit of 4 equals UMID_COUNTRY_SIZE.
-            If Value.Length <= 4 Then
+            If Value.Length <= UMID_COUNTRY_SIZE Then
                 _BextUmidCountryCode = Value
-                _Riff.umid.CountryCode = Value.PadRight(4, Chr(0)).ToCharArray
+                _Riff.umid.CountryCode = Value.PadRight(UMID_COUNTRY_SIZE, Chr(0)).ToCharArray
             Else
                 Throw New System.ArgumentException("BextUmidCountryCode", Value)
             End If
@@ -2975,7 +2974,7 @@ Partial Public Class ChunkInfo
                         _Riff.mpeg1.dwPTSHigh = _Reader.ReadUInt32
                     End If
                 Case WAVE_FORMAT_MPEGLAYER3
-                    If _Riff.waveEx.cbSize >= 12 Then
+                    If _Riff.waveEx.cbSize >= MPEGLAYER3_WFX_EXTRA_BYTES Then
                         _Riff.mpeg3.wID = _Reader.ReadUInt16
                         _Riff.mpeg3.fdwFlags = _Reader.ReadUInt32
                         _Riff.mpeg3.nBlockSize = _Reader.ReadUInt16
@@ -3042,7 +3041,7 @@ Partial Public Class ChunkInfo
             _Riff.mext.SoundInformation = _Reader.ReadUInt16
             _Riff.mext.FrameSize = _Reader.ReadUInt16
             _Riff.mext.AncillaryDataLength = _Reader.ReadUInt16
-            _Riff.mext.Reserved = _Reader.ReadBytes(4)
+            _Riff.mext.Reserved = _Reader.ReadBytes(MEXT_RESERVED_SIZE)
 
             Return True
 

@@ -49,7 +49,7 @@ Partial Public Class MainForm
 			OpenFileDialog.InitialDirectory = g_LastFolder(3)
 		End If
 		OpenFileDialog.FileName = ""
-		OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+		OpenFileDialog.Filter = g_AudioFiles
 		' With CheckFileExists set, an OK result always names an existing file.
 		OpenFileDialog.CheckFileExists = True
 		OpenFileDialog.Title = "Load Audio File for Deck 3"
@@ -288,7 +288,7 @@ Partial Public Class MainForm
 			OpenFileDialog.InitialDirectory = g_LastFolder(4)
 		End If
 		OpenFileDialog.FileName = ""
-		OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+		OpenFileDialog.Filter = g_AudioFiles
 		OpenFileDialog.CheckFileExists = True
 		OpenFileDialog.Title = "Load Audio File for Deck 4"
 
@@ -504,7 +504,7 @@ Partial Public Class MainForm
 			OpenFileDialog.InitialDirectory = g_LastFolder(5)
 		End If
 		OpenFileDialog.FileName = ""
-		OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+		OpenFileDialog.Filter = g_AudioFiles
 		OpenFileDialog.CheckFileExists = True
 		OpenFileDialog.Title = "Load Audio File for Deck 5"
 
@@ -720,7 +720,7 @@ Partial Public Class MainForm
 			OpenFileDialog.InitialDirectory = g_LastFolder(6)
 		End If
 		OpenFileDialog.FileName = ""
-		OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+		OpenFileDialog.Filter = g_AudioFiles
 		OpenFileDialog.CheckFileExists = True
 		OpenFileDialog.Title = "Load Audio File for Deck 6"
 

@@ -172,7 +172,7 @@ Partial Public Class MainForm
         ' again on each load. Clearing FileName keeps the previous deck's choice from being
         ' offered.
         OpenFileDialog.FileName = ""
-        OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+        OpenFileDialog.Filter = g_AudioFiles
         ' With CheckFileExists set, the dialog returns OK only for an existing file, so this
         ' path never hands LoadCart07 a missing file.
         OpenFileDialog.CheckFileExists = True
@@ -383,7 +383,7 @@ Partial Public Class MainForm
 
         ' The shared dialog is reconfigured because another deck may have changed it.
         OpenFileDialog.FileName = ""
-        OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+        OpenFileDialog.Filter = g_AudioFiles
         OpenFileDialog.CheckFileExists = True
         OpenFileDialog.Title = "Load Audio File for Deck 8"
 
@@ -579,7 +579,7 @@ Partial Public Class MainForm
 
         ' The shared dialog is reconfigured because another deck may have changed it.
         OpenFileDialog.FileName = ""
-        OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+        OpenFileDialog.Filter = g_AudioFiles
         OpenFileDialog.CheckFileExists = True
         OpenFileDialog.Title = "Load Audio File for Deck 9"
 

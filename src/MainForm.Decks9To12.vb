@@ -193,7 +193,7 @@ Partial Public Class MainForm
         'Pass the starting filename to the dialog.
         OpenFileDialog.FileName = ""
         'Set the file filter for the dialog.
-        OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+        OpenFileDialog.Filter = g_AudioFiles
         'Require that the file exist before the dialog will close.
         OpenFileDialog.CheckFileExists = True
         'Set the title of the dialog.
@@ -523,7 +523,7 @@ Partial Public Class MainForm
         'Pass the starting filename to the dialog.
         OpenFileDialog.FileName = ""
         'Set the file filter for the dialog.
-        OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+        OpenFileDialog.Filter = g_AudioFiles
         'Require that the file exist before the dialog will close.
         OpenFileDialog.CheckFileExists = True
         'Set the title of the dialog.
@@ -848,7 +848,7 @@ Partial Public Class MainForm
         'Pass the starting filename to the dialog.
         OpenFileDialog.FileName = ""
         'Set the file filter for the dialog.
-        OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+        OpenFileDialog.Filter = g_AudioFiles
         'Require that the file exist before the dialog will close.
         OpenFileDialog.CheckFileExists = True
         'Set the title of the dialog.

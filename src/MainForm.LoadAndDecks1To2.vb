@@ -206,7 +206,7 @@ Partial Public Class MainForm
         End If
 
         OpenFileDialog.FileName = ""
-        OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+        OpenFileDialog.Filter = g_AudioFiles
         OpenFileDialog.CheckFileExists = True
         OpenFileDialog.Title = "Load Audio File for Deck 1"
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -433,7 +433,7 @@ Partial Public Class MainForm
         End If
 
         OpenFileDialog.FileName = ""
-        OpenFileDialog.Filter = "Audio files (*.wav, *.mp3, *.wma)|*.wav;*.mp3;*.wma"
+        OpenFileDialog.Filter = g_AudioFiles
         OpenFileDialog.CheckFileExists = True
         OpenFileDialog.Title = "Load Audio File for Deck 2"
         If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then

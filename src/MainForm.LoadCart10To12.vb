@@ -222,8 +222,8 @@ Partial Public Class MainForm
 
                 ' The track bar is set first and its value copied to the player, so the slider and
                 ' the output level start equal at full scale for every new load.
-                Me.TrackBarVolumeLeft10.Value = 1000 ' 100% value should be one thousand
-                Me.TrackBarVolumeRight10.Value = 1000 ' 100% value should be one thousand
+                Me.TrackBarVolumeLeft10.Value = g_MaxVolume ' 100% value should be one thousand
+                Me.TrackBarVolumeRight10.Value = g_MaxVolume ' 100% value should be one thousand
                 g_MediaPlayer(10).VolumeLeft = TrackBarVolumeLeft10.Value
                 g_MediaPlayer(10).VolumeRight = TrackBarVolumeRight10.Value
 
@@ -444,8 +444,8 @@ Partial Public Class MainForm
                 Me.LabelTimeRemaining11.ForeColor = Color.LimeGreen
 
                 ' The player volume is copied from the bar, so both start at full scale.
-                Me.TrackBarVolumeLeft11.Value = 1000 ' 100% value should be one thousand
-                Me.TrackBarVolumeRight11.Value = 1000 ' 100% value should be one thousand
+                Me.TrackBarVolumeLeft11.Value = g_MaxVolume ' 100% value should be one thousand
+                Me.TrackBarVolumeRight11.Value = g_MaxVolume ' 100% value should be one thousand
                 g_MediaPlayer(11).VolumeLeft = TrackBarVolumeLeft11.Value
                 g_MediaPlayer(11).VolumeRight = TrackBarVolumeRight11.Value
 
@@ -662,8 +662,8 @@ Partial Public Class MainForm
                 Me.LabelTimeRemaining12.ForeColor = Color.LimeGreen
 
                 ' The bar and the player volume both start at full scale for each new load.
-                Me.TrackBarVolumeLeft12.Value = 1000 ' 100% value should be one thousand
-                Me.TrackBarVolumeRight12.Value = 1000 ' 100% value should be one thousand
+                Me.TrackBarVolumeLeft12.Value = g_MaxVolume ' 100% value should be one thousand
+                Me.TrackBarVolumeRight12.Value = g_MaxVolume ' 100% value should be one thousand
                 g_MediaPlayer(12).VolumeLeft = TrackBarVolumeLeft12.Value
                 g_MediaPlayer(12).VolumeRight = TrackBarVolumeRight12.Value
 

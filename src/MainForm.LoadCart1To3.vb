@@ -235,11 +235,11 @@ Partial Public Class MainForm
                 LabelTimeTotal01.ForeColor = Color.LimeGreen
 
                 'reset the volume
-                TrackBarVolumeLeft01.Value = 1000
+                TrackBarVolumeLeft01.Value = g_MaxVolume
                 ' 1000 must lie within both track bars' Minimum and Maximum, or setting Value
                 ' throws. The player volume is then read back from the bars so the two always
                 ' start equal.
-                TrackBarVolumeRight01.Value = 1000
+                TrackBarVolumeRight01.Value = g_MaxVolume
                 g_MediaPlayer(1).VolumeLeft = TrackBarVolumeLeft01.Value
                 g_MediaPlayer(1).VolumeRight = TrackBarVolumeRight01.Value
 
@@ -468,8 +468,8 @@ Partial Public Class MainForm
                 LabelTimeTotal02.ForeColor = Color.LimeGreen
 
                 'reset the volume
-                TrackBarVolumeLeft02.Value = 1000
-                TrackBarVolumeRight02.Value = 1000
+                TrackBarVolumeLeft02.Value = g_MaxVolume
+                TrackBarVolumeRight02.Value = g_MaxVolume
                 g_MediaPlayer(2).VolumeLeft = TrackBarVolumeLeft02.Value
                 g_MediaPlayer(2).VolumeRight = TrackBarVolumeRight02.Value
 
@@ -690,8 +690,8 @@ Partial Public Class MainForm
                 LabelTimeRemaining03.ForeColor = Color.LimeGreen
 
                 'reset the volume
-                TrackBarVolumeLeft03.Value = 1000
-                TrackBarVolumeRight03.Value = 1000
+                TrackBarVolumeLeft03.Value = g_MaxVolume
+                TrackBarVolumeRight03.Value = g_MaxVolume
                 g_MediaPlayer(3).VolumeLeft = TrackBarVolumeLeft03.Value
                 g_MediaPlayer(3).VolumeRight = TrackBarVolumeRight03.Value
 

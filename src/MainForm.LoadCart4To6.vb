@@ -200,8 +200,8 @@ Partial Public Class MainForm
                 ' Setting a TrackBar to the value it already holds raises no ValueChanged. The
                 ' player volume is therefore assigned directly from the bars so the two always
                 ' agree.
-                TrackBarVolumeLeft04.Value = 1000
-                TrackBarVolumeRight04.Value = 1000
+                TrackBarVolumeLeft04.Value = g_MaxVolume
+                TrackBarVolumeRight04.Value = g_MaxVolume
                 g_MediaPlayer(4).VolumeLeft = TrackBarVolumeLeft04.Value
                 g_MediaPlayer(4).VolumeRight = TrackBarVolumeRight04.Value
                 ' The indicator is hidden first so the previous file's art indicator does not
@@ -411,8 +411,8 @@ Partial Public Class MainForm
                 LabelTimeRemaining05.ForeColor = Color.LimeGreen
                 ' The player volume is assigned explicitly because an unchanged TrackBar value
                 ' raises no event.
-                TrackBarVolumeLeft05.Value = 1000
-                TrackBarVolumeRight05.Value = 1000
+                TrackBarVolumeLeft05.Value = g_MaxVolume
+                TrackBarVolumeRight05.Value = g_MaxVolume
                 g_MediaPlayer(5).VolumeLeft = TrackBarVolumeLeft05.Value
                 g_MediaPlayer(5).VolumeRight = TrackBarVolumeRight05.Value
                 PictureBoxAlbumArtIndicator05.Visible = False
@@ -617,8 +617,8 @@ Partial Public Class MainForm
                 LabelTimeRemaining06.ForeColor = Color.LimeGreen
                 ' The player volume is assigned explicitly because an unchanged TrackBar value
                 ' raises no event.
-                TrackBarVolumeLeft06.Value = 1000
-                TrackBarVolumeRight06.Value = 1000
+                TrackBarVolumeLeft06.Value = g_MaxVolume
+                TrackBarVolumeRight06.Value = g_MaxVolume
                 g_MediaPlayer(6).VolumeLeft = TrackBarVolumeLeft06.Value
                 g_MediaPlayer(6).VolumeRight = TrackBarVolumeRight06.Value
                 PictureBoxAlbumArtIndicator06.Visible = False

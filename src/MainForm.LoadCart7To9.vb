@@ -204,8 +204,8 @@ Partial Public Class MainForm
                 ' TrackBar.Value throws when set outside the bar's Minimum to Maximum range, so
                 ' both volume bars must allow 1000. The player volumes are copied from the bars so
                 ' the controls and the playback match.
-                TrackBarVolumeLeft07.Value = 1000
-                TrackBarVolumeRight07.Value = 1000
+                TrackBarVolumeLeft07.Value = g_MaxVolume
+                TrackBarVolumeRight07.Value = g_MaxVolume
                 g_MediaPlayer(7).VolumeLeft = TrackBarVolumeLeft07.Value
                 g_MediaPlayer(7).VolumeRight = TrackBarVolumeRight07.Value
                 ' The art indicator is hidden first and shown again only when an image is actually
@@ -425,8 +425,8 @@ Partial Public Class MainForm
                 LabelTimeElapsed08.ForeColor = Color.LimeGreen
                 LabelTimeRemaining08.ForeColor = Color.LimeGreen
                 ' Both volume bars must allow 1000, or setting Value throws.
-                TrackBarVolumeLeft08.Value = 1000
-                TrackBarVolumeRight08.Value = 1000
+                TrackBarVolumeLeft08.Value = g_MaxVolume
+                TrackBarVolumeRight08.Value = g_MaxVolume
                 g_MediaPlayer(8).VolumeLeft = TrackBarVolumeLeft08.Value
                 g_MediaPlayer(8).VolumeRight = TrackBarVolumeRight08.Value
                 PictureBoxAlbumArtIndicator08.Visible = False
@@ -635,8 +635,8 @@ Partial Public Class MainForm
                 LabelTimeElapsed09.ForeColor = Color.LimeGreen
                 LabelTimeRemaining09.ForeColor = Color.LimeGreen
                 ' Both volume bars must allow 1000, or setting Value throws.
-                TrackBarVolumeLeft09.Value = 1000
-                TrackBarVolumeRight09.Value = 1000
+                TrackBarVolumeLeft09.Value = g_MaxVolume
+                TrackBarVolumeRight09.Value = g_MaxVolume
                 g_MediaPlayer(9).VolumeLeft = TrackBarVolumeLeft09.Value
                 g_MediaPlayer(9).VolumeRight = TrackBarVolumeRight09.Value
                 PictureBoxAlbumArtIndicator09.Visible = False

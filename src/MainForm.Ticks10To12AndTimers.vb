@@ -9,11 +9,11 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub TimerUpdate10_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerUpdate10.Tick
         Try
-            Dim TimeTotal As Long = g_MediaPlayer(10).Duration
-            Dim TimeElapsed As Long = g_MediaPlayer(10).CurrentPosition
+            Dim TimeTotal As Long = g_MediaPlayer(CartTen).Duration
+            Dim TimeElapsed As Long = g_MediaPlayer(CartTen).CurrentPosition
             ' Remaining is Duration minus position. For example, 180000 minus 175000 gives 5000.
-            Dim TimeRemaining As Long = g_MediaPlayer(10).Duration - _
-                                        g_MediaPlayer(10).CurrentPosition
+            Dim TimeRemaining As Long = g_MediaPlayer(CartTen).Duration - _
+                                        g_MediaPlayer(CartTen).CurrentPosition
             LabelTimeTotal10.Text = FormatTime(TimeTotal, g_ShowTenths)
             LabelTimeElapsed10.Text = FormatTime(TimeElapsed, g_ShowTenths)
             LabelTimeRemaining10.Text = FormatTime(TimeRemaining, g_ShowTenths)

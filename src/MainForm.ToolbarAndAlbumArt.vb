@@ -133,7 +133,7 @@ Partial Public Class MainForm
         ' Configures the open file dialog.
         OpenFileDialog.FileName = ""
         OpenFileDialog.InitialDirectory = g_UsersAppDataFolder & "\" & "Save Sets"
-        OpenFileDialog.Filter = "Save sets (*.vcm)|*.vcm"
+        OpenFileDialog.Filter = g_SaveSets
         ' CheckFileExists makes the dialog refuse a name that is not an existing file.
         OpenFileDialog.CheckFileExists = True
         OpenFileDialog.Multiselect = False
@@ -292,7 +292,7 @@ Partial Public Class MainForm
         ' Saving uses the same folder and extension as loading, so saved sets show up in the load
         ' dialog.
         SaveFileDialog.InitialDirectory = g_UsersAppDataFolder & "\" & "Save Sets"
-        SaveFileDialog.Filter = "Save sets (*.vcm)|*.vcm"
+        SaveFileDialog.Filter = g_SaveSets
         SaveFileDialog.Title = "Save Current Set of Carts"
 
         ' Saves the set of carts if the dialog is completed succesfully.
