@@ -35,9 +35,9 @@ Partial Public Class MainForm
         LabelTimeRemaining06.Text = "" ' clear time remaining value
         LabelTimeTotal06.Text = "" ' clear total length value
         LabelTimeTotal06.Image = Nothing ' clear negative image
-        LabelTimeElapsed06.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue, fixes song name showing up in time elapsed
-        LabelTimeRemaining06.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
-        LabelTimeTotal06.ForeColor = Color.LimeGreen ' reset total length color, fixes still red issue
+        LabelTimeElapsed06.ForeColor = Color.LimeGreen ' reset time elapsed color
+        LabelTimeRemaining06.ForeColor = Color.LimeGreen ' reset time remaining color
+        LabelTimeTotal06.ForeColor = Color.LimeGreen ' reset total length color
         PanelCartLoaded06.Visible = False ' reset Song Title textbox
         PictureBoxAlbumArtIndicator06.Visible = False ' hide the album art indicator button
 
@@ -64,9 +64,9 @@ Partial Public Class MainForm
 
         LabelTimeElapsed06.Text = "" ' clear time elapsed value
         LabelTimeRemaining06.Text = "" ' clear time remaining value
-        LabelTimeElapsed06.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue, fixes song name showing up in time elapsed
-        LabelTimeTotal06.ForeColor = Color.LimeGreen ' reset total length color, fixes still red issue
-        LabelTimeRemaining06.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
+        LabelTimeElapsed06.ForeColor = Color.LimeGreen ' reset time elapsed color
+        LabelTimeTotal06.ForeColor = Color.LimeGreen ' reset total length color
+        LabelTimeRemaining06.ForeColor = Color.LimeGreen ' reset time remaining color
 
         ' Flags are only ever set here, never cleared, so a flag set by the favourites loader
         ' still counts when this test finds no match.
@@ -124,8 +124,8 @@ Partial Public Class MainForm
         LabelTimeElapsed06.Text = "" 'clear time elapsed value
         LabelTimeRemaining06.Text = "" ' clear time remaining value
         LabelTimeTotal06.ForeColor = Color.LimeGreen
-        LabelTimeElapsed06.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue
-        LabelTimeRemaining06.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
+        LabelTimeElapsed06.ForeColor = Color.LimeGreen ' reset time elapsed color
+        LabelTimeRemaining06.ForeColor = Color.LimeGreen ' reset time remaining color
         ' Seek(0) after Stop puts the next Play at the start of the clip. Pause, by contrast,
         ' leaves the position and the labels untouched.
         g_MediaPlayer(6).Stop()
@@ -258,11 +258,11 @@ Partial Public Class MainForm
         LabelTimeRemaining07.Text = "" ' clear time remaining value
         LabelTimeTotal07.Text = "" ' clear total length value
         LabelTimeTotal07.Image = Nothing ' clear negative image
-        LabelTimeElapsed07.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue, fixes song name showing up in time elapsed
-        LabelTimeRemaining07.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
+        LabelTimeElapsed07.ForeColor = Color.LimeGreen ' reset time elapsed color
+        LabelTimeRemaining07.ForeColor = Color.LimeGreen ' reset time remaining color
         ' g_MetadataFileName below is shared by all decks, so this eject clears it for every
         ' deck.
-        LabelTimeTotal07.ForeColor = Color.LimeGreen ' reset total length color, fixes still red issue
+        LabelTimeTotal07.ForeColor = Color.LimeGreen ' reset total length color
         PanelCartLoaded07.Visible = False ' reset Song Title textbox
         PictureBoxAlbumArtIndicator07.Visible = False ' hide the album art indicator button
 
@@ -283,9 +283,9 @@ Partial Public Class MainForm
         ButtonEject07.BackColor = g_NormalButtonColor
         LabelTimeElapsed07.Text = "" ' clear time elapsed value
         LabelTimeRemaining07.Text = "" ' clear time remaining value
-        LabelTimeElapsed07.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue, fixes song name showing up in time elapsed
-        LabelTimeTotal07.ForeColor = Color.LimeGreen ' reset total length color, fixes still red issue
-        LabelTimeRemaining07.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
+        LabelTimeElapsed07.ForeColor = Color.LimeGreen ' reset time elapsed color
+        LabelTimeTotal07.ForeColor = Color.LimeGreen ' reset total length color
+        LabelTimeRemaining07.ForeColor = Color.LimeGreen ' reset time remaining color
 
         If File.Exists(g_SoundFile(7)) Then ' test if audio file exist
 
@@ -343,8 +343,8 @@ Partial Public Class MainForm
         LabelTimeElapsed07.Text = "" 'clear time elapsed value
         LabelTimeRemaining07.Text = "" ' clear time remaining value
         LabelTimeTotal07.ForeColor = Color.LimeGreen
-        LabelTimeElapsed07.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue
-        LabelTimeRemaining07.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
+        LabelTimeElapsed07.ForeColor = Color.LimeGreen ' reset time elapsed color
+        LabelTimeRemaining07.ForeColor = Color.LimeGreen ' reset time remaining color
         ' Rewinding after Stop makes the next Play start from the beginning.
         g_MediaPlayer(7).Stop()
         g_MediaPlayer(7).Seek(0)
@@ -464,9 +464,9 @@ Partial Public Class MainForm
         LabelTimeRemaining08.Text = "" ' clear time remaining value
         LabelTimeTotal08.Text = "" ' clear total length value
         LabelTimeTotal08.Image = Nothing ' clear negative image
-        LabelTimeElapsed08.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue, fixes song name showing up in time elapsed
-        LabelTimeRemaining08.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
-        LabelTimeTotal08.ForeColor = Color.LimeGreen ' reset total length color, fixes still red issue
+        LabelTimeElapsed08.ForeColor = Color.LimeGreen ' reset time elapsed color
+        LabelTimeRemaining08.ForeColor = Color.LimeGreen ' reset time remaining color
+        LabelTimeTotal08.ForeColor = Color.LimeGreen ' reset total length color
         PanelCartLoaded08.Visible = False ' reset Song Title textbox
         PictureBoxAlbumArtIndicator08.Visible = False ' hide the album art indicator button
 
@@ -489,9 +489,9 @@ Partial Public Class MainForm
         ButtonEject08.BackColor = g_NormalButtonColor
         LabelTimeElapsed08.Text = "" ' clear time elapsed value
         LabelTimeRemaining08.Text = "" ' clear time remaining value
-        LabelTimeElapsed08.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue, fixes song name showing up in time elapsed
-        LabelTimeTotal08.ForeColor = Color.LimeGreen ' reset total length color, fixes still red issue
-        LabelTimeRemaining08.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
+        LabelTimeElapsed08.ForeColor = Color.LimeGreen ' reset time elapsed color
+        LabelTimeTotal08.ForeColor = Color.LimeGreen ' reset total length color
+        LabelTimeRemaining08.ForeColor = Color.LimeGreen ' reset time remaining color
 
         If File.Exists(g_SoundFile(8)) Then ' test if audio file exist
 
@@ -539,8 +539,8 @@ Partial Public Class MainForm
         LabelTimeElapsed08.Text = "" 'clear time elapsed value
         LabelTimeRemaining08.Text = "" ' clear time remaining value
         LabelTimeTotal08.ForeColor = Color.LimeGreen
-        LabelTimeElapsed08.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue
-        LabelTimeRemaining08.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
+        LabelTimeElapsed08.ForeColor = Color.LimeGreen ' reset time elapsed color
+        LabelTimeRemaining08.ForeColor = Color.LimeGreen ' reset time remaining color
         ' Rewinding after Stop makes the next Play start from the beginning.
         g_MediaPlayer(8).Stop()
         g_MediaPlayer(8).Seek(0)
@@ -660,9 +660,9 @@ Partial Public Class MainForm
         LabelTimeRemaining09.Text = "" ' clear time remaining value
         LabelTimeTotal09.Text = "" ' clear total length value
         LabelTimeTotal09.Image = Nothing ' clear negative image
-        LabelTimeElapsed09.ForeColor = Color.LimeGreen ' reset time elapsed color, fixes still red issue, fixes song name showing up in time elapsed
-        LabelTimeRemaining09.ForeColor = Color.LimeGreen ' reset time remaining color, fixes still red issue
-        LabelTimeTotal09.ForeColor = Color.LimeGreen ' reset total length color, fixes still red issue
+        LabelTimeElapsed09.ForeColor = Color.LimeGreen ' reset time elapsed color
+        LabelTimeRemaining09.ForeColor = Color.LimeGreen ' reset time remaining color
+        LabelTimeTotal09.ForeColor = Color.LimeGreen ' reset total length color
         PanelCartLoaded09.Visible = False ' reset Song Title textbox
         PictureBoxAlbumArtIndicator09.Visible = False ' hide the album art indicator button
 
