@@ -33,15 +33,14 @@ Namespace MediaPlayer
         Public Event StopFile As EventHandler(Of StopFileEventArgs)
         Public Event PauseFile As EventHandler(Of PauseFileEventArgs)
 
-        ' 1 to 12 are the decks, 13 the time player and 14 the temperature player.
-        Private ReadOnly _id As Integer
         Private _path As String = Nothing
         Private _duration As Long = 0
         Private _start As Long = 0
         Private ReadOnly _clock As New Stopwatch()
 
+        ' id is 1 to 12 for the decks, 13 for the time player and 14 for the temperature player;
+        ' this player has no use for it.
         Public Sub New(ByVal id As Integer)
-            _id = id
         End Sub
 
         Public Property Looping As Boolean = False

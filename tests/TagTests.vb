@@ -104,7 +104,7 @@ Public Class TagTests
     Public Sub VbrAndPictureFlagsBelongToTheFileItself()
         OnUi(Sub()
                  Dim flags As New List(Of Boolean)
-                 For Each name As String In {"tagged.mp3", "issue3_vbr.mp3", "tagged.wma", "info.wav"}
+                 For Each name As String In {"tagged.mp3", "vbr.mp3", "tagged.wma", "info.wav"}
                      g_Audio.FileName = Data(name)
                      flags.Add(g_Audio.IsVbr)
                      flags.Add(g_Audio.HasPicture)

@@ -51,8 +51,8 @@ Friend Module TestApp
             AddHandler closer.Tick, Sub()
                                         For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
                                             If open.GetType().Name = "MessageBoxForm" Then
-                                                Dim text = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                                Messages.Add(CStr(text.GetValue(open)))
+                                                Dim textField = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                Messages.Add(CStr(textField.GetValue(open)))
                                                 open.DialogResult = result
                                                 open.Close()
                                             End If

@@ -45,8 +45,8 @@ Public Class ViewerAndOptionsTests
         ' fmt: extensible, mono 16-bit 8000 Hz. bext: description, originator, then zeros to the
         ' coding history (odd size). cart: version, title padded over the ten texts and four dates
         ' and times, level, post timer 0 ("MRK " at 8000 samples), zeros. INFO items of odd size.
-        Dim path As String = Wav("issue6_chunks",
-            "fmt ", Bytes(&HFFFEUS, 1S, 8000, 16000, 2S, 16S, 22S, 16S, 4, KSDATAFORMAT_SUBTYPE_PCM.ToByteArray()),
+        Dim path As String = Wav("bext_cart_info",
+            "fmt ", Bytes(WAVE_FORMAT_EXTENSIBLE, 1S, 8000, 16000, 2S, 16S, 22S, 16S, SPEAKER_FRONT_CENTER, KSDATAFORMAT_SUBTYPE_PCM.ToByteArray()),
             "bext", Bytes("News".PadRight(256, ChrW(0)), "Contoso".PadRight(32, ChrW(0)), New Byte(313) {}, "A=PCM" & vbCrLf),
             "cart", Bytes("0101", "Cart Title".PadRight(64 * 10 + 36, ChrW(0)), 0, "MRK ", 8000, New Byte(56 + 276 + 1023) {}),
             "LIST", Bytes("INFO", "IART", 11, "Wav Artist" & ChrW(0) & ChrW(0), "INAM", 10, "Wav Title" & ChrW(0)),
@@ -67,7 +67,7 @@ Public Class ViewerAndOptionsTests
                                End Sub,
                                Sub() main.ButtonMetaData01.PerformClick())
                      Assert.Equal({"News", "Contoso", "A=PCM" & vbCrLf, "01.01", "Cart Title", "", "Wav Artist", "Wav Title", "0: MRK   00:00:01.00"}, shown.Values.ToArray())
-                     Assert.Equal({1US, 8000UI, 16US, 4UI}, {g_Chunk.Channels, g_Chunk.SamplesPerSec, g_Chunk.ExtValidBitsPerSample, g_Chunk.ExtChannelMask})
+                     Assert.Equal({1US, 8000UI, 16US, SPEAKER_FRONT_CENTER}, {g_Chunk.Channels, g_Chunk.SamplesPerSec, g_Chunk.ExtValidBitsPerSample, g_Chunk.ExtChannelMask})
                      Assert.Equal(KSDATAFORMAT_SUBTYPE_PCM, g_Chunk.ExtSubFormat)
                  Finally
                      main.ButtonEject01.PerformClick()
@@ -79,8 +79,8 @@ Public Class ViewerAndOptionsTests
     <Fact>
     Public Sub ChunkScanSkipsPadBytesRecordsUnknownChunksAndNeedsNoDataChunk()
         ' A 16-byte fmt of a non-PCM format (IEEE float) has no cbSize.
-        Dim path As String = Wav("issue6_rules",
-            "fmt ", Bytes(3S, 1S, 8000, 32000, 4S, 32S),
+        Dim path As String = Wav("chunk_rules",
+            "fmt ", Bytes(WAVE_FORMAT_IEEE_FLOAT, 1S, 8000, 32000, 4S, 32S),
             "abc1", Bytes("xyz"),
             "LIST", Bytes("INFO"))
         OnUi(Sub()
@@ -89,7 +89,7 @@ Public Class ViewerAndOptionsTests
                      Assert.True(chunks.AnalyzeFile())
                      Assert.Equal({"fmt ", "abc1", "LIST"}, chunks.ChunkName.ToArray())
                      Assert.Equal({20L, 44L, 56L}, chunks.ChunkPosition.ToArray())
-                     Assert.Equal({3US, 0US}, {chunks.FormatTag, chunks.CBSize})
+                     Assert.Equal({WAVE_FORMAT_IEEE_FLOAT, 0US}, {chunks.FormatTag, chunks.CBSize})
                      Assert.False(chunks.DataExists)
                  End Using
                  IO.File.Delete(path)
