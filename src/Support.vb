@@ -665,9 +665,9 @@ Module Support
             'Read weather information
             g_WeatherGood = _WeatherValid.TWCWeatherValid
 
-            'Get temperature
-            If g_CelsiusTemperature = True Then
-                g_Temperature = _TwcCurrentConditions.Temperature
+            'Get temperature; the weather program writes it in degrees Fahrenheit
+            If g_CelsiusTemperature = True And IsNumeric(_TwcCurrentConditions.Temperature) Then
+                g_Temperature = CStr(CInt((CInt(_TwcCurrentConditions.Temperature) - 32) * 5 / 9))
             Else
                 g_Temperature = _TwcCurrentConditions.Temperature
             End If

@@ -163,12 +163,17 @@ Public Class AnnouncementTests
                                     UpdateRegistry()
                                     Assert.True(g_WeatherGood)
                                     Assert.Equal("72", g_Temperature)
+                                    ' On the Celsius scale the reading is turned into degrees Celsius, and no reading stays none.
+                                    g_CelsiusTemperature = True
+                                    UpdateRegistry()
+                                    Assert.Equal("22", g_Temperature)
 
                                     ' Nothing written yet: the last reading stands (the flag that cannot be read is skipped).
                                     WriteWeather(Nothing, Nothing)
                                     UpdateRegistry()
                                     Assert.True(g_WeatherGood)
                                     Assert.Equal("", g_Temperature)
+                                    g_CelsiusTemperature = False
 
                                     ' weather.txt missing or not a whole number: only "False" is written.
                                     WriteWeather("72", "False")

@@ -1,6 +1,7 @@
 ' Stand-in for NwsWeather.exe, the companion program that fetches the current conditions from a
 ' weather service that can't be reached here. The file weather.txt in this program's own folder
-' stands in for the service's answer: it holds the current temperature as a whole number.
+' stands in for the service's answer: it holds the current temperature in degrees Fahrenheit
+' as a whole number.
 ' Like the real program, this writes what the cart machine's ReadRegistry reads:
 '   HKCU\Software\QuasaZo\DJPro\TWC Current Conditions, "Temperature" (the number, as a string)
 '   HKCU\Software\QuasaZo\DJPro\Weather Valid, "TWC Weather Valid" ("True", or "False" when
